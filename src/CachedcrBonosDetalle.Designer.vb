@@ -1,0 +1,50 @@
+<Global.System.Drawing.ToolboxBitmapAttribute(GetType(Global.CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedcrBonosDetalle
+        Inherits System.ComponentModel.Component
+        Implements Global.CrystalDecisions.ReportSource.ICachedReport
+
+        Public Sub New()
+        End Sub
+
+        Public Overridable Property IsCacheable() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+            Get
+                Return True
+            End Get
+            Set(ByVal value As Boolean)
+                ' do nothing
+            End Set
+        End Property
+
+        Public Overridable Property ShareDBLogonInfo() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+            Get
+                Return False
+            End Get
+            Set(ByVal value As Boolean)
+                ' do nothing
+            End Set
+        End Property
+
+        Public Overridable Property CacheTimeOut() As System.TimeSpan Implements Global.CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+            Get
+                Return Global.CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
+            End Get
+            Set(ByVal value As System.TimeSpan)
+                ' do nothing
+            End Set
+        End Property
+
+        Public Overridable Function CreateReport() As Global.CrystalDecisions.CrystalReports.Engine.ReportDocument Implements Global.CrystalDecisions.ReportSource.ICachedReport.CreateReport
+            Dim rpt As crBonosDetalle = New crBonosDetalle
+
+            rpt.Site = Me.Site
+
+            Return rpt
+        End Function
+
+        Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+            Dim key As String = Nothing
+
+            Return key
+        End Function
+
+    End Class

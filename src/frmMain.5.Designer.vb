@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents NavigationFrame1 As DevExpress.XtraBars.Navigation.NavigationFrame
+    Friend WithEvents navPlantilla As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents navDepartamentos As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents navHorarios As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents AdminNETDataSet As DX_AdminRelojes.AdminNETDataSet
+    Friend WithEvents PlantillaTableAdapter1 As DX_AdminRelojes.AdminNETDataSetTableAdapters.PlantillaTableAdapter
+    Friend WithEvents colDepartamento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPuesto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClave As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEstadoCivil As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSexo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCURP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNSS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRFC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCuentaPago As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCorreoElectronico As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClaveEmpresa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClaveReloj As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colidempleado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colnombre As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colapellidopaterno As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colapellidomaterno As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfechanacimiento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents collugarnacimiento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colestadoempleado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfechaalta As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnNuevoDepto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGuardarDepto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDescartarDepto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnActualizaDepto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDescargaDepto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnConectar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnReiniciar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnApagar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnActualizarFirm As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEliminaHuellas As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents btnEliminaLog As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEliminaUsuarios As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageCategory1 As DevExpress.XtraBars.Ribbon.RibbonPageCategory
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnNuevoHorario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGuardarHorario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDescartarHorario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnActualizarhorarios As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDescargarHorarios As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEliminaHorario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAsignarHorario As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents SkinDropDownButtonItem1 As DevExpress.XtraBars.SkinDropDownButtonItem
+    Friend WithEvents SkinPaletteRibbonGalleryBarItem1 As DevExpress.XtraBars.SkinPaletteRibbonGalleryBarItem
+    Friend WithEvents btnColorMixer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents viewDepartamentos As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coliddepartamento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colnumerodepartamento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepartamento1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCentroCostos As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGerente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGerenteZona As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReloj As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPersonal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalSueldoDiario As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colTotalSueldoVariable As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colTotalSueldo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colSueldoPromDiario As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit5 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colSueldoPromVariable As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit6 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colSueldoProm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit7 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colSueldoMax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit8 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colSueldoMin As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit9 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colPromNoMax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSpinEdit10 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colOpciones As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents VDepartamentosTableAdapter1 As DX_AdminRelojes.AdminNETDataSetTableAdapters.vDepartamentosTableAdapter
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents viewHorarios As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colIdHorario As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditado As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BackstageViewClientControl3 As DevExpress.XtraBars.Ribbon.BackstageViewClientControl
+    Friend WithEvents RecentItemControl3 As DevExpress.XtraBars.Ribbon.RecentItemControl
+    Friend WithEvents RecentControlItemControlContainer2 As DevExpress.XtraBars.Ribbon.RecentControlItemControlContainer
+    Friend WithEvents GridControl5 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RecentStackPanel8 As DevExpress.XtraBars.Ribbon.RecentStackPanel
+    Friend WithEvents RecentControlContainerItem2 As DevExpress.XtraBars.Ribbon.RecentControlContainerItem
+    Friend WithEvents RecentStackPanel7 As DevExpress.XtraBars.Ribbon.RecentStackPanel
+    Friend WithEvents RecentPinItem1 As DevExpress.XtraBars.Ribbon.RecentPinItem
+    Friend WithEvents BackstageViewTabItem3 As DevExpress.XtraBars.Ribbon.BackstageViewTabItem
+    Friend WithEvents UsuariosPerfilesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsuariosPerfilesTableAdapter As AdminNETDataSetTableAdapters.UsuariosPerfilesTableAdapter
+    Friend WithEvents colUsuario As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPerfil As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents XtraOpenFileDialog1 As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents ToastNotificationsManager1 As DevExpress.XtraBars.ToastNotifications.ToastNotificationsManager
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents BackstageViewClientControl4 As DevExpress.XtraBars.Ribbon.BackstageViewClientControl
+    Friend WithEvents RecentItemControl4 As DevExpress.XtraBars.Ribbon.RecentItemControl
+    Friend WithEvents RecentStackPanel10 As DevExpress.XtraBars.Ribbon.RecentStackPanel
+    Friend WithEvents RecentStackPanel9 As DevExpress.XtraBars.Ribbon.RecentStackPanel
+    Friend WithEvents BackstageViewButtonItem1 As DevExpress.XtraBars.Ribbon.BackstageViewButtonItem
+    Friend WithEvents BackstageViewItemSeparator1 As DevExpress.XtraBars.Ribbon.BackstageViewItemSeparator
+    Friend WithEvents BackstageViewItemSeparator2 As DevExpress.XtraBars.Ribbon.BackstageViewItemSeparator
+    Friend WithEvents BackstageViewTabItem4 As DevExpress.XtraBars.Ribbon.BackstageViewTabItem
+    Friend WithEvents BackstageViewItemSeparator3 As DevExpress.XtraBars.Ribbon.BackstageViewItemSeparator
+    Friend WithEvents RecentControlItemControlContainer4 As DevExpress.XtraBars.Ribbon.RecentControlItemControlContainer
+    Friend WithEvents GridControl6 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RecentControlContainerItem4 As DevExpress.XtraBars.Ribbon.RecentControlContainerItem
+    Friend WithEvents RecentPinItem2 As DevExpress.XtraBars.Ribbon.RecentPinItem
+    Friend WithEvents BonosCatalogoBindingSource As BindingSource
+    Friend WithEvents BonosCatalogoTableAdapter As AdminNETDataSetTableAdapters.BonosCatalogoTableAdapter
+    Friend WithEvents colIdBono As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescripcion1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMonto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEsFijo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDescargaBonos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnHorasExtra As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnComparativoHE As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnComparativo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCerrarPeriodo As DevExpress.XtraBars.BarButtonItem
+End Class
