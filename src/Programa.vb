@@ -12,7 +12,7 @@ Public Module Programa
         Application.SetCompatibleTextRenderingDefault(False)
 
         Globales.AdminNET = New DataBase_Functions.AdminNet()
-        Main.Eventos = New clsEventos()
+        Global.DX_AdminRelojes.Main.Eventos = New clsEventos()
 
         Using Acceso As New frmLogin()
             If Acceso.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -41,7 +41,7 @@ Public Module Programa
                 If (Lector("ClaveAcceso") & "") <> Globales.AdminNET.Encriptar(Clave) Then Return False
                 UsuarioActivo = Lector("Usuario").ToString().ToUpper()
                 IdPerfiles = CInt(Lector("Perfil"))
-                Main.wuser = UsuarioActivo
+                Global.DX_AdminRelojes.Main.wuser = UsuarioActivo
             End Using
         End Using
         Return True

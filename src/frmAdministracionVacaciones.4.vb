@@ -4,8 +4,6 @@ Imports DX_AdminRelojes.Entidades
 Partial Public Class frmAdministracionVacaciones
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IdPeriodo As Integer
-
     Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
         btnAgregar.Enabled = False
         TextSabDesc.Enabled = False

@@ -4,4 +4,8 @@ Public Class frmBonosCatalogo
         Me.BonosCatalogoTableAdapter.Fill(Me.AdminNETDataSet.BonosCatalogo)
 
     End Sub
+
+    Private Sub frmBonosCatalogo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If CatalogoBonos Is Me Then CatalogoBonos = Nothing
+    End Sub
 End Class

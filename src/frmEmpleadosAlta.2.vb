@@ -115,9 +115,9 @@ Partial Public Class frmEmpleadosAlta
         Dim Empresa As String
         Empresa = AdminNET.Select_Str("select ClaveEmpresa from Empleados where IdEmpleado=" & mintIdEmpleado)
 
-        ' Exact, case-sensitive comparison against the stored ClaveEmpresa. Any other value leaves
-        ' both the baja and reingreso buttons disabled.
-        If Empresa = "Adecco" Then
+        ' The stored ClaveEmpresa is compared upper-cased, as the company list offers it. Any other
+        ' value leaves both the baja and reingreso buttons disabled.
+        If UCase(Empresa) = "ADECCO" Then
             Dim Realizado As String
             Realizado = AdminNET.Select_Str("select EstadoEmpleado from Empleados where IdEmpleado=" & mintIdEmpleado)
             ' "B" marks an employee already in baja, who can only be re-entered.

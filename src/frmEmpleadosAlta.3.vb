@@ -546,7 +546,7 @@ Partial Public Class frmEmpleadosAlta
     ''' Marks the loaded employee as rehired ('R') with the database server's current date, then
     ''' closes the form with OK.
     ''' </summary>
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnReingresar.ItemClick
         AdminNET.Execute_SQL("Update empleados set estadoempleado='R',FechaReingreso=getdate() WHERE IdEmpleado=" & mintIdEmpleado)
 
         Me.DialogResult = DialogResult.OK

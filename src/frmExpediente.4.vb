@@ -223,8 +223,8 @@ Partial Public Class frmExpediente
         ' the 1st through the 29th.
         dFechaFinal = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, dFechaInicial))
 
-        iIdHoraExtra = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IdHoraExtra")
-        dFecha = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Fecha")
+        iIdHoraExtra = GridView3.GetRowCellValue(GridView3.FocusedRowHandle, "IdHoraExtra")
+        dFecha = GridView3.GetRowCellValue(GridView3.FocusedRowHandle, "Fecha")
 
         ' Records outside the open month belong to closed periods and stay read-only.
         If dFecha < dFechaInicial Or dFecha > dFechaFinal Then
@@ -273,11 +273,11 @@ Partial Public Class frmExpediente
     End Sub
 
     Private Sub btnDescargaHoras_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDescargaHoras.ItemClick
-        DescargarExcel(GridControl1, "Horas Extra", "Detallado de horas extra", "", "HorasExtra.xlsx")
+        DescargarExcel(GridControl4, "Horas Extra", "Detallado de horas extra", "", "HorasExtra.xlsx")
     End Sub
 
     Private Sub btnDescargaVacaciones_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDescargaVacaciones.ItemClick
-        DescargarExcel(GridControl3, "Vacaciones", "Detallado vacaciones", "", "HorasExtra.xlsx")
+        DescargarExcel(GridControl3, "Vacaciones", "Detallado vacaciones", "", "Vacaciones.xlsx")
     End Sub
 
     ''' <summary>

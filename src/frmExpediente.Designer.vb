@@ -2227,7 +2227,7 @@ Partial Class frmExpediente
         'VTiempoExtraBindingSource
         '
         Me.VTiempoExtraBindingSource.DataMember = "vTiempoExtra"
-        Me.VTiempoExtraBindingSource.DataSource = Me.AdminNETDataSet1
+        Me.VTiempoExtraBindingSource.DataSource = Me.AdminNETDataSet
         '
         'GridView3
         '

@@ -669,7 +669,7 @@ Partial Public Class frmListaAsistencia
         ' ReporteSeleccion is emptied with no filter before the single row for this period is
         ' inserted. After this step the table holds only the current selection.
         AdminNET.Execute_SQL("delete from ReporteSeleccion")
-        AdminNET.Execute_SQL("insert into ReporteSeleccion (IdPeriodo,FechaInicial,FechaFinal) values (" & mIdPeriodo & ",'" & mdatFechaInicial.ToString("yyyy-dd-MM hh:mm:ss") & "','" & mdatFechaFinal.ToString("yyyy-dd-MM hh:mm:ss") & "')")
+        AdminNET.Execute_SQL("insert into ReporteSeleccion (IdPeriodo,FechaInicial,FechaFinal) values (" & mIdPeriodo & ",'" & mdatFechaInicial.ToString("yyyy-dd-MM HH:mm:ss") & "','" & mdatFechaFinal.ToString("yyyy-dd-MM HH:mm:ss") & "')")
         Dim f As New frmReporteInci
         f.ShowDialog()
     End Sub

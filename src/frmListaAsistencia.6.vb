@@ -14,22 +14,6 @@ Partial Public Class frmListaAsistencia
     ''' Set IdPeriodo and both dates before the button is clicked; unset, they are saved as 0 and
     ''' DateTime.MinValue.
     ''' </summary>
-    Public WriteOnly Property IdPeriodo() As Integer
-        Set(ByVal Value As Integer)
-            mIdPeriodo = Value
-        End Set
-    End Property
-    Public WriteOnly Property FechaInicial() As System.DateTime
-        Set(ByVal Value As System.DateTime)
-            mdatFechaInicial = Value
-        End Set
-    End Property
-    Public WriteOnly Property FechaFinal() As System.DateTime
-        Set(ByVal Value As System.DateTime)
-            mdatFechaFinal = Value
-        End Set
-    End Property
-
     Private Sub btnTExtra_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTExtra.ItemClick
 
         ' Clearing the table first leaves only the row inserted next, so one selection row is

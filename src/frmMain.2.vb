@@ -25,9 +25,22 @@ Partial Public Class frmMain
         btnCargaListado.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         ToastNotificationsManager1.CreateApplicationShortcut = DevExpress.Utils.DefaultBoolean.True
         ToastNotificationsManager1.TryCreateApplicationShortcut()
+        IsLoading = False
+        AddHandler Main.Eventos.eMuestraStatus, AddressOf MuestraStatus
 
     End Sub
     Dim SDK As New clsInterfazRelojes
+
+    ''' <summary>
+    ''' Muestra en la barra de estado los avisos que se envian con Main.Eventos.MuestraStatus.
+    ''' </summary>
+    Private Sub MuestraStatus(ByVal Texto As String)
+        lblStatus.Caption = Texto
+    End Sub
+
+    Private Sub frmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Main.Eventos.eMuestraStatus, AddressOf MuestraStatus
+    End Sub
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BonosCatalogoTableAdapter.Fill(Me.AdminNETDataSet.BonosCatalogo)
         UsuariosPerfilesTableAdapter.Fill(Me.AdminNETDataSet.UsuariosPerfiles)

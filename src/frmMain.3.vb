@@ -227,7 +227,7 @@ Partial Public Class frmMain
             Case "NSS"
                 AdminNET.Execute_SQL("update empleados set numerosegurosocial='" & TextoSQL(Valor) & "' where idempleado=" & IdEmpleado)
                 Me.lblStatus.Caption = "Número de seguridad social actualizado"
-            Case "CorreElectronico"
+            Case "CorreoElectronico"
                 ' The only check on the address is that it contains "@".
                 If Valor.Contains("@") = False Then
                     XtraMessageBox.Show("El correo electrónico no es válido", "Aviso", MessageBoxButtons.OK)

@@ -121,7 +121,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
         ' The caption doubles as the connection state. Device actions are enabled only while a
         ' clock is connected.
         If btnConectar.Caption = "Conectar" Then
-            If sta_ConnectTCP(rReloj("IP").ToString, rReloj("Puerto").ToString, "0") = True Then
+            If SDK.sta_ConnectTCP(rReloj("IP").ToString, rReloj("Puerto").ToString, "0") = True Then
                 btnConectar.Caption = "Desconectar"
                 btnApagar.Enabled = True
                 btnReiniciar.Enabled = True
@@ -139,7 +139,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
                 Dim horadispositivo As String = ""
                 ' The clock's own time is shown next to it so the two can be compared before
                 ' setting or syncing.
-                If sta_GetDeviceTime(horadispositivo) = True Then
+                If SDK.sta_GetDeviceTime(horadispositivo) = True Then
                     lblHoraActual.Caption = "Hora del dispositivo: " & horadispositivo
                 Else
                     lblHoraActual.Caption = "No se pudo obtener la hora del reloj"
@@ -149,7 +149,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
             End If
         Else
             ' Disconnecting puts the screen back in the state it had before connecting.
-            sta_DisConnect()
+            SDK.sta_DisConnect()
             btnConectar.Caption = "Conectar"
             btnApagar.Enabled = False
             btnReiniciar.Enabled = False
@@ -175,7 +175,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
         ' device untouched.
         Dim res As DialogResult = XtraMessageBox.Show("Se eliminaran toda la información contenida en el reloj, ¿Continuar?", "Confirmacion", MessageBoxButtons.YesNo)
         If res = DialogResult.Yes Then
-            If sta_ClearAllData() = True Then
+            If SDK.sta_ClearAllData() = True Then
                 lblStatus.Caption = "Se eliminó toda la información del reloj"
             Else
                 XtraMessageBox.Show("No se pudo eliminar la información", "Error", MessageBoxButtons.OK)
@@ -186,7 +186,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnReiniciar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnReiniciar.ItemClick
         ' The clock drops the link when it restarts, so the screen goes back to disconnected
         ' without calling sta_DisConnect.
-        If sta_btnRestartDevice() = True Then
+        If SDK.sta_btnRestartDevice() = True Then
             lblStatus.Caption = "El dispositivo se reinició"
             btnConectar.Caption = "Conectar"
             btnApagar.Enabled = False
@@ -208,7 +208,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnApagar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnApagar.ItemClick
         ' Powering off also drops the link, so the screen is reset the same way as after a
         ' restart.
-        If sta_btnPowerOffDevice() = True Then
+        If SDK.sta_btnPowerOffDevice() = True Then
             lblStatus.Caption = "El dispositivo se apagó"
             btnConectar.Caption = "Conectar"
             btnApagar.Enabled = False
@@ -238,7 +238,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
         XtraOpenFileDialog1.Title = "Seleccionar archivo..."
 
         If XtraOpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            If sta_btnUpdateFirmware(XtraOpenFileDialog1.FileName) = True Then
+            If SDK.sta_btnUpdateFirmware(XtraOpenFileDialog1.FileName) = True Then
                 lblStatus.Caption = "Se actualizo el firmware del reloj"
             Else
                 XtraMessageBox.Show("No se pudo actualizar el firmware del reloj", "Error", MessageBoxButtons.OK)
@@ -249,7 +249,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnEliminaHuellas_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnEliminaHuellas.ItemClick
         Dim res As DialogResult = XtraMessageBox.Show("Se eliminaran todas las huellas registradas en el reloj, ¿Continuar?", "Confirmacion", MessageBoxButtons.YesNo)
         If res = DialogResult.Yes Then
-            If sta_ClearAllFPs() = True Then
+            If SDK.sta_ClearAllFPs() = True Then
                 lblStatus.Caption = "Se eliminaron todas las huellas registradas en el reloj"
             Else
                 XtraMessageBox.Show("No se pudieron eliminar las huellas", "Error", MessageBoxButtons.OK)
@@ -261,7 +261,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnEliminaLog_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnEliminaLog.ItemClick
         Dim res As DialogResult = XtraMessageBox.Show("Se eliminaran todas las checadas registradas en el reloj, ¿Continuar?", "Confirmacion", MessageBoxButtons.YesNo)
         If res = DialogResult.Yes Then
-            If sta_DeleteAttLog() = True Then
+            If SDK.sta_DeleteAttLog() = True Then
                 lblStatus.Caption = "Se eliminaron todas las checadas registradas en el reloj"
             Else
                 XtraMessageBox.Show("No se pudieron eliminar las checadas", "Error", MessageBoxButtons.OK)
@@ -272,7 +272,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnEliminaUsuarios_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnEliminaUsuarios.ItemClick
         Dim res As DialogResult = XtraMessageBox.Show("Se eliminaran todas los usuarios registrados en el reloj, ¿Continuar?", "Confirmacion", MessageBoxButtons.YesNo)
         If res = DialogResult.Yes Then
-            If sta_ClearAllUsers() = True Then
+            If SDK.sta_ClearAllUsers() = True Then
                 lblStatus.Caption = "Se eliminaron todos los usuarios registrados en el reloj"
             Else
                 XtraMessageBox.Show("No se pudieron eliminar los usuarios", "Error", MessageBoxButtons.OK)
@@ -284,7 +284,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
         Dim horadispositivo As String = ""
         ' DirectCast needs EditValue to hold a Date. A null or any other type throws
         ' InvalidCastException.
-        If sta_SetDeviceTime(DirectCast(dateHoraActual.EditValue, Date)) = True Then
+        If SDK.sta_SetDeviceTime(DirectCast(dateHoraActual.EditValue, Date)) = True Then
             lblStatus.Caption = "Se establecio la hora"
         Else
             XtraMessageBox.Show("No se pudo establecer la hora", "Error", MessageBoxButtons.OK)
@@ -292,7 +292,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
 
         ' The clock's time is read back whether or not setting it worked, so the label shows what
         ' the device really holds.
-        If sta_GetDeviceTime(horadispositivo) = True Then
+        If SDK.sta_GetDeviceTime(horadispositivo) = True Then
             lblHoraActual.Caption = "Hora del dispositivo: " & horadispositivo
         Else
             lblHoraActual.Caption = "No se pudo obtener la hora del reloj"
@@ -302,7 +302,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     Private Sub btnSincTime_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSincTime.ItemClick
         Dim horadispositivo As String = ""
         Dim horaservidor As String = ""
-        If sta_SYNCTime(horaservidor) = True Then
+        If SDK.sta_SYNCTime(horaservidor) = True Then
             lblStatus.Caption = "Se sincronizo la hora"
         Else
             XtraMessageBox.Show("No se pudo sincronizar la hora", "Error", MessageBoxButtons.OK)
@@ -310,7 +310,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
 
         ' The time is read back after the sync, whatever the result, so the label reflects the
         ' device.
-        If sta_GetDeviceTime(horadispositivo) = True Then
+        If SDK.sta_GetDeviceTime(horadispositivo) = True Then
             lblHoraActual.Caption = "Hora del dispositivo: " & horadispositivo
         Else
             lblHoraActual.Caption = "No se pudo obtener la hora del reloj"

@@ -329,9 +329,9 @@ Partial Public Class frmMain
 
         ' A1 held a progress text while filling and is replaced once every row is written.
         xlsSheet.Cells(1, 1) = "Pelletia"
-        ' Periodo comes from the last row read; characters 6 to 7 are passed to Mes and characters
+        ' Periodo comes from the last row read; characters 5 to 6 are passed to Mes and characters
         ' 1 to 4 give the year.
-        xlsSheet.Cells(3, 1) = "Periodo: " & Mes(CInt(Mid(Periodo, 6, 2))) & " de " & Mid(Periodo, 1, 4)
+        xlsSheet.Cells(3, 1) = "Periodo: " & Mes(CInt(Mid(Periodo, 5, 2))) & " de " & Mid(Periodo, 1, 4)
     End Sub
 
     Private Sub btnHorasExtra_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHorasExtra.ItemClick

@@ -19,12 +19,25 @@ Public Class frmNMain
 
 
         lblStatus.Caption = "Listo"
+        AddHandler Main.Eventos.eMuestraStatus, AddressOf MuestraStatus
 
 
         TableroInicial = New frmTableroInicial()
         TableroInicial.MdiParent = Me
         TableroInicial.Show()
     End Sub
+
+    ''' <summary>
+    ''' Muestra en la barra de estado los avisos que se envian con Main.Eventos.MuestraStatus.
+    ''' </summary>
+    Private Sub MuestraStatus(ByVal Texto As String)
+        lblStatus.Caption = Texto
+    End Sub
+
+    Private Sub frmNMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Main.Eventos.eMuestraStatus, AddressOf MuestraStatus
+    End Sub
+
     Private Sub RibbonStatusBar_Merge(sender As Object, e As DevExpress.XtraBars.Ribbon.RibbonStatusBarMergeEventArgs) Handles RibbonStatusBar.Merge
         ' This folds the status bar of the active MDI child into this form's status bar.
         Me.StatusBar.MergeStatusBar(e.MergedChild)
@@ -267,6 +280,12 @@ Public Class frmNMain
 
     Private Sub RecentPinItem9_ItemClick(sender As Object, e As DevExpress.XtraBars.Ribbon.RecentItemEventArgs) Handles RecentPinItem9.ItemClick
 
+    End Sub
+
+    Private Sub RecentPinItem16_ItemClick(sender As Object, e As DevExpress.XtraBars.Ribbon.RecentItemEventArgs) Handles RecentPinItem16.ItemClick
+        RibbonControl.HideApplicationButtonContentControl()
+        ' IdEmpleado 0 abre frmEmpleadosAlta como alta de un empleado nuevo.
+        Abre_ExpedienteEmpleado(0)
     End Sub
 
     Private Sub RecentItemControl3_SelectedTabChanged(sender As Object, e As DevExpress.XtraBars.Ribbon.RecentItemEventArgs) Handles RecentItemControl3.SelectedTabChanged

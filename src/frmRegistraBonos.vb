@@ -229,7 +229,7 @@ Public Class frmRegistraBonos
     End Sub
 
     Private Sub frmRegistraBonos_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-
+        If RegBonos Is Me Then RegBonos = Nothing
 
     End Sub
 

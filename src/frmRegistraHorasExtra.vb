@@ -260,6 +260,7 @@ Public Class frmRegistraHorasExtra
         Else
             Me.DialogResult = DialogResult.Cancel
         End If
+        If RegHoraExtra Is Me Then RegHoraExtra = Nothing
     End Sub
 
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged

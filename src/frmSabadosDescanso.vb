@@ -88,7 +88,7 @@ Public Class frmSabadosDescanso
         If dtData.Rows.Count > 0 Then
             For Each row As DataRow In dtData.Rows
                 Dim _depto As New Departamento
-                _depto.Depto = row.Item("Departamento")
+                _depto.Departamento = row.Item("Departamento")
                 _depto.Empleados = GetEmployees(CInt(row.Item("IdDepartamento")))
                 _departamentos.Add(_depto)
             Next

@@ -115,7 +115,7 @@ Public Class frmTableroInicial
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
-
+        CargaDatos()
     End Sub
 
     Private Sub tileNoEmpleados_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tileNoEmpleados.ItemClick

@@ -112,6 +112,21 @@ Public Class frmUsuarios
                 Case "Supervisor" : perfilUsuario = 4
             End Select
             Dim activo As Integer = CInt(IIf(chActivo.Checked, 1, 0))
+            ' Con "Cambiar contraseña" habilitado, la nueva contraseña se guarda cifrada.
+            If txtPass.Enabled Then
+                If txtPass.Text <> txtConfirmPass.Text Then
+                    XtraMessageBox.Show("Las contraseñas no coinciden", "Alto", MessageBoxButtons.OK)
+                    txtPass.Focus()
+                    Exit Sub
+                End If
+                Using Conexion As New SqlClient.SqlConnection(AdminNET.Conexion)
+                    Dim Comando As New SqlClient.SqlCommand("update usuarios set claveacceso=@ClaveAcceso where usuario=@Usuario", Conexion)
+                    Comando.Parameters.AddWithValue("@ClaveAcceso", AdminNET.Encriptar(txtPass.Text))
+                    Comando.Parameters.AddWithValue("@Usuario", mNombreUsuario)
+                    Conexion.Open()
+                    Comando.ExecuteNonQuery()
+                End Using
+            End If
             AdminNET.Execute_SQL("update usuarios set Perfil=" & perfilUsuario & ",estatus=" & activo & " where usuario='" & Replace(mNombreUsuario, "'", "''") & "'")
 
 
@@ -145,6 +160,15 @@ Public Class frmUsuarios
             Me.Close()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Habilita la contraseña y su confirmacion; Guardar la actualiza.
+    ''' </summary>
+    Private Sub btnCambiarPass_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambiarPass.ItemClick
+        txtPass.Enabled = True
+        txtConfirmPass.Enabled = True
+        txtPass.Focus()
     End Sub
 
     Private Sub txtPass_EditValueChanged(sender As Object, e As EventArgs) Handles txtPass.EditValueChanged

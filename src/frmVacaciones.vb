@@ -143,8 +143,8 @@ Public Class frmVacaciones
             Dim dia_f As Integer
             Dim dia_hoy As Integer
             If anio_f = anio_hoy Then
-                dia_f = Day(Convert.ToDateTime(rowPersona("fechaalta")))
-                dia_hoy = Day(Date.Now)
+                dia_f = DateAndTime.Day(Convert.ToDateTime(rowPersona("fechaalta")))
+                dia_hoy = DateAndTime.Day(Date.Now)
                 If dia_hoy < dia_f Then
                     Antiguedad = Antiguedad - 1
                 End If
@@ -177,7 +177,7 @@ Public Class frmVacaciones
                 For Each row As DataRow In tablaPeriodos.Rows
                     Dim nuevoPeriodo As New Entidades.Periodo
                     ' A four-digit start year, " - ", and a four-digit end year.
-                    nuevoPeriodo.PeriodoTexto = row("Periodo")
+                    nuevoPeriodo.Periodo = row("Periodo")
                     nuevoPeriodo.IdPeriodo = row("IdPeriodo")
                     nuevoPeriodo.IdEmpleado = row("IdEmpleado")
                     nuevoPeriodo.NoAños = row("NoAnio")
@@ -307,8 +307,8 @@ Public Class frmVacaciones
             Dim dia_f As Integer
             Dim dia_hoy As Integer
             If anio_f = anio_hoy Then
-                dia_f = Day(Convert.ToDateTime(rowPersona("fechaalta")))
-                dia_hoy = Day(Date.Now)
+                dia_f = DateAndTime.Day(Convert.ToDateTime(rowPersona("fechaalta")))
+                dia_hoy = DateAndTime.Day(Date.Now)
                 If dia_hoy < dia_f Then
                     Antiguedad = Antiguedad - 1
                 End If
@@ -338,7 +338,7 @@ Public Class frmVacaciones
             If tablaPeriodos.Rows.Count > 0 Then
                 For Each row As DataRow In tablaPeriodos.Rows
                     Dim nuevoPeriodo As New Entidades.Periodo
-                    nuevoPeriodo.PeriodoTexto = row("Periodo")
+                    nuevoPeriodo.Periodo = row("Periodo")
                     nuevoPeriodo.IdPeriodo = row("IdPeriodo")
                     nuevoPeriodo.IdEmpleado = row("IdEmpleado")
                     nuevoPeriodo.NoAños = row("NoAnio")

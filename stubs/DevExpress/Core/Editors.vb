@@ -1,0 +1,1030 @@
+' Part of the stand-in for DevExpress WinForms: DevExpress.XtraEditors value editors (each hosts a plain WinForms control).
+Imports System.ComponentModel
+Imports System.Globalization
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraEditors
+
+    Public Enum HighlightStyle
+        [Default]
+        Standard
+        Skinned
+    End Enum
+
+    Public Enum PopupWidthMode
+        [Default]
+        ContentWidth
+        GrowOnly
+        UseEditorWidth
+    End Enum
+
+    ''' <summary>A host that a SearchControl filters with the text the user looks for (a grid implements it).</summary>
+    Public Interface IClienteBusqueda
+        Sub AplicarBusqueda(texto As String)
+    End Interface
+
+    ''' <summary>
+    ''' Base of the value editors: holds EditValue, shows it in an inner WinForms control and raises
+    ''' EditValueChanged whenever the value changes, by the user or by code.
+    ''' </summary>
+    Public Class BaseEdit
+        Inherits Control
+
+        Private ReadOnly _propiedades As RepositoryItem
+        Private _editValue As Object
+        Private _mostrando As Boolean
+        Protected ReadOnly Interno As Control
+
+        Public Event EditValueChanged As EventHandler
+
+        Protected Sub New(propiedades As RepositoryItem, interno As Control)
+            _propiedades = propiedades
+            _propiedades.OwnerEdit = Me
+            Me.Interno = interno
+            Size = New Size(100, 20)
+            If interno IsNot Nothing Then
+                interno.Dock = DockStyle.Fill
+                Controls.Add(interno)
+                AddHandler interno.KeyDown, Sub(s, e) OnKeyDown(e)
+                AddHandler interno.KeyUp, Sub(s, e) OnKeyUp(e)
+                AddHandler interno.KeyPress, Sub(s, e) OnKeyPress(e)
+                AddHandler interno.Click, Sub(s, e) OnClick(e)
+                AddHandler interno.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            End If
+        End Sub
+
+        Public ReadOnly Property Properties As RepositoryItem
+            Get
+                Return _propiedades
+            End Get
+        End Property
+
+        Public Property StyleController As Object
+        Public Property MenuManager As Object
+        Public Property ToolTip As String = ""
+        Public Property EnterMoveNextControl As Boolean
+        Public Property IsModified As Boolean
+
+        ''' <summary>The value being edited.</summary>
+        <Bindable(True)>
+        Public Property EditValue As Object
+            Get
+                Return _editValue
+            End Get
+            Set(value As Object)
+                value = NormalizarValor(value)
+                If MismoValor(_editValue, value) Then Return
+                _editValue = value
+                MostrarValor()
+                AlCambiarValor()
+            End Set
+        End Property
+
+        ''' <summary>Text shown by the editor; setting it converts the text into EditValue.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return TextoMostrado()
+            End Get
+            Set(value As String)
+                If _propiedades Is Nothing Then
+                    MyBase.Text = value
+                Else
+                    EditValue = ValorDesdeTexto(value)
+                End If
+            End Set
+        End Property
+
+        Public Shadows Function Focus() As Boolean
+            If Interno IsNot Nothing AndAlso Interno.CanFocus Then Return Interno.Focus()
+            Return MyBase.Focus()
+        End Function
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            If Interno IsNot Nothing AndAlso Interno.CanFocus Then Interno.Focus()
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso _propiedades.ValidateOnEnterKey Then
+                Dim c As New CancelEventArgs()
+                OnValidating(c)
+                If Not c.Cancel Then OnValidated(EventArgs.Empty)
+            End If
+        End Sub
+
+        Protected Overridable Function NormalizarValor(valor As Object) As Object
+            Return valor
+        End Function
+
+        Protected Overridable Function ValorDesdeTexto(texto As String) As Object
+            Return texto
+        End Function
+
+        Protected Overridable Function TextoMostrado() As String
+            Return _propiedades.FormatearValor(_editValue)
+        End Function
+
+        ''' <summary>Puts EditValue into the inner control.</summary>
+        Protected Overridable Sub PonerEnInterno(valor As Object)
+        End Sub
+
+        ''' <summary>Shows changed Properties in the inner control.</summary>
+        Protected Friend Overridable Sub AplicarPropiedades()
+            Enabled = Enabled
+        End Sub
+
+        Protected Sub MostrarValor()
+            _mostrando = True
+            Try
+                PonerEnInterno(_editValue)
+            Finally
+                _mostrando = False
+            End Try
+        End Sub
+
+        ''' <summary>Called by the inner control's change events: takes the user's value without re-showing it.</summary>
+        Protected Sub ValorDelUsuario(valor As Object)
+            If _mostrando Then Return
+            valor = NormalizarValor(valor)
+            If MismoValor(_editValue, valor) Then Return
+            _editValue = valor
+            IsModified = True
+            AlCambiarValor()
+        End Sub
+
+        Protected ReadOnly Property Mostrando As Boolean
+            Get
+                Return _mostrando
+            End Get
+        End Property
+
+        Protected Overridable Sub AlCambiarValor()
+            OnEditValueChanged(EventArgs.Empty)
+            OnTextChanged(EventArgs.Empty)
+        End Sub
+
+        Protected Overridable Sub OnEditValueChanged(e As EventArgs)
+            RaiseEvent EditValueChanged(Me, e)
+        End Sub
+
+        Private Shared Function MismoValor(a As Object, b As Object) As Boolean
+            If a Is Nothing OrElse b Is Nothing Then Return a Is b
+            Return a.GetType() Is b.GetType() AndAlso a.Equals(b)
+        End Function
+    End Class
+
+    Public Class TextEdit
+        Inherits BaseEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemTextEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            Me.New(propiedades, New TextBox())
+        End Sub
+        Protected Sub New(propiedades As RepositoryItem, interno As Control)
+            MyBase.New(propiedades, interno)
+            Dim caja = TryCast(interno, TextBox)
+            If caja IsNot Nothing Then AddHandler caja.TextChanged, Sub() ValorDelUsuario(caja.Text)
+            AplicarPropiedades()
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemTextEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemTextEdit)
+            End Get
+        End Property
+
+        Protected ReadOnly Property Caja As TextBox
+            Get
+                Return TryCast(Interno, TextBox)
+            End Get
+        End Property
+
+        Public Property SelectionStart As Integer
+            Get
+                Return If(Caja Is Nothing, 0, Caja.SelectionStart)
+            End Get
+            Set(value As Integer)
+                If Caja IsNot Nothing Then Caja.SelectionStart = value
+            End Set
+        End Property
+
+        Public Property SelectionLength As Integer
+            Get
+                Return If(Caja Is Nothing, 0, Caja.SelectionLength)
+            End Get
+            Set(value As Integer)
+                If Caja IsNot Nothing Then Caja.SelectionLength = value
+            End Set
+        End Property
+
+        Public Sub SelectAll()
+            Caja?.SelectAll()
+        End Sub
+
+        Protected Overrides Function TextoMostrado() As String
+            If Caja IsNot Nothing Then Return Caja.Text
+            Return MyBase.TextoMostrado()
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Caja IsNot Nothing Then Caja.Text = MyBase.Properties.FormatearValor(valor)
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            Dim p = Properties
+            If Caja Is Nothing OrElse p Is Nothing Then Return
+            Caja.ReadOnly = p.ReadOnly
+            Caja.PasswordChar = p.PasswordChar
+            Caja.UseSystemPasswordChar = p.UseSystemPasswordChar
+            Caja.MaxLength = If(p.MaxLength > 0, p.MaxLength, 32767)
+            Caja.CharacterCasing = p.CharacterCasing
+            Select Case p.Appearance.TextOptions.HAlignment
+                Case HorzAlignment.Center : Caja.TextAlign = HorizontalAlignment.Center
+                Case HorzAlignment.Far : Caja.TextAlign = HorizontalAlignment.Right
+                Case Else : Caja.TextAlign = HorizontalAlignment.Left
+            End Select
+        End Sub
+    End Class
+
+    Public Class MemoEdit
+        Inherits TextEdit
+        Public Sub New()
+            Me.New(New RepositoryItemMemoEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New TextBox() With {.Multiline = True, .ScrollBars = ScrollBars.Vertical, .AcceptsReturn = True})
+        End Sub
+        Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemMemoEdit)
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A text editor with buttons at its right; a click raises ButtonClick.</summary>
+    Public Class ButtonEdit
+        Inherits TextEdit
+
+        Private ReadOnly _panelBotones As New FlowLayoutPanel() With {.Dock = DockStyle.Right, .AutoSize = True, .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
+
+        Public Event ButtonClick As ButtonPressedEventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemButtonEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            Me.New(propiedades, New TextBox())
+        End Sub
+        Protected Sub New(propiedades As RepositoryItem, interno As Control)
+            MyBase.New(propiedades, interno)
+            Controls.Add(_panelBotones)
+            AplicarPropiedades()
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemButtonEdit)
+            End Get
+        End Property
+
+        ''' <summary>Whether Properties.Buttons are drawn as buttons (editors with their own drop-down say no).</summary>
+        Protected Overridable ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Public Sub PerformClick(boton As EditorButton)
+            OnButtonClick(New ButtonPressedEventArgs(boton))
+        End Sub
+
+        Protected Overridable Sub OnButtonClick(e As ButtonPressedEventArgs)
+            RaiseEvent ButtonClick(Me, e)
+            Properties?.OnButtonClick(Me, e)
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse _panelBotones Is Nothing Then Return
+            If Caja IsNot Nothing Then
+                If p.TextEditStyle = TextEditStyles.DisableTextEditor Then Caja.ReadOnly = True
+                Caja.Visible = p.TextEditStyle <> TextEditStyles.HideTextEditor
+            End If
+            _panelBotones.Controls.Clear()
+            If Not MuestraBotones Then Return
+            For Each b In p.Buttons
+                If Not b.Visible Then Continue For
+                Dim boton = b
+                Dim control As New Button() With {.Text = b.TextoBoton(), .Width = 22, .Height = 18, .Margin = Padding.Empty, .Enabled = b.Enabled, .TabStop = False, .FlatStyle = FlatStyle.Flat}
+                AddHandler control.Click, Sub() OnButtonClick(New ButtonPressedEventArgs(boton))
+                _panelBotones.Controls.Add(control)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>A combo box: EditValue is the chosen item or the typed text.</summary>
+    Public Class ComboBoxEdit
+        Inherits ButtonEdit
+
+        Private _indiceAnterior As Integer = -1
+
+        Public Event SelectedIndexChanged As EventHandler
+        Public Event SelectedValueChanged As EventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemComboBox())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New ComboBox() With {.DropDownStyle = ComboBoxStyle.DropDown, .IntegralHeight = False})
+            AddHandler Lista.SelectedIndexChanged, Sub()
+                                                        If Lista.SelectedIndex >= 0 Then ValorDelUsuario(Lista.SelectedItem)
+                                                    End Sub
+            AddHandler Lista.TextChanged, Sub()
+                                              If Lista.SelectedIndex < 0 AndAlso Lista.DropDownStyle = ComboBoxStyle.DropDown Then ValorDelUsuario(Lista.Text)
+                                          End Sub
+            AddHandler Lista.DropDownClosed, Sub() OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
+            AplicarPropiedades()
+        End Sub
+
+        Public Event Closed As ClosedEventHandler
+
+        Protected Overridable Sub OnClosed(e As ClosedEventArgs)
+            RaiseEvent Closed(Me, e)
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemComboBox)
+            End Get
+        End Property
+
+        Protected ReadOnly Property Lista As ComboBox
+            Get
+                Return TryCast(Interno, ComboBox)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>The current value (an item of the list, or the typed text).</summary>
+        Public Property SelectedItem As Object
+            Get
+                Return EditValue
+            End Get
+            Set(value As Object)
+                EditValue = value
+            End Set
+        End Property
+
+        ''' <summary>Position of the current value in Properties.Items, -1 when not there.</summary>
+        Public Property SelectedIndex As Integer
+            Get
+                Return IndiceDe(EditValue)
+            End Get
+            Set(value As Integer)
+                If value >= 0 AndAlso Properties IsNot Nothing AndAlso value < Properties.Items.Count Then
+                    EditValue = Properties.Items(value)
+                Else
+                    EditValue = Nothing
+                End If
+            End Set
+        End Property
+
+        Public Property SelectedText As String
+            Get
+                Return If(Lista Is Nothing, "", Lista.SelectedText)
+            End Get
+            Set(value As String)
+                If Lista Is Nothing Then Return
+                If Lista.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    EditValue = value
+                Else
+                    Lista.SelectedText = value
+                End If
+            End Set
+        End Property
+
+        Public Sub ShowPopup()
+            If Lista IsNot Nothing Then Lista.DroppedDown = True
+        End Sub
+
+        Public Sub ClosePopup()
+            If Lista IsNot Nothing Then Lista.DroppedDown = False
+        End Sub
+
+        Private Function IndiceDe(valor As Object) As Integer
+            If valor Is Nothing OrElse Properties Is Nothing Then Return -1
+            Dim items = Properties.Items
+            For i = 0 To items.Count - 1
+                If Object.Equals(items(i), valor) Then Return i
+            Next
+            Dim texto = Convert.ToString(valor)
+            For i = 0 To items.Count - 1
+                If Convert.ToString(items(i)) = texto Then Return i
+            Next
+            Return -1
+        End Function
+
+        Protected Overrides Function TextoMostrado() As String
+            If Lista IsNot Nothing Then Return Lista.Text
+            Return MyBase.TextoMostrado()
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Lista Is Nothing Then Return
+            Dim i = IndiceDe(valor)
+            If i >= 0 AndAlso i < Lista.Items.Count Then
+                Lista.SelectedIndex = i
+            Else
+                Lista.SelectedIndex = -1
+                If Lista.DropDownStyle = ComboBoxStyle.DropDown Then Lista.Text = MyBase.Properties.FormatearValor(valor)
+            End If
+        End Sub
+
+        Protected Overrides Sub AlCambiarValor()
+            MyBase.AlCambiarValor()
+            Dim i = SelectedIndex
+            If i <> _indiceAnterior Then
+                _indiceAnterior = i
+                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+                RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
+            End If
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse Lista Is Nothing Then Return
+            Lista.DropDownStyle = If(p.TextEditStyle = TextEditStyles.Standard AndAlso Not p.ReadOnly, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
+            Lista.Enabled = Not p.ReadOnly OrElse True
+            Dim mismos = Lista.Items.Count = p.Items.Count
+            If mismos Then
+                For i = 0 To p.Items.Count - 1
+                    If Not Object.Equals(Lista.Items(i), p.Items(i)) Then mismos = False : Exit For
+                Next
+            End If
+            If Not mismos Then
+                Lista.BeginUpdate()
+                Lista.Items.Clear()
+                For Each o In p.Items
+                    Lista.Items.Add(If(o, ""))
+                Next
+                Lista.EndUpdate()
+                MostrarValor()
+                _indiceAnterior = SelectedIndex
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>Picks a row of Properties.DataSource; EditValue is the row's ValueMember.</summary>
+    Public Class LookUpEdit
+        Inherits ButtonEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemLookUpEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New ComboBox() With {.DropDownStyle = ComboBoxStyle.DropDownList})
+            AddHandler Lista.SelectedIndexChanged, Sub()
+                                                        If Lista.SelectedIndex >= 0 Then ValorDelUsuario(RepositoryItemLookUpEdit.ValorMiembro(Lista.SelectedItem, Properties.ValueMember))
+                                                    End Sub
+            AplicarPropiedades()
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemLookUpEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property Lista As ComboBox
+            Get
+                Return TryCast(Interno, ComboBox)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected Overrides Function TextoMostrado() As String
+            Return If(Lista Is Nothing, "", Lista.Text)
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Lista Is Nothing OrElse Properties Is Nothing Then Return
+            Lista.SelectedItem = Properties.BuscarFila(valor)
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse Lista Is Nothing Then Return
+            Lista.Items.Clear()
+            Lista.DisplayMember = p.DisplayMember
+            For Each fila In p.Filas()
+                Lista.Items.Add(fila)
+            Next
+            MostrarValor()
+        End Sub
+    End Class
+
+
+    ''' <summary>A date editor: EditValue is a Date (or Nothing when empty).</summary>
+    Public Class DateEdit
+        Inherits ButtonEdit
+
+        Private _anterior As Date
+
+        Public Event Closed As ClosedEventHandler
+        Public Event DisableCalendarDate As Calendar.DisableCalendarDateEventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemDateEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New DateTimePicker() With {.Format = DateTimePickerFormat.Custom})
+            Selector.CustomFormat = " "
+            AddHandler Selector.ValueChanged, AddressOf SelectorCambio
+            AddHandler Selector.CloseUp, Sub() OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
+            AddHandler Selector.KeyDown, Sub(s, e)
+                                             If e.KeyCode = Keys.Delete AndAlso Properties.ShowClear AndAlso Not Properties.ReadOnly Then EditValue = Nothing
+                                         End Sub
+            AplicarPropiedades()
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemDateEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property Selector As DateTimePicker
+            Get
+                Return TryCast(Interno, DateTimePicker)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>The date edited (Date.MinValue when empty).</summary>
+        Public Property DateTime As Date
+            Get
+                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+            End Get
+            Set(value As Date)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overridable Sub OnClosed(e As ClosedEventArgs)
+            RaiseEvent Closed(Me, e)
+        End Sub
+
+        ''' <summary>True when a handler of DisableCalendarDate rules the day out.</summary>
+        Public Function FechaDeshabilitada(fecha As Date) As Boolean
+            Dim e As New Calendar.DisableCalendarDateEventArgs(fecha)
+            RaiseEvent DisableCalendarDate(Me, e)
+            Return e.IsDisabled
+        End Function
+
+        Private Sub SelectorCambio(sender As Object, e As EventArgs)
+            If Mostrando Then Return
+            Dim nueva = Selector.Value.Date
+            If FechaDeshabilitada(nueva) Then
+                MostrarValor()
+                Return
+            End If
+            Selector.CustomFormat = Application.CurrentCulture.DateTimeFormat.ShortDatePattern
+            ValorDelUsuario(nueva)
+        End Sub
+
+        Protected Overrides Function NormalizarValor(valor As Object) As Object
+            If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
+            If TypeOf valor Is Date Then Return valor
+            Dim texto = Convert.ToString(valor, CultureInfo.CurrentCulture)
+            If String.IsNullOrWhiteSpace(texto) Then Return Nothing
+            Dim f As Date
+            If Date.TryParse(texto, CultureInfo.CurrentCulture, DateTimeStyles.None, f) Then Return f
+            Return Nothing
+        End Function
+
+        Protected Overrides Function ValorDesdeTexto(texto As String) As Object
+            Return NormalizarValor(texto)
+        End Function
+
+        Protected Overrides Function TextoMostrado() As String
+            Return MyBase.Properties.FormatearValor(EditValue)
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Selector Is Nothing Then Return
+            If TypeOf valor Is Date Then
+                Dim f = CDate(valor)
+                If f < Selector.MinDate Then f = Selector.MinDate
+                If f > Selector.MaxDate Then f = Selector.MaxDate
+                Selector.Value = f
+                Selector.CustomFormat = Application.CurrentCulture.DateTimeFormat.ShortDatePattern
+            Else
+                Selector.CustomFormat = " "
+            End If
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse Selector Is Nothing Then Return
+            Selector.MinDate = If(p.MinValue > DateTimePicker.MinimumDateTime, p.MinValue, DateTimePicker.MinimumDateTime)
+            Selector.MaxDate = If(p.MaxValue > DateTimePicker.MinimumDateTime AndAlso p.MaxValue >= Selector.MinDate, p.MaxValue, DateTimePicker.MaximumDateTime)
+            Selector.Enabled = Not p.ReadOnly
+            MostrarValor()
+        End Sub
+    End Class
+
+    ''' <summary>A time editor: EditValue is a Date whose time part is edited.</summary>
+    Public Class TimeEdit
+        Inherits ButtonEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemTimeEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New DateTimePicker() With {.Format = DateTimePickerFormat.Time, .ShowUpDown = True})
+            AddHandler Selector.ValueChanged, Sub() ValorDelUsuario(Selector.Value)
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemTimeEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemTimeEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property Selector As DateTimePicker
+            Get
+                Return TryCast(Interno, DateTimePicker)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public Property Time As Date
+            Get
+                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+            End Get
+            Set(value As Date)
+                EditValue = value
+            End Set
+        End Property
+
+        ''' <summary>Times come as Date, TimeSpan (the time of day on 01/01/0001) or text.</summary>
+        Protected Overrides Function NormalizarValor(valor As Object) As Object
+            If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
+            If TypeOf valor Is Date Then Return valor
+            If TypeOf valor Is TimeSpan Then Return Date.MinValue.Add(DirectCast(valor, TimeSpan))
+            Dim texto = Convert.ToString(valor, CultureInfo.CurrentCulture)
+            Dim t As TimeSpan
+            If TimeSpan.TryParse(texto, CultureInfo.CurrentCulture, t) Then Return Date.MinValue.Add(t)
+            Dim f As Date
+            If Date.TryParse(texto, CultureInfo.CurrentCulture, DateTimeStyles.None, f) Then Return f
+            Return Nothing
+        End Function
+
+        Protected Overrides Function ValorDesdeTexto(texto As String) As Object
+            Return NormalizarValor(texto)
+        End Function
+
+        Protected Overrides Function TextoMostrado() As String
+            Return MyBase.Properties.FormatearValor(EditValue)
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Selector Is Nothing Then Return
+            Dim f = If(TypeOf valor Is Date, CDate(valor), Date.Today)
+            Selector.Value = Date.Today.Add(f.TimeOfDay)
+        End Sub
+    End Class
+
+    ''' <summary>A text editor for TimeSpan values ("hh:mm:ss" or "d.hh:mm:ss").</summary>
+    Public Class TimeSpanEdit
+        Inherits ButtonEdit
+        Public Sub New()
+            Me.New(New RepositoryItemTimeSpanEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades)
+        End Sub
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Protected Overrides Function NormalizarValor(valor As Object) As Object
+            If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
+            If TypeOf valor Is TimeSpan Then Return valor
+            If TypeOf valor Is Date Then Return CDate(valor).TimeOfDay
+            Dim t As TimeSpan
+            If TimeSpan.TryParse(Convert.ToString(valor, CultureInfo.CurrentCulture), CultureInfo.CurrentCulture, t) Then Return t
+            Return Nothing
+        End Function
+        Protected Overrides Function ValorDesdeTexto(texto As String) As Object
+            Return NormalizarValor(texto)
+        End Function
+        Protected Overrides Function TextoMostrado() As String
+            Return MyBase.Properties.FormatearValor(EditValue)
+        End Function
+    End Class
+
+    ''' <summary>A number editor: Value/EditValue are Decimal.</summary>
+    Public Class SpinEdit
+        Inherits ButtonEdit
+
+        Public Event ValueChanged As EventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemSpinEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New NumericUpDown() With {.Minimum = Decimal.MinValue, .Maximum = Decimal.MaxValue})
+            AddHandler Numero.ValueChanged, Sub() ValorDelUsuario(Numero.Value)
+            AplicarPropiedades()
+            EditValue = 0D
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemSpinEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property Numero As NumericUpDown
+            Get
+                Return TryCast(Interno, NumericUpDown)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property MuestraBotones As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public Property Value As Decimal
+            Get
+                Return If(EditValue Is Nothing, 0D, CDec(EditValue))
+            End Get
+            Set(value As Decimal)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Function NormalizarValor(valor As Object) As Object
+            If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return 0D
+            If TypeOf valor Is Decimal Then Return valor
+            Dim d As Decimal
+            If TypeOf valor Is String Then
+                If Decimal.TryParse(CStr(valor), NumberStyles.Number, CultureInfo.CurrentCulture, d) Then Return d
+                Return 0D
+            End If
+            Return Convert.ToDecimal(valor, CultureInfo.CurrentCulture)
+        End Function
+
+        Protected Overrides Function ValorDesdeTexto(texto As String) As Object
+            Return NormalizarValor(texto)
+        End Function
+
+        Protected Overrides Function TextoMostrado() As String
+            Return Convert.ToString(Value, CultureInfo.CurrentCulture)
+        End Function
+
+        Protected Overrides Sub AlCambiarValor()
+            MyBase.AlCambiarValor()
+            RaiseEvent ValueChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Numero Is Nothing Then Return
+            Dim d = CDec(If(valor, 0D))
+            Dim escala = (Decimal.GetBits(d)(3) >> 16) And &HFF
+            Numero.DecimalPlaces = Math.Min(Math.Max(escala, Numero.DecimalPlaces), 4)
+            Numero.Value = Math.Min(Math.Max(d, Numero.Minimum), Numero.Maximum)
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse Numero Is Nothing Then Return
+            Numero.ReadOnly = p.ReadOnly
+            Numero.Increment = If(p.Increment > 0, p.Increment, 1D)
+            If p.MinValue = 0D AndAlso p.MaxValue = 0D Then
+                Numero.Minimum = Decimal.MinValue
+                Numero.Maximum = Decimal.MaxValue
+            Else
+                Numero.Minimum = p.MinValue
+                Numero.Maximum = Math.Max(p.MinValue, p.MaxValue)
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>A check box: EditValue is Properties.ValueChecked / ValueUnchecked.</summary>
+    Public Class CheckEdit
+        Inherits BaseEdit
+
+        Public Event CheckedChanged As EventHandler
+        Public Event CheckStateChanged As EventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemCheckEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New CheckBox())
+            AddHandler Casilla.CheckedChanged, Sub() ValorDelUsuario(If(Casilla.Checked, Properties.ValueChecked, Properties.ValueUnchecked))
+            EditValue = Properties.ValueUnchecked
+            AplicarPropiedades()
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemCheckEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemCheckEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property Casilla As CheckBox
+            Get
+                Return TryCast(Interno, CheckBox)
+            End Get
+        End Property
+
+        Public Property Checked As Boolean
+            Get
+                Return Properties.EsMarcado(EditValue)
+            End Get
+            Set(value As Boolean)
+                EditValue = If(value, Properties.ValueChecked, Properties.ValueUnchecked)
+            End Set
+        End Property
+
+        Public Property CheckState As CheckState
+            Get
+                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = value = CheckState.Checked
+            End Set
+        End Property
+
+        Protected Overrides Function ValorDesdeTexto(texto As String) As Object
+            Properties.Caption = texto
+            Return EditValue
+        End Function
+
+        Protected Overrides Function TextoMostrado() As String
+            Return Properties.Caption
+        End Function
+
+        Protected Overrides Sub AlCambiarValor()
+            OnEditValueChanged(EventArgs.Empty)
+            RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            If Casilla IsNot Nothing Then Casilla.Checked = Properties.EsMarcado(valor)
+        End Sub
+
+        Protected Friend Overrides Sub AplicarPropiedades()
+            Dim p = Properties
+            If p Is Nothing OrElse Casilla Is Nothing Then Return
+            Casilla.Text = p.Caption
+            Casilla.AutoCheck = Not p.ReadOnly
+        End Sub
+    End Class
+
+    ''' <summary>Shows an image (EditValue: Image or image bytes).</summary>
+    Public Class PictureEdit
+        Inherits BaseEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemPictureEdit())
+        End Sub
+        Public Sub New(propiedades As RepositoryItem)
+            MyBase.New(propiedades, New PictureBox() With {.BackColor = Color.Transparent, .SizeMode = PictureBoxSizeMode.Zoom})
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemPictureEdit
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemPictureEdit)
+            End Get
+        End Property
+
+        Public Property Image As Image
+            Get
+                Return TryCast(EditValue, Image)
+            End Get
+            Set(value As Image)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Function TextoMostrado() As String
+            Return ""
+        End Function
+
+        Protected Overrides Sub PonerEnInterno(valor As Object)
+            Dim caja = TryCast(Interno, PictureBox)
+            If caja Is Nothing Then Return
+            Dim bytes = TryCast(valor, Byte())
+            If bytes IsNot Nothing Then
+                Try
+                    caja.Image = Image.FromStream(New IO.MemoryStream(bytes))
+                Catch ex As ArgumentException
+                    caja.Image = Nothing
+                End Try
+            Else
+                caja.Image = TryCast(valor, Image)
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>A search box: Enter or its search button asks the Client (IClienteBusqueda) to filter by the text.</summary>
+    Public Class SearchControl
+        Inherits ButtonEdit
+
+        Public Event SelectedIndexChanged As EventHandler
+
+        Public Sub New()
+            MyBase.New(New RepositoryItemSearchControl())
+            AddHandler ButtonClick, AddressOf BotonPulsado
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemSearchControl
+            Get
+                Return TryCast(MyBase.Properties, RepositoryItemSearchControl)
+            End Get
+        End Property
+
+        Public Property Client As Object
+            Get
+                Return Properties.Client
+            End Get
+            Set(value As Object)
+                Properties.Client = value
+            End Set
+        End Property
+
+        ''' <summary>Applies the current text as the client's search.</summary>
+        Public Sub ApplyFind()
+            Dim cliente = TryCast(Client, IClienteBusqueda)
+            cliente?.AplicarBusqueda(Text)
+        End Sub
+
+        Public Sub ClearFilter()
+            EditValue = ""
+            ApplyFind()
+        End Sub
+
+        Private Sub BotonPulsado(sender As Object, e As ButtonPressedEventArgs)
+            If e.Button.Kind = ButtonPredefines.Clear Then ClearFilter() Else ApplyFind()
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Enter AndAlso Not e.Handled Then ApplyFind()
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Calendar
+
+    Public Class DisableCalendarDateEventArgs
+        Inherits EventArgs
+        Public Sub New(fecha As Date)
+            [Date] = fecha
+        End Sub
+        Public ReadOnly Property [Date] As Date
+        Public Property IsDisabled As Boolean
+    End Class
+
+    Public Delegate Sub DisableCalendarDateEventHandler(sender As Object, e As DisableCalendarDateEventArgs)
+
+End Namespace
