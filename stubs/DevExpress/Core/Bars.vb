@@ -267,6 +267,9 @@ Namespace DevExpress.XtraBars
                 If _checked = value Then Return
                 _checked = value
                 Actualizar()
+                ' Values the designer sets while the ribbon is being initialized raise no event.
+                Dim ribbon = TryCast(Manager, Ribbon.RibbonControl)
+                If ribbon IsNot Nothing AndAlso ribbon.Inicializando Then Return
                 RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property

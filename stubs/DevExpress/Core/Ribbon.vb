@@ -432,6 +432,13 @@ Namespace DevExpress.XtraBars.Ribbon
             Reconstruir()
         End Sub
 
+        ''' <summary>True between the designer's BeginInit and EndInit.</summary>
+        Friend ReadOnly Property Inicializando As Boolean
+            Get
+                Return _inicializando > 0
+            End Get
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _inicializando += 1
         End Sub
