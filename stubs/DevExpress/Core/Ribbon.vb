@@ -285,7 +285,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly _pestanas As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .RenderMode = ToolStripRenderMode.System}
+        Private ReadOnly _pestanas As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
         Private ReadOnly _cuerpo As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True}
         Private _seleccionada As RibbonPage
         Private _inicializando As Integer
