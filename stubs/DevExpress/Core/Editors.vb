@@ -558,7 +558,11 @@ Namespace DevExpress.XtraEditors
             MyBase.New(propiedades, New DateTimePicker() With {.Format = DateTimePickerFormat.Custom})
             Selector.CustomFormat = " "
             AddHandler Selector.ValueChanged, AddressOf SelectorCambio
-            AddHandler Selector.CloseUp, Sub() OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
+            AddHandler Selector.CloseUp, Sub()
+                                             ' An empty editor takes the day picked even when it equals the picker's hidden value.
+                                             If EditValue Is Nothing Then SelectorCambio(Selector, EventArgs.Empty)
+                                             OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
+                                         End Sub
             AddHandler Selector.KeyDown, Sub(s, e)
                                              If e.KeyCode = Keys.Delete AndAlso Properties.ShowClear AndAlso Not Properties.ReadOnly Then EditValue = Nothing
                                          End Sub
