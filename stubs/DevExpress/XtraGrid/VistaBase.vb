@@ -264,6 +264,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             enumerable = Nothing
             tipoElemento = Nothing
             If origen Is Nothing Then Return Nothing
+            ' A BindingSource over the whole DataSet with a table as the grid's DataMember: the table.
+            Dim fuente = TryCast(origen, BindingSource)
+            If fuente IsNot Nothing AndAlso TypeOf fuente.DataSource Is DataSet AndAlso String.IsNullOrEmpty(fuente.DataMember) AndAlso Not String.IsNullOrEmpty(miembro) Then origen = fuente.DataSource
             If TypeOf origen Is DataSet Then
                 Dim ds = DirectCast(origen, DataSet)
                 If String.IsNullOrEmpty(miembro) Then Return If(ds.Tables.Count = 0, Nothing, ds.Tables(0).DefaultView)
