@@ -276,13 +276,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If TypeOf origen Is DataTable Then Return DirectCast(origen, DataTable).DefaultView
             If Not String.IsNullOrEmpty(miembro) Then
-                Dim l As Object
-                Try
-                    l = ListBindingHelper.GetList(origen, miembro)
-                Catch ex As ArgumentException
-                    ' Una BindingSource aún sin origen no tiene el miembro: se enlaza cuando lo tenga.
-                    Return Nothing
-                End Try
+                Dim l = ListBindingHelper.GetList(origen, miembro)
                 If TypeOf l Is IList Then Return DirectCast(l, IList)
                 origen = l
             End If
