@@ -25,11 +25,10 @@ Public Class PruebasInicio
         Assert.Equal(2, IdPerfiles)
     End Sub
 
-    <Fact>
-    Public Sub ElInicioAbreLaVentanaPrincipalConElPerfilDelUsuario()
-        Comun.Ingresa("GERENTE")
-        Dim Visible As Boolean = True
-        Dim Filas As Integer
+    ''' <summary>Abre frmMain como el inicio y devuelve si muestra la pestaña de importación y los renglones de la plantilla.</summary>
+    Private Function AbrePrincipal(Usuario As String) As Tuple(Of Boolean, Integer)
+        Comun.Ingresa(Usuario)
+        Dim Visible As Boolean, Filas As Integer
         ConDialogos(Sub() IniciaSistema(UsuarioActivo),
                     New Action(Of Form)(Sub(f)
                                             Dim Principal = DirectCast(f, frmMain)
@@ -37,9 +36,18 @@ Public Class PruebasInicio
                                             Filas = Principal.GridView1.RowCount
                                             Principal.Close()
                                         End Sub))
-        Assert.False(Visible)
-        Assert.True(Filas > 0)
+        Return Tuple.Create(Visible, Filas)
+    End Function
+
+    <Fact>
+    Public Sub ElInicioAbreLaVentanaPrincipalConElPerfilDelUsuario()
+        Dim Gerente = AbrePrincipal("GERENTE")
+        Assert.False(Gerente.Item1)
+        Assert.True(Gerente.Item2 > 0)
         Assert.Equal(1, CInt(Sql("select EstaConectado from Usuarios where Usuario = @p0", "GERENTE")))
+        Dim Administrador = AbrePrincipal("ADMINISTRADOR")
+        Assert.True(Administrador.Item1)
+        Assert.True(Administrador.Item2 >= Gerente.Item2)
     End Sub
 
 End Class

@@ -335,7 +335,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits RecentItemBase
         Friend Overrides Function CrearVista(control As RecentItemControl, ByRef alto As Integer) As Control
             alto = 28
-            Dim l As New Label() With {.Text = Caption, .TextAlign = ContentAlignment.MiddleLeft, .Font = New Font(Control.DefaultFont, FontStyle.Bold)}
+            Dim l As New Label() With {.Text = Caption, .TextAlign = ContentAlignment.MiddleLeft, .Font = New Font(Windows.Forms.Control.DefaultFont, FontStyle.Bold)}
             If Appearances.ItemNormal.Options.UseForeColor Then l.ForeColor = Appearances.ItemNormal.ForeColor
             Return l
         End Function
