@@ -264,6 +264,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             enumerable = Nothing
             tipoElemento = Nothing
             If origen Is Nothing Then Return Nothing
+            ' A BindingSource over the whole DataSet with a table as the grid's DataMember: the table.
+            Dim fuente = TryCast(origen, BindingSource)
+            If fuente IsNot Nothing AndAlso TypeOf fuente.DataSource Is DataSet AndAlso String.IsNullOrEmpty(fuente.DataMember) AndAlso Not String.IsNullOrEmpty(miembro) Then origen = fuente.DataSource
             If TypeOf origen Is DataSet Then
                 Dim ds = DirectCast(origen, DataSet)
                 If String.IsNullOrEmpty(miembro) Then Return If(ds.Tables.Count = 0, Nothing, ds.Tables(0).DefaultView)
@@ -273,6 +276,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If TypeOf origen Is DataTable Then Return DirectCast(origen, DataTable).DefaultView
             If Not String.IsNullOrEmpty(miembro) Then
+                ' A DataMember the source does not have shows no rows.
+                If ListBindingHelper.GetListItemProperties(origen).Find(miembro.Split("."c)(0), True) Is Nothing Then Return Nothing
                 Dim l = ListBindingHelper.GetList(origen, miembro)
                 If TypeOf l Is IList Then Return DirectCast(l, IList)
                 origen = l
