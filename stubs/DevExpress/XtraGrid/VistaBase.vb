@@ -276,6 +276,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If TypeOf origen Is DataTable Then Return DirectCast(origen, DataTable).DefaultView
             If Not String.IsNullOrEmpty(miembro) Then
+                ' A DataMember the source does not have shows no rows.
+                If ListBindingHelper.GetListItemProperties(origen).Find(miembro.Split("."c)(0), True) Is Nothing Then Return Nothing
                 Dim l = ListBindingHelper.GetList(origen, miembro)
                 If TypeOf l Is IList Then Return DirectCast(l, IList)
                 origen = l
