@@ -21,14 +21,10 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' <summary>Images of a backstage or recent item in its states (design only).</summary>
     Public Class ImagenesPorEstado
         Public ReadOnly Property ItemNormal As New ImageOptions()
-        Public ReadOnly Property ItemHovered As New ImageOptions()
-        Public ReadOnly Property ItemPressed As New ImageOptions()
     End Class
 
     Public Class AparienciasPorEstado
         Public ReadOnly Property ItemNormal As New AppearanceObject()
-        Public ReadOnly Property ItemHovered As New AppearanceObject()
-        Public ReadOnly Property ItemPressed As New AppearanceObject()
     End Class
 
     Public Class BackstageViewItemEventArgs
@@ -153,7 +149,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property PaintStyle As BackstageViewPaintStyle
         Public Property Style As BackstageViewStyle
         Public Property VisibleInDesignTime As Boolean
-        Public Property BackstageViewShowRibbonItems As Integer
 
         Public Event SelectedTabChanged As BackstageViewItemEventHandler
 
@@ -183,12 +178,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End Set
         End Property
 
-        Public ReadOnly Property IsShown As Boolean
-            Get
-                Return MyBase.Visible
-            End Get
-        End Property
-
         ''' <summary>Covers the form under the ribbon.</summary>
         Public Sub Mostrar()
             Dock = DockStyle.Fill
@@ -199,10 +188,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub Ocultar()
             MyBase.Visible = False
-        End Sub
-
-        Public Sub Close()
-            Ocultar()
         End Sub
 
         Friend Sub ArmarMenu()
@@ -314,7 +299,6 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RecentPinItem
         Inherits RecentItemBase
         Public Event ItemClick As RecentItemEventHandler
-        Public Property PinButtonVisibility As DefaultBoolean
         Public Sub PerformClick()
             RaiseEvent ItemClick(Me, New RecentItemEventArgs(Me))
         End Sub
@@ -325,10 +309,6 @@ Namespace DevExpress.XtraBars.Ribbon
             AddHandler b.Click, Sub() PerformClick()
             Return b
         End Function
-    End Class
-
-    Public Class RecentButtonItem
-        Inherits RecentPinItem
     End Class
 
     Public Class RecentLabelItem

@@ -26,13 +26,6 @@ Namespace DevExpress.XtraBars
         Right
     End Enum
 
-    Public Enum BarButtonStyle
-        [Default]
-        DropDown
-        Check
-        CheckDropDown
-    End Enum
-
     Public Class ItemClickEventArgs
         Inherits EventArgs
         Public Sub New(item As BarItem, link As BarItemLink)
@@ -66,7 +59,6 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String = ""
         Public Property Tag As Object
-        Public Property Hint As String = ""
         Public Property SuperTip As SuperToolTip
         Public Property Alignment As BarItemLinkAlignment
         Public Property Manager As Object
@@ -102,12 +94,6 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Public ReadOnly Property Links As IList(Of BarItemLink)
-            Get
-                Return Enlaces.AsReadOnly()
-            End Get
-        End Property
-
         Public Sub PerformClick()
             OnItemClick(Nothing)
         End Sub
@@ -135,7 +121,7 @@ Namespace DevExpress.XtraBars
             elemento.Enabled = _enabled
             elemento.Visible = Visible
             elemento.Name = Name
-            If SuperTip IsNot Nothing Then elemento.ToolTipText = SuperTip.ToString() Else If Hint <> "" Then elemento.ToolTipText = Hint
+            If SuperTip IsNot Nothing Then elemento.ToolTipText = SuperTip.ToString()
         End Sub
 
         Protected Sub Actualizar()
@@ -245,10 +231,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarButtonItem
         Inherits BarItem
-        Public Property ButtonStyle As BarButtonStyle
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
-        Public Property RibbonStyle As Integer
     End Class
 
     ''' <summary>A two-state item: a click toggles Checked; every change of Checked raises CheckedChanged.</summary>
@@ -298,8 +280,6 @@ Namespace DevExpress.XtraBars
     ''' <summary>Text in a status bar or ribbon.</summary>
     Public Class BarStaticItem
         Inherits BarItem
-        Public Property AutoSize As Integer
-        Public Property Width As Integer
         Protected Friend Overrides Function CrearElemento(link As BarItemLink) As ToolStripItem
             Dim l As New ToolStripLabel()
             AddHandler l.Click, Sub() OnItemClick(link)
@@ -317,7 +297,6 @@ Namespace DevExpress.XtraBars
 
         Public Property Edit As RepositoryItem
         Public Property EditWidth As Integer = 100
-        Public Property EditHeight As Integer
 
         Public Property EditValue As Object
             Get

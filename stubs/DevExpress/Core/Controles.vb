@@ -74,7 +74,6 @@ Namespace DevExpress.XtraEditors
         Public Property MenuManager As Object
         Public Property ToolTip As String = ""
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowFocus As Boolean = True
     End Class
 
     ''' <summary>A button that stays pressed: each click toggles Checked.</summary>
@@ -104,14 +103,10 @@ Namespace DevExpress.XtraEditors
     Public Class DropDownButton
         Inherits SimpleButton
         Public Property DropDownControl As Object
-        Public Event ArrowButtonClick As EventHandler
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             Dim menu = TryCast(DropDownControl, XtraBars.PopupMenu)
-            If menu IsNot Nothing Then
-                RaiseEvent ArrowButtonClick(Me, EventArgs.Empty)
-                menu.ShowPopup(PointToScreen(New Point(0, Height)))
-            End If
+            menu?.ShowPopup(PointToScreen(New Point(0, Height)))
         End Sub
     End Class
 
@@ -126,8 +121,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
         Public ReadOnly Property AppearanceHovered As New AppearanceObject()
         Public ReadOnly Property AppearancePressed As New AppearanceObject()
-        Public Property AllowHtmlString As Boolean
-        Public Property StyleController As Object
         Public Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return _modo
@@ -147,7 +140,6 @@ Namespace DevExpress.XtraEditors
             IntegralHeight = False
         End Sub
         Public Property StyleController As Object
-        Public ReadOnly Property Appearance As New AppearanceObject()
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -158,10 +150,6 @@ Namespace DevExpress.XtraEditors
     Public Class GroupControl
         Inherits GroupBox
         Implements ISupportInitialize
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceCaption As New AppearanceObject()
-        Public Property ShowCaption As Boolean = True
-        Public Property GroupStyle As GroupStyle
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -193,8 +181,6 @@ Namespace DevExpress.XtraEditors
     Public Class TileItemElement
         Private _texto As String = ""
         Friend Event Cambio As EventHandler
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public Property TextAlignment As Integer
         Public Property Text As String
             Get
                 Return _texto

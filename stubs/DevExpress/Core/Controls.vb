@@ -78,9 +78,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Caption As String = ""
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property Tag As Object
-        Public Property ToolTip As String = ""
-        Public ReadOnly Property ImageOptions As New ImageOptions()
         ''' <summary>Text shown on the button when the editor draws it.</summary>
         Public Function TextoBoton() As String
             If Not String.IsNullOrEmpty(Caption) Then Return Caption
@@ -172,10 +169,6 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.ClearItems()
             RaiseEvent Cambio(Me, EventArgs.Empty)
         End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-        End Sub
     End Class
 
     Public Class ButtonPressedEventArgs
@@ -209,8 +202,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property ErrorText As String = ""
     End Class
 
-    Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
-
 End Namespace
 
 Namespace DevExpress.XtraEditors.Mask
@@ -228,8 +219,6 @@ Namespace DevExpress.XtraEditors.Mask
 
     Public Class MaskProperties
         Public Property MaskType As MaskType = MaskType.None
-        Public Property EditMask As String = ""
-        Public Property UseMaskAsDisplayFormat As Boolean
     End Class
 
 End Namespace

@@ -64,8 +64,6 @@ Namespace DevExpress.XtraEditors
         Public Property StyleController As Object
         Public Property MenuManager As Object
         Public Property ToolTip As String = ""
-        Public Property EnterMoveNextControl As Boolean
-        Public Property IsModified As Boolean
 
         ''' <summary>The value being edited.</summary>
         <Bindable(True)>
@@ -133,7 +131,6 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Shows changed Properties in the inner control.</summary>
         Protected Friend Overridable Sub AplicarPropiedades()
-            Enabled = Enabled
         End Sub
 
         Protected Sub MostrarValor()
@@ -151,7 +148,6 @@ Namespace DevExpress.XtraEditors
             valor = NormalizarValor(valor)
             If MismoValor(_editValue, valor) Then Return
             _editValue = valor
-            IsModified = True
             AlCambiarValor()
         End Sub
 
@@ -204,28 +200,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Property SelectionStart As Integer
-            Get
-                Return If(Caja Is Nothing, 0, Caja.SelectionStart)
-            End Get
-            Set(value As Integer)
-                If Caja IsNot Nothing Then Caja.SelectionStart = value
-            End Set
-        End Property
-
-        Public Property SelectionLength As Integer
-            Get
-                Return If(Caja Is Nothing, 0, Caja.SelectionLength)
-            End Get
-            Set(value As Integer)
-                If Caja IsNot Nothing Then Caja.SelectionLength = value
-            End Set
-        End Property
-
-        Public Sub SelectAll()
-            Caja?.SelectAll()
-        End Sub
-
         Protected Overrides Function TextoMostrado() As String
             If Caja IsNot Nothing Then Return Caja.Text
             Return MyBase.TextoMostrado()
@@ -240,9 +214,7 @@ Namespace DevExpress.XtraEditors
             If Caja Is Nothing OrElse p Is Nothing Then Return
             Caja.ReadOnly = p.ReadOnly
             Caja.PasswordChar = p.PasswordChar
-            Caja.UseSystemPasswordChar = p.UseSystemPasswordChar
             Caja.MaxLength = If(p.MaxLength > 0, p.MaxLength, 32767)
-            Caja.CharacterCasing = p.CharacterCasing
             Select Case p.Appearance.TextOptions.HAlignment
                 Case HorzAlignment.Center : Caja.TextAlign = HorizontalAlignment.Center
                 Case HorzAlignment.Far : Caja.TextAlign = HorizontalAlignment.Right
@@ -335,7 +307,6 @@ Namespace DevExpress.XtraEditors
         Private _indiceAnterior As Integer = -1
 
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Public Sub New()
             Me.New(New RepositoryItemComboBox())
@@ -414,14 +385,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Sub ShowPopup()
-            If Lista IsNot Nothing Then Lista.DroppedDown = True
-        End Sub
-
-        Public Sub ClosePopup()
-            If Lista IsNot Nothing Then Lista.DroppedDown = False
-        End Sub
-
         Private Function IndiceDe(valor As Object) As Integer
             If valor Is Nothing OrElse Properties Is Nothing Then Return -1
             Dim items = Properties.Items
@@ -457,7 +420,6 @@ Namespace DevExpress.XtraEditors
             If i <> _indiceAnterior Then
                 _indiceAnterior = i
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
             End If
         End Sub
 
@@ -466,7 +428,6 @@ Namespace DevExpress.XtraEditors
             Dim p = Properties
             If p Is Nothing OrElse Lista Is Nothing Then Return
             Lista.DropDownStyle = If(p.TextEditStyle = TextEditStyles.Standard AndAlso Not p.ReadOnly, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
-            Lista.Enabled = Not p.ReadOnly OrElse True
             Dim mismos = Lista.Items.Count = p.Items.Count
             If mismos Then
                 For i = 0 To p.Items.Count - 1
@@ -691,15 +652,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Property Time As Date
-            Get
-                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
-            End Get
-            Set(value As Date)
-                EditValue = value
-            End Set
-        End Property
-
         ''' <summary>Times come as Date, TimeSpan (the time of day on 01/01/0001) or text.</summary>
         Protected Overrides Function NormalizarValor(valor As Object) As Object
             If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
@@ -854,7 +806,6 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
 
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
 
         Public Sub New()
             Me.New(New RepositoryItemCheckEdit())
@@ -887,15 +838,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property CheckState As CheckState
-            Get
-                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
-            End Get
-            Set(value As CheckState)
-                Checked = value = CheckState.Checked
-            End Set
-        End Property
-
         Protected Overrides Function ValorDesdeTexto(texto As String) As Object
             Properties.Caption = texto
             Return EditValue
@@ -908,7 +850,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub AlCambiarValor()
             OnEditValueChanged(EventArgs.Empty)
             RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub PonerEnInterno(valor As Object)
@@ -938,15 +879,6 @@ Namespace DevExpress.XtraEditors
             Get
                 Return TryCast(MyBase.Properties, RepositoryItemPictureEdit)
             End Get
-        End Property
-
-        Public Property Image As Image
-            Get
-                Return TryCast(EditValue, Image)
-            End Get
-            Set(value As Image)
-                EditValue = value
-            End Set
         End Property
 
         Protected Overrides Function TextoMostrado() As String
@@ -996,23 +928,19 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>Applies the current text as the client's search.</summary>
-        Public Sub ApplyFind()
+        Private Sub Buscar()
             Dim cliente = TryCast(Client, IClienteBusqueda)
             cliente?.AplicarBusqueda(Text)
         End Sub
 
-        Public Sub ClearFilter()
-            EditValue = ""
-            ApplyFind()
-        End Sub
-
         Private Sub BotonPulsado(sender As Object, e As ButtonPressedEventArgs)
-            If e.Button.Kind = ButtonPredefines.Clear Then ClearFilter() Else ApplyFind()
+            If e.Button.Kind = ButtonPredefines.Clear Then EditValue = ""
+            Buscar()
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If e.KeyCode = Keys.Enter AndAlso Not e.Handled Then ApplyFind()
+            If e.KeyCode = Keys.Enter AndAlso Not e.Handled Then Buscar()
         End Sub
     End Class
 

@@ -266,8 +266,12 @@ Namespace DevExpress.XtraEditors.Repository
 
         ''' <summary>The rows of DataSource (DataTable, DataView, BindingSource or list).</summary>
         Public Function Filas() As IList
-            If _dataSource Is Nothing Then Return New ArrayList()
-            Return ListBindingHelper.GetList(_dataSource, Nothing)
+            Dim fuente = TryCast(_dataSource, IListSource)
+            If fuente IsNot Nothing Then Return fuente.GetList()
+            Dim lista = TryCast(_dataSource, IList)
+            If lista IsNot Nothing Then Return lista
+            Dim enumerable = TryCast(_dataSource, IEnumerable)
+            Return If(enumerable Is Nothing, New ArrayList(), New ArrayList(enumerable.Cast(Of Object)().ToList()))
         End Function
 
         ''' <summary>Value of a member (column or property) of one row.</summary>

@@ -24,12 +24,6 @@ Namespace DevExpress.Utils
         Bottom
     End Enum
 
-    Public Enum WordWrap
-        [Default]
-        Wrap
-        NoWrap
-    End Enum
-
     Public Enum FormatType
         None
         Numeric
@@ -60,13 +54,11 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment = HorzAlignment.Default
         Public Property VAlignment As VertAlignment = VertAlignment.Default
-        Public Property WordWrap As WordWrap = WordWrap.Default
     End Class
 
     ''' <summary>Colours, font and alignment of a painted element; kept as given.</summary>
@@ -74,10 +66,8 @@ Namespace DevExpress.Utils
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Empty
         Public Property BackColor As Color = Color.Empty
-        Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
         Public Property FontStyleDelta As FontStyle = FontStyle.Regular
-        Public Property FontSizeDelta As Integer
         Public ReadOnly Property Options As New AppearanceOptions()
         Public ReadOnly Property TextOptions As New TextOptions()
     End Class
@@ -110,7 +100,6 @@ Namespace DevExpress.Utils
         Public Property Image As Image
         Public Property LargeImage As Image
         Public Property SvgImage As Svg.SvgImage
-        Public Property ImageIndex As Integer = -1
         Public ReadOnly Property ImageUri As New ImageUri()
         Public Property Location As XtraEditors.ImageLocation
         Public Property ImageToTextAlignment As XtraEditors.ImageAlignToText
@@ -127,10 +116,6 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class ToolTipTitleItem
-        Inherits BaseToolTipItem
-    End Class
-
-    Public Class ToolTipSeparatorItem
         Inherits BaseToolTipItem
     End Class
 
