@@ -525,7 +525,7 @@ Namespace DevExpress.XtraEditors
                                              OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
                                          End Sub
             AddHandler Selector.KeyDown, Sub(s, e)
-                                             If e.KeyCode = Keys.Delete AndAlso Properties.ShowClear AndAlso Not Properties.ReadOnly Then EditValue = Nothing
+                                             If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
                                          End Sub
             AplicarPropiedades()
         End Sub
@@ -790,7 +790,6 @@ Namespace DevExpress.XtraEditors
             Dim p = Properties
             If p Is Nothing OrElse Numero Is Nothing Then Return
             Numero.ReadOnly = p.ReadOnly
-            Numero.Increment = If(p.Increment > 0, p.Increment, 1D)
             If p.MinValue = 0D AndAlso p.MaxValue = 0D Then
                 Numero.Minimum = Decimal.MinValue
                 Numero.Maximum = Decimal.MaxValue

@@ -11,19 +11,10 @@ Namespace DevExpress.XtraEditors
         Glow
     End Enum
 
-    Public Class FormIconOptions
-        Public Property Icon As Icon
-        Public Property SvgImage As Svg.SvgImage
-        Public Property Image As Image
-    End Class
-
     ''' <summary>A plain Windows form.</summary>
     Public Class XtraForm
         Inherits Form
         Public Property FormBorderEffect As FormBorderEffect
-        Public ReadOnly Property IconOptions As New FormIconOptions()
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
     End Class
 
     ''' <summary>Shows a message box and returns the user's answer.</summary>
@@ -68,17 +59,12 @@ Namespace DevExpress.XtraEditors
             container?.Add(Me)
         End Sub
         Public Property FileName As String = ""
-        Public Property FileNames As String() = New String() {}
         Public Property Filter As String = ""
-        Public Property FilterIndex As Integer = 1
         Public Property Title As String = ""
         Public Property InitialDirectory As String = ""
         Public Property Multiselect As Boolean
         Public Property AddExtension As Boolean = True
         Public Property AllowDragDrop As Boolean
-        Public Property CheckFileExists As Boolean = True
-        Public Property RestoreDirectory As Boolean
-        Public Property DefaultExt As String = ""
 
         Public Function ShowDialog() As DialogResult
             Return ShowDialog(Nothing)
@@ -88,19 +74,12 @@ Namespace DevExpress.XtraEditors
             Using d As New OpenFileDialog()
                 d.FileName = FileName
                 d.Filter = Filter
-                d.FilterIndex = FilterIndex
                 d.Title = Title
                 d.InitialDirectory = InitialDirectory
                 d.Multiselect = Multiselect
                 d.AddExtension = AddExtension
-                d.CheckFileExists = CheckFileExists
-                d.RestoreDirectory = RestoreDirectory
-                d.DefaultExt = DefaultExt
                 Dim r = If(owner Is Nothing, d.ShowDialog(), d.ShowDialog(owner))
-                If r = DialogResult.OK Then
-                    FileName = d.FileName
-                    FileNames = d.FileNames
-                End If
+                If r = DialogResult.OK Then FileName = d.FileName
                 Return r
             End Using
         End Function
@@ -116,8 +95,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Property SelectedPath As String = ""
         Public Property Description As String = ""
-        Public Property Title As String = ""
-        Public Property ShowNewFolderButton As Boolean = True
 
         Public Function ShowDialog() As DialogResult
             Return ShowDialog(Nothing)
@@ -126,8 +103,7 @@ Namespace DevExpress.XtraEditors
         Public Function ShowDialog(owner As IWin32Window) As DialogResult
             Using d As New FolderBrowserDialog()
                 d.SelectedPath = SelectedPath
-                d.Description = If(String.IsNullOrEmpty(Description), Title, Description)
-                d.ShowNewFolderButton = ShowNewFolderButton
+                d.Description = Description
                 Dim r = If(owner Is Nothing, d.ShowDialog(), d.ShowDialog(owner))
                 If r = DialogResult.OK Then SelectedPath = d.SelectedPath
                 Return r
@@ -159,15 +135,7 @@ End Namespace
 
 Namespace DevExpress.LookAndFeel
 
-    Public Enum LookAndFeelStyle
-        Flat
-        UltraFlat
-        Style3D
-        Office2003
-        Skin
-    End Enum
-
-    ''' <summary>The chosen skin (name and palette) of the application or a control; only remembered.</summary>
+    ''' <summary>The application's chosen skin; only remembered.</summary>
     Public Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel()
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
@@ -175,23 +143,9 @@ Namespace DevExpress.LookAndFeel
                 Return _default
             End Get
         End Property
-        Public Event StyleChanged As EventHandler
-        Public Property SkinName As String = "Office 2019 Colorful"
-        Public Property ActiveSvgPaletteName As String = ""
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
-        Public Property UseDefaultLookAndFeel As Boolean = True
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                Return SkinName
-            End Get
-        End Property
+        Public Property SkinName As String = ""
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
-            RaiseEvent StyleChanged(Me, EventArgs.Empty)
-        End Sub
-        Public Sub SetSkinStyle(skinName As String, paletteName As String)
-            Me.ActiveSvgPaletteName = paletteName
-            SetSkinStyle(skinName)
         End Sub
     End Class
 

@@ -42,10 +42,7 @@ Namespace DevExpress.XtraLayout
         Public Property AllowHtmlStringInCaption As Boolean
         Public Property StartNewLine As Boolean
         Public Property MinSize As Size
-        Public Property MaxSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType
-        Public Property Tag As Object
-        Public Property CustomizationFormText As String = ""
         Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
         Public ReadOnly Property Appearance As New AppearanceObject()
 
@@ -157,7 +154,6 @@ Namespace DevExpress.XtraLayout
         Public Property EnableIndentsWithoutBorders As DefaultBoolean = DefaultBoolean.Default
         Public Property ExpandButtonVisible As Boolean
         Public Property ExpandOnDoubleClick As Boolean
-        Public Property Expanded As Boolean = True
         Public Property GroupStyle As GroupStyle
         Public ReadOnly Property AppearanceGroup As New AppearanceObject()
 
@@ -166,18 +162,11 @@ Namespace DevExpress.XtraLayout
                 Return If(Control, Grupo?.Propietario)
             End Get
         End Property
-
-        Public Function AddItem() As LayoutControlItem
-            Dim i As New LayoutControlItem()
-            Items.Add(i)
-            Return i
-        End Function
     End Class
 
     Public Class OptionsView
         Public Property AllowGlyphSkinning As Boolean
         Public Property AllowHotTrack As Boolean
-        Public Property UseDefaultDragAndDropRendering As Boolean = True
     End Class
 
     Public Class OptionsCustomizationForm

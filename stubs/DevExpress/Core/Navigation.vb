@@ -39,7 +39,6 @@ Namespace DevExpress.XtraBars.Navigation
 
     Public Class TransitionAnimationProperties
         Public Property FrameCount As Integer
-        Public Property FrameInterval As Integer
     End Class
 
     ''' <summary>A page of a navigation frame or tab pane.</summary>
@@ -47,8 +46,6 @@ Namespace DevExpress.XtraBars.Navigation
         Inherits Panel
         Private _caption As String = ""
         Friend Marco As MarcoPaginas
-        Public Property PageText As String = ""
-        Public ReadOnly Property ImageOptions As New ImageOptions()
         Public Property Caption As String
             Get
                 Return _caption
@@ -126,15 +123,6 @@ Namespace DevExpress.XtraBars.Navigation
             End Set
         End Property
 
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return If(_seleccionada Is Nothing, -1, Pages.IndexOf(_seleccionada))
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < Pages.Count Then SelectedPage = Pages(value)
-            End Set
-        End Property
-
         Friend Sub PaginasCambiaron()
             If _seleccionada Is Nothing AndAlso Pages.Count > 0 Then _seleccionada = Pages(0)
             ArmarPestanas()
@@ -177,7 +165,6 @@ Namespace DevExpress.XtraBars.Navigation
     Public Class NavigationFrame
         Inherits MarcoPaginas
         Public ReadOnly Property TransitionAnimationProperties As New TransitionAnimationProperties()
-        Public Property AllowTransitionAnimation As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     ''' <summary>Pages with a row of tab headers above them.</summary>
@@ -188,7 +175,6 @@ Namespace DevExpress.XtraBars.Navigation
             Controls.Add(_pestanas)
         End Sub
         Public Property RegularSize As Size
-        Public Property AllowCollapse As DefaultBoolean = DefaultBoolean.Default
 
         Friend Overrides Sub ArmarPestanas()
             _pestanas.Items.Clear()
@@ -220,7 +206,6 @@ Namespace DevExpress.XtraBars.Navigation
         Inherits TileItem
         Public Property ItemSize As TileBarItemSize
         Public ReadOnly Property DropDownOptions As New TileBarDropDownOptions()
-        Public Property DropDownControl As Control
     End Class
 
     Public Class TileBarItemCollection
@@ -271,7 +256,7 @@ Namespace DevExpress.XtraBars.Navigation
                     Dim tile = i
                     Dim b As New Button() With {.Height = ItemSize, .Width = If(i.ItemSize = TileBarItemSize.Wide OrElse i.ItemSize = TileBarItemSize.Large, ItemSize * 3, ItemSize * 3 \ 2), .Name = i.Name, .Text = i.TextoMostrado(), .Visible = i.Visible}
                     AddHandler b.Click, Sub() tile.PerformItemClick()
-                    AddHandler tile.Cambio, Sub() b.Text = tile.TextoMostrado()
+                    tile.Vista = b
                     Controls.Add(b)
                 Next
             Next
@@ -286,19 +271,19 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A tile: its elements' texts are shown; a click raises ItemClick.</summary>
     Public Class TileItem
         Inherits ComponentModel.Component
-        Friend Event Cambio As EventHandler
+        ''' <summary>The button showing this tile, once a tile bar shows it.</summary>
+        Friend Vista As Button
         Public Event ItemClick As TileItemClickEventHandler
         Public Sub New()
-            AddHandler Elements.Cambio, Sub() RaiseEvent Cambio(Me, EventArgs.Empty)
+            AddHandler Elements.Cambio, Sub()
+                                            If Vista IsNot Nothing Then Vista.Text = TextoMostrado()
+                                        End Sub
         End Sub
         Public Property Id As Integer
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
-        Public Property Enabled As Boolean = True
         Public ReadOnly Property Elements As New TileItemElementCollection()
-        Public ReadOnly Property AppearanceItem As New AppearanceObject()
         Public Sub PerformItemClick()
             RaiseEvent ItemClick(Me, New TileItemEventArgs(Me))
         End Sub

@@ -23,16 +23,12 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
-        Public Property Tag As Object
         Public Property NullText As String = ""
         Public Property ValidateOnEnterKey As Boolean
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
         Public Property BorderStyle As BorderStyles
-        Public Property Enabled As Boolean = True
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject()
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject()
         Public ReadOnly Property DisplayFormat As New FormatInfo()
         Public ReadOnly Property EditFormat As New FormatInfo()
 
@@ -103,9 +99,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Cambio()
             End Set
         End Property
-        Public Property UseSystemPasswordChar As Boolean
         Public Property NullValuePrompt As String = ""
-        Public Property CharacterCasing As CharacterCasing
         Public ReadOnly Property Mask As New Mask.MaskProperties()
     End Class
 
@@ -180,8 +174,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         Public ReadOnly Property Items As New ComboBoxItemCollection()
         Public Property ImmediatePopup As Boolean
-        Public Property DropDownRows As Integer = 7
-        Public Property Sorted As Boolean
         Public Overrides Function CrearEditor() As BaseEdit
             Return New ComboBoxEdit(Me)
         End Function
@@ -189,7 +181,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemCheckedComboBoxEdit
         Inherits RepositoryItemComboBox
-        Public Property SeparatorChar As Char = ","c
     End Class
 
     Public Class RepositoryItemTimeEdit
@@ -237,7 +228,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Cambio()
             End Set
         End Property
-        Public Property ShowClear As Boolean = True
         Public Overrides Function CrearEditor() As BaseEdit
             Return New DateEdit(Me)
         End Function
@@ -253,7 +243,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property PopupFormMinSize As Size
         Public Property PopupWidthMode As PopupWidthMode
-        Public Property ShowHeader As Boolean = True
         Public Property DataSource As Object
             Get
                 Return _dataSource
@@ -307,8 +296,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
-        Public Property Increment As Decimal = 1D
-        Public Property IsFloatValue As Boolean = True
         Public Overrides Function CrearEditor() As BaseEdit
             Return New SpinEdit(Me)
         End Function
@@ -334,7 +321,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private _caption As String = ""
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
         Public Property Caption As String
             Get
                 Return _caption
@@ -361,7 +347,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemPictureEdit
         Inherits RepositoryItem
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property SizeMode As PictureBoxSizeMode
     End Class
 
     Public Class RepositoryItemSearchControl

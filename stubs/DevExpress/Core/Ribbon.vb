@@ -75,8 +75,6 @@ Namespace DevExpress.XtraBars.Ribbon
             _text = text
         End Sub
         Public Property Name As String = ""
-        Public Property AllowTextClipping As Boolean = True
-        Public Property ShowCaptionButton As Boolean = True
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public Property Text As String
             Get
@@ -137,9 +135,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public ReadOnly Property Groups As RibbonPageGroupCollection
-        Public ReadOnly Property ImageOptions As New ImageOptions()
 
         Public Property Text As String
             Get
@@ -159,12 +155,6 @@ Namespace DevExpress.XtraBars.Ribbon
                 _visible = value
                 Cambio()
             End Set
-        End Property
-
-        Public ReadOnly Property Category As RibbonPageCategory
-            Get
-                Return Categoria
-            End Get
         End Property
 
         ''' <summary>Whether the page's tab is shown (its own and its category's visibility).</summary>
@@ -223,7 +213,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public ReadOnly Property Pages As RibbonPageCollection
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public Property Color As Color = Color.Empty
         Public Property Text As String
             Get
                 Return _text
@@ -311,14 +300,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Items As New BarItemCollection()
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection()
         Public ReadOnly Property CaptionBarItemLinks As New BarItemLinkCollection()
-        Public ReadOnly Property QuickToolbarItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property ExpandCollapseItem As New RibbonExpandCollapseItem()
         Public ReadOnly Property SearchEditItem As New RibbonSearchEditItem()
         Public ReadOnly Property OptionsTouch As New RibbonOptionsTouch()
         Public ReadOnly Property EmptyAreaImageOptions As New RibbonEmptyAreaImageOptions()
         Public Property StatusBar As RibbonStatusBar
         Public Property ApplicationButtonDropDownControl As Object
-        Public Property ApplicationButtonText As String = "Archivo"
         Public Property MaxItemId As Integer
         Public Property OptionsMenuMinWidth As Integer
         Public Property RibbonStyle As RibbonControlStyle
@@ -326,9 +313,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowPageHeadersInFormCaption As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
         Public Property ToolbarLocation As RibbonQuickAccessToolbarLocation
-        Public Property ShowToolbarCustomizeItem As Boolean = True
-        Public Property ShowExpandCollapseButton As DefaultBoolean = DefaultBoolean.Default
-        Public Property Minimized As Boolean
 
         ''' <summary>The page whose items are shown; a change can be cancelled in SelectedPageChanging.</summary>
         Public Property SelectedPage As RibbonPage
@@ -397,7 +381,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 _pestanas.SuspendLayout()
                 _pestanas.Items.Clear()
                 If ApplicationButtonDropDownControl IsNot Nothing AndAlso ShowApplicationButton <> DefaultBoolean.False Then
-                    Dim app As New ToolStripButton(ApplicationButtonText) With {.Font = New Font(_pestanas.Font, FontStyle.Bold)}
+                    Dim app As New ToolStripButton("Archivo") With {.Font = New Font(_pestanas.Font, FontStyle.Bold)}
                     AddHandler app.Click, Sub() ShowApplicationButtonContentControl()
                     _pestanas.Items.Add(app)
                 End If
@@ -421,10 +405,21 @@ Namespace DevExpress.XtraBars.Ribbon
                     Next
                 End If
                 _cuerpo.ResumeLayout()
-                Height = _pestanas.PreferredSize.Height + Math.Max(_cuerpo.PreferredSize.Height, 25)
+                AjustarAlto()
             Finally
                 _reconstruyendo = False
             End Try
+        End Sub
+
+        ''' <summary>As tall as its two strips (also after the form scales it).</summary>
+        Private Sub AjustarAlto()
+            Dim alto = _pestanas.PreferredSize.Height + Math.Max(_cuerpo.PreferredSize.Height, 25)
+            If Height <> alto Then Height = alto
+        End Sub
+
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            MyBase.OnLayout(levent)
+            AjustarAlto()
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -457,7 +452,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Private _fusionada As RibbonStatusBar
 
         Public Event Merge As RibbonStatusBarMergeEventHandler
-        Public Event UnMerge As RibbonStatusBarMergeEventHandler
 
         Public Sub New()
             Dock = DockStyle.Bottom
@@ -475,14 +469,14 @@ Namespace DevExpress.XtraBars.Ribbon
             Reconstruir()
         End Sub
 
-        Public Sub UnMergeStatusBar()
+        Friend Sub UnMergeStatusBar()
             Dim hijo = _fusionada
             _fusionada = Nothing
             Reconstruir()
             hijo?.Reconstruir()
         End Sub
 
-        Public ReadOnly Property MergedStatusBar As RibbonStatusBar
+        Friend ReadOnly Property MergedStatusBar As RibbonStatusBar
             Get
                 Return _fusionada
             End Get
@@ -490,10 +484,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Friend Sub OnMerge(e As RibbonStatusBarMergeEventArgs)
             RaiseEvent Merge(Me, e)
-        End Sub
-
-        Friend Sub OnUnMerge(e As RibbonStatusBarMergeEventArgs)
-            RaiseEvent UnMerge(Me, e)
         End Sub
 
         Friend Sub Reconstruir()
@@ -512,19 +502,11 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property FormBorderEffect As FormBorderEffect
-        Public Property AllowFormGlass As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowMdiBar As Boolean
-        Public ReadOnly Property IconOptions As New FormIconOptions()
-        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
 
         Protected Overrides Sub OnMdiChildActivate(e As EventArgs)
             MyBase.OnMdiChildActivate(e)
             If StatusBar Is Nothing Then Return
-            Dim anterior = StatusBar.MergedStatusBar
-            If anterior IsNot Nothing Then
-                StatusBar.UnMergeStatusBar()
-                StatusBar.OnUnMerge(New RibbonStatusBarMergeEventArgs(anterior))
-            End If
+            If StatusBar.MergedStatusBar IsNot Nothing Then StatusBar.UnMergeStatusBar()
             Dim hijo = TryCast(ActiveMdiChild, RibbonForm)
             If hijo IsNot Nothing AndAlso hijo.StatusBar IsNot Nothing Then StatusBar.OnMerge(New RibbonStatusBarMergeEventArgs(hijo.StatusBar))
         End Sub

@@ -98,8 +98,6 @@ Namespace DevExpress.XtraBars.ToastNotifications
 
         Public Event Activated As ToastNotificationEventHandler
         Public Event UpdateToastContent As UpdateToastContentEventHandler
-        Public Event Dismissed As ToastNotificationEventHandler
-        Public Event Hidden As ToastNotificationEventHandler
 
         Public Sub New()
         End Sub
@@ -133,7 +131,6 @@ Namespace DevExpress.XtraBars.ToastNotifications
             RaiseEvent UpdateToastContent(Me, New UpdateToastContentEventArgs(n.ID, doc))
             Dim ventana As New VentanaAviso(doc)
             AddHandler ventana.Activado, Sub(s, argumentos) RaiseEvent Activated(Me, New ToastNotificationActivatedEventArgs(n.ID, argumentos))
-            AddHandler ventana.Descartado, Sub() RaiseEvent Dismissed(Me, New ToastNotificationEventArgs(n.ID))
             ventana.Show()
         End Sub
 
@@ -179,8 +176,6 @@ Namespace DevExpress.XtraBars.ToastNotifications
         Inherits Form
 
         Public Event Activado(sender As Object, argumentos As String)
-        Public Event Descartado As EventHandler
-        Private _respondida As Boolean
 
         Public Sub New(doc As XmlDocument)
             FormBorderStyle = FormBorderStyle.FixedToolWindow
@@ -216,14 +211,8 @@ Namespace DevExpress.XtraBars.ToastNotifications
         End Sub
 
         Private Sub Responder(argumentos As String)
-            _respondida = True
             Close()
             RaiseEvent Activado(Me, argumentos)
-        End Sub
-
-        Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
-            MyBase.OnFormClosed(e)
-            If Not _respondida Then RaiseEvent Descartado(Me, EventArgs.Empty)
         End Sub
     End Class
 

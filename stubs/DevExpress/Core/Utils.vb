@@ -66,6 +66,7 @@ Namespace DevExpress.Utils
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Empty
         Public Property BackColor As Color = Color.Empty
+        Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
         Public Property FontStyleDelta As FontStyle = FontStyle.Regular
         Public ReadOnly Property Options As New AppearanceOptions()

@@ -50,15 +50,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)
             MyBase.OnSelecting(e)
             If e.Cancel Then Return
