@@ -86,10 +86,8 @@ Partial Public Class AdminNETDataSet
             Me.columnEstadoCivil.MaxLength = 1
             Me.columnSexo.ReadOnly = true
             Me.columnSexo.MaxLength = 9
-            Me.columnCURP.ReadOnly = true
             Me.columnCURP.MaxLength = 20
             Me.columnNSS.MaxLength = 15
-            Me.columnRFC.ReadOnly = true
             Me.columnRFC.MaxLength = 14
             Me.columnCuentaPago.MaxLength = 20
             Me.columnCorreoElectronico.MaxLength = 60

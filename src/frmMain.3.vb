@@ -140,8 +140,8 @@ Partial Public Class frmMain
         End If
         Dim Valor As String = CStr(e.Value)
         Dim IdEmpleado As Integer = CInt(Me.GridView1.GetRowCellValue(e.RowHandle, "IdEmpleado"))
-        ' The branch is chosen by the focused column's field name.
-        Select Case Me.GridView1.FocusedColumn.FieldName
+        ' The branch is chosen by the changed column's field name (the CURP case also rewrites the RFC cell).
+        Select Case e.Column.FieldName
             Case "CURP"
                 Dim dCURP As New clsFunciones.CURP_DocumentoProbatorio
                 ' A CURP is 18 characters. Characters 5-10 are the birth date as yyMMdd.

@@ -101,6 +101,14 @@ Partial Public Class frmMain
         frm.Show()
     End Sub
 
+    ''' <summary>
+    ''' Abre el expediente vacio (IdEmpleado 0, "Alta de empleado"): con el CURP que se capture
+    ''' carga al empleado que ya lo tiene o da de alta uno nuevo.
+    ''' </summary>
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
+        Abre_ExpedienteEmpleado(0)
+    End Sub
+
     Private Sub BackstageViewButtonItem1_ItemClick_1(sender As Object, e As DevExpress.XtraBars.Ribbon.BackstageViewItemEventArgs) Handles BackstageViewButtonItem1.ItemClick
         RibbonControl.HideApplicationButtonContentControl()
 

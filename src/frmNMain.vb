@@ -282,12 +282,6 @@ Public Class frmNMain
 
     End Sub
 
-    Private Sub RecentPinItem16_ItemClick(sender As Object, e As DevExpress.XtraBars.Ribbon.RecentItemEventArgs) Handles RecentPinItem16.ItemClick
-        RibbonControl.HideApplicationButtonContentControl()
-        ' IdEmpleado 0 abre frmEmpleadosAlta como alta de un empleado nuevo.
-        Abre_ExpedienteEmpleado(0)
-    End Sub
-
     Private Sub RecentItemControl3_SelectedTabChanged(sender As Object, e As DevExpress.XtraBars.Ribbon.RecentItemEventArgs) Handles RecentItemControl3.SelectedTabChanged
 
     End Sub

@@ -354,21 +354,70 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ''' <summary>Skin chooser items: shown and clicked like plain items.</summary>
+    ''' <summary>Skin chooser: a drop-down of skin names; choosing one sets the application's look and feel.</summary>
     Public Class SkinDropDownButtonItem
         Inherits BarButtonItem
+
+        Friend Shared ReadOnly Skins As String() = {"Office 2019 Colorful", "Office 2019 White", "Office 2019 Black", "Office 2019 Dark Gray", "The Bezier", "Basic"}
+        Friend Shared ReadOnly Paletas As String() = {"Default", "Darkness", "Fire", "Ice", "Sky"}
+
+        Protected Overridable ReadOnly Property Opciones As String()
+            Get
+                Return Skins
+            End Get
+        End Property
+
+        Protected Overridable Sub Elegir(nombre As String)
+            LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(nombre)
+        End Sub
+
+        Protected Overridable Function Elegido() As String
+            Return LookAndFeel.UserLookAndFeel.Default.SkinName
+        End Function
+
+        Protected Friend Overrides Function CrearElemento(link As BarItemLink) As ToolStripItem
+            Dim b As New ToolStripDropDownButton() With {.DisplayStyle = ToolStripItemDisplayStyle.Text}
+            For Each nombre In Opciones
+                Dim n = nombre
+                b.DropDownItems.Add(n, Nothing, Sub()
+                                                    Elegir(n)
+                                                    OnItemClick(link)
+                                                End Sub)
+            Next
+            AddHandler b.DropDownOpening, Sub()
+                                              For Each i As ToolStripMenuItem In b.DropDownItems
+                                                  i.Checked = i.Text = Elegido()
+                                              Next
+                                          End Sub
+            Return b
+        End Function
     End Class
 
+    ''' <summary>Palette chooser: a drop-down of palette names; choosing one keeps the skin and sets its palette.</summary>
     Public Class SkinPaletteDropDownButtonItem
-        Inherits BarButtonItem
+        Inherits SkinDropDownButtonItem
+
+        Protected Overrides ReadOnly Property Opciones As String()
+            Get
+                Return Paletas
+            End Get
+        End Property
+
+        Protected Overrides Sub Elegir(nombre As String)
+            LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(LookAndFeel.UserLookAndFeel.Default.SkinName, nombre)
+        End Sub
+
+        Protected Overrides Function Elegido() As String
+            Return LookAndFeel.UserLookAndFeel.Default.ActiveSvgPaletteName
+        End Function
     End Class
 
     Public Class SkinRibbonGalleryBarItem
-        Inherits BarButtonItem
+        Inherits SkinDropDownButtonItem
     End Class
 
     Public Class SkinPaletteRibbonGalleryBarItem
-        Inherits BarButtonItem
+        Inherits SkinPaletteDropDownButtonItem
     End Class
 
     ''' <summary>A context menu of item links, shown where asked.</summary>

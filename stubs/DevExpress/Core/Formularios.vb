@@ -167,7 +167,7 @@ Namespace DevExpress.LookAndFeel
         Skin
     End Enum
 
-    ''' <summary>The chosen skin (name and palette) of the application or a control; only remembered.</summary>
+    ''' <summary>The chosen skin (name and palette) of the application or a control; a new skin of the application repaints its open forms.</summary>
     Public Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel()
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
@@ -188,6 +188,11 @@ Namespace DevExpress.LookAndFeel
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
             RaiseEvent StyleChanged(Me, EventArgs.Empty)
+            If Me Is _default Then
+                For Each f As Form In Application.OpenForms
+                    f.Invalidate(True)
+                Next
+            End If
         End Sub
         Public Sub SetSkinStyle(skinName As String, paletteName As String)
             Me.ActiveSvgPaletteName = paletteName

@@ -1,0 +1,146 @@
+Imports System.Reflection
+Imports DX_AdminRelojes
+Imports DevExpress.XtraGrid.Views.Grid
+
+''' <summary>
+''' El CURP (J02, J04): la plantilla de frmMain y el alta de empleado consultan el servicio de
+''' CURP (sustituto en 127.0.0.1) y guardan lo que éste responde.
+''' </summary>
+Public Class PruebasCurp
+
+    ' CURPs que el servicio tiene registrados (stubs/CurpService/curps.txt).
+    Private Const CurpRegistrado As String = "RUSL780925MGTZNC08"   ' RUIZ SÁNCHEZ LUCÍA, Guanajuato, León
+    Private Const CurpAlta As String = "PEGJ850312HJCXMS09"         ' PEÑA GÓMEZ JOSÉ, Jalisco, Guadalajara
+
+    Private Shared Function Unico() As String
+        Return (Date.Now.Ticks \ 10000 Mod 10000000).ToString()
+    End Function
+
+    ''' <summary>Un empleado activo del departamento 2 con el CURP partido en curpi y curpf, sin RFC.</summary>
+    Private Shared Function NuevoEmpleado(Nombre As String, Curpi As String, Curpf As String) As Integer
+        Sql("insert into Empleados (codigoempleado, nombre, apellidopaterno, apellidomaterno, nombrelargo, sexo, fechanacimiento, curpi, curpf, rfc, homoclave, EntidadFederativa, ClaveEmpresa, iddepartamento, idpuesto, estadoempleado) " &
+            "values ((select max(cast(codigoempleado as integer)) + 1 from Empleados), @p0, 'Prueba', 'Curp', @p1, 'M', '1990-05-10', @p2, @p3, null, null, 'GT', 'PELLETIA', 2, 3, 'A')",
+            Nombre, Nombre & " Prueba Curp", Curpi, Curpf)
+        Return CInt(Sql("select idempleado from Empleados where nombre = @p0", Nombre))
+    End Function
+
+    Private Shared Function AbrePrincipal() As frmMain
+        Dim Principal As New frmMain(UsuarioActivo)
+        Principal.Show()
+        Application.DoEvents()
+        Return Principal
+    End Function
+
+    ''' <summary>Escribe en la celda del empleado como el usuario: abre el editor, teclea y lo cierra.</summary>
+    Private Shared Sub EscribeCelda(Vista As GridView, IdEmpleado As Integer, Campo As String, Texto As String)
+        Dim Fila = Enumerable.Range(0, Vista.RowCount).First(Function(i) CInt(Vista.GetRowCellValue(i, "IdEmpleado")) = IdEmpleado)
+        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
+        Espera(Function() Tabla.RowCount > Vista.GetVisibleIndex(Fila), 3000)
+        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo)).Index
+        Tabla.CurrentCell = Tabla(Columna, Vista.GetVisibleIndex(Fila))
+        Tabla.BeginEdit(True)
+        Tabla.EditingControl.Text = Texto
+        Tabla.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Escribe el CURP en la plantilla y devuelve los mensajes mostrados.</summary>
+    Private Shared Function CapturaCurp(IdEmpleado As Integer, Curp As String, ByRef Estado As String) As List(Of String)
+        Dim Principal = AbrePrincipal()
+        Try
+            Dim Mensajes = ConDialogos(Sub() EscribeCelda(Principal.GridView1, IdEmpleado, "CURP", Curp), "OK")
+            Estado = Principal.lblStatus.Caption
+            Return Mensajes
+        Finally
+            Principal.Close()
+        End Try
+    End Function
+
+    ' ------------------------------------------------------------------ J02 CURP en la plantilla
+
+    <Fact>
+    Public Sub UnCurpBienFormadoLlenaLaFechaElSexoYElEstadoDelEmpleado()
+        Comun.Ingresa()
+        Dim Nombre = "Curp" & Unico()
+        Dim Id = NuevoEmpleado(Nombre, "XAXX", "HGTXXX0" & Nombre.Substring(Nombre.Length - 1))
+        Try
+            Dim Estado As String = ""
+            Dim Mensajes = CapturaCurp(Id, CurpRegistrado, Estado)
+
+            Assert.Empty(Mensajes)
+            Assert.Equal("Datos generales actualizados", Estado)
+            Dim Empleado = Tabla("select nombre, apellidopaterno, fechanacimiento, sexo, EntidadFederativa, lugarnacimiento, curpi, curpf from Empleados where idempleado = @p0", Id).Rows(0)
+            Assert.Equal(New Date(1978, 9, 25), CDate(Empleado("fechanacimiento")))
+            Assert.Equal("F", Empleado("sexo"))
+            Assert.Equal("11", Empleado("EntidadFederativa"))        ' Guanajuato, clave del servicio
+            Assert.Equal("León", Empleado("lugarnacimiento"))
+            Assert.Equal("Lucía", Empleado("nombre"))
+            Assert.Equal("RUSL", Empleado("curpi"))
+            Assert.Equal("MGTZNC08", Empleado("curpf"))
+        Finally
+            Sql("delete from Empleados where idempleado = @p0", Id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnCurpDeOtraLongitudSeRechaza()
+        Comun.Ingresa()
+        Dim Nombre = "Corto" & Unico()
+        Dim Id = NuevoEmpleado(Nombre, "XBXX", "HGTXXX01")
+        Try
+            Dim Estado As String = ""
+            Dim Mensajes = CapturaCurp(Id, "RUSL780925MGTZNC0", Estado)
+            Assert.Equal({"El CURP no cumple con la longitud requerida"}, Mensajes)
+            Assert.Equal("XBXX", Sql("select curpi from Empleados where idempleado = @p0", Id))
+        Finally
+            Sql("delete from Empleados where idempleado = @p0", Id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnCurpYaRegistradoSeRechaza()
+        Comun.Ingresa()
+        Dim Nombre = "Doble" & Unico()
+        Dim Otro = NuevoEmpleado(Nombre & "A", "DOBL", "HGTXXX0" & Nombre.Substring(Nombre.Length - 1))
+        Dim Id = NuevoEmpleado(Nombre, "XCXX", "HGTXXX01")
+        Try
+            Dim Estado As String = ""
+            Dim Mensajes = CapturaCurp(Id, "DOBL900510" & "HGTXXX0" & Nombre.Substring(Nombre.Length - 1), Estado)
+            Assert.Equal({"El CURP indicado ya se encuentra registrado"}, Mensajes)
+            Assert.Equal("XCXX", Sql("select curpi from Empleados where idempleado = @p0", Id))
+        Finally
+            Sql("delete from Empleados where idempleado in (@p0, @p1)", Id, Otro)
+        End Try
+    End Sub
+
+    ' ------------------------------------------------------------------ J04 alta de empleado
+
+    <Fact>
+    Public Sub ElAltaDeEmpleadoLlenaSusDatosDesdeElCurp()
+        Comun.Ingresa()
+        Dim Principal = AbrePrincipal()
+        Try
+            Principal.BarButtonItem5.PerformClick()            ' Adicionales › Abrir expediente
+            Dim Alta = ExpedienteEmpleado
+            Assert.NotNull(Alta)
+            Assert.Equal("Alta de empleado", Alta.Text)
+            Assert.False(Alta.txtDirección.Enabled)
+
+            Alta.txtCurp.Text = CurpAlta
+            Alta.txtCurp.PerformClick(Alta.txtCurp.Properties.Buttons(0))
+            Application.DoEvents()
+
+            Assert.Equal("PEÑA GÓMEZ JOSÉ", Alta.txtNombre.Text)
+            Assert.Equal("MASCULINO", Alta.txtSexo.Text)
+            Assert.Equal(New Date(1985, 3, 12), CDate(Alta.datNacimiento.EditValue))
+            Assert.Equal("GUADALAJARA, JALISCO", Alta.txtLugarNacimiento.Text)
+            Assert.True(Alta.txtDirección.Enabled)
+            Assert.Equal(0, Alta.IdEmpleado)
+            Alta.Close()
+        Finally
+            Principal.Close()
+        End Try
+        Assert.Null(ExpedienteEmpleado)
+    End Sub
+
+End Class
