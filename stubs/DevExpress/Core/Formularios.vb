@@ -135,7 +135,7 @@ End Namespace
 
 Namespace DevExpress.LookAndFeel
 
-    ''' <summary>The application's chosen skin; only remembered.</summary>
+    ''' <summary>The chosen skin (name and palette) of the application or a control; a new skin of the application repaints its open forms.</summary>
     Public Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel()
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
@@ -143,9 +143,21 @@ Namespace DevExpress.LookAndFeel
                 Return _default
             End Get
         End Property
+        Public Event StyleChanged As EventHandler
         Public Property SkinName As String = ""
+        Public Property ActiveSvgPaletteName As String = ""
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
+            RaiseEvent StyleChanged(Me, EventArgs.Empty)
+            If Me Is _default Then
+                For Each f As Form In Application.OpenForms
+                    f.Invalidate(True)
+                Next
+            End If
+        End Sub
+        Public Sub SetSkinStyle(skinName As String, paletteName As String)
+            Me.ActiveSvgPaletteName = paletteName
+            SetSkinStyle(skinName)
         End Sub
     End Class
 

@@ -274,8 +274,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly _pestanas As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
-        Private ReadOnly _cuerpo As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True}
+        Private ReadOnly _pestanas As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = False}
+        Private ReadOnly _cuerpo As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = False}
         Private _seleccionada As RibbonPage
         Private _inicializando As Integer
         Private _reconstruyendo As Boolean
@@ -413,8 +413,10 @@ Namespace DevExpress.XtraBars.Ribbon
 
         ''' <summary>As tall as its two strips (also after the form scales it).</summary>
         Private Sub AjustarAlto()
-            Dim alto = _pestanas.PreferredSize.Height + Math.Max(_cuerpo.PreferredSize.Height, 25)
-            If Height <> alto Then Height = alto
+            Dim fila = TextRenderer.MeasureText("Ag", _cuerpo.Font).Height + 10
+            If _pestanas.Height <> fila Then _pestanas.Height = fila
+            If _cuerpo.Height <> fila Then _cuerpo.Height = fila
+            If Height <> 2 * fila Then Height = 2 * fila
         End Sub
 
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
