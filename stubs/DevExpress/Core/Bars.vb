@@ -94,6 +94,13 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
+        ''' <summary>The item's links (each shows as a tool-strip item: BarItemLink.Elemento).</summary>
+        Public ReadOnly Property Links As IList(Of BarItemLink)
+            Get
+                Return Enlaces.AsReadOnly()
+            End Get
+        End Property
+
         Public Sub PerformClick()
             OnItemClick(Nothing)
         End Sub
