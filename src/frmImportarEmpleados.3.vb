@@ -68,15 +68,14 @@ Partial Public Class frmImportarEmpleados
         End If
         Dim CURPCorrecto As Boolean
         Dim FechaAltaPredeterminada As Date
-        ' Only an 18-character CURP goes on. Duplicates are found by the first four characters
-        ' (curpi) plus the next six (curpf), so two CURPs that agree in those ten characters count
-        ' as the same.
+        ' Only an 18-character CURP goes on. For a new employee, duplicates are found by the first
+        ' four characters (curpi) plus the last eight (curpf), as the CURP is stored.
         If CURP.Length = 18 Then
             Dim Contador As Integer = 0
             If NuevoEmpleado Then
                 ' Single quotes are doubled so the value stays inside the SQL string literal.
                 ' Every query below does the same.
-                Contador = AdminNET.Select_Int("select count(*) from empleados where curpi='" & Replace(Mid(CURP, 1, 4), "'", "''") & "' and curpf='" & Replace(Mid(CURP, 5, 6), "'", "''") & "'")
+                Contador = AdminNET.Select_Int("select count(*) from empleados where curpi='" & Replace(Mid(CURP, 1, 4), "'", "''") & "' and curpf='" & Replace(Mid(CURP, 11, 8), "'", "''") & "'")
                 If Contador > 0 Then
                     resultado = False
                     Valida(RowHandle, "El CURP ya se encuentra registrado", False)

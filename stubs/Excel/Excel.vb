@@ -432,12 +432,12 @@ Namespace Microsoft.Office.Interop.Excel
             Hoja.Libro.Cambia(Sub() Hoja.Hoja.ActiveCell = New CellAddress(f1 - 1, c1 - 1))
         End Sub
 
-        ''' <summary>A note on the range's first cell.</summary>
+        ''' <summary>A note on the range's first cell; NPOI files a note under its anchor's first cell, so the anchor starts there.</summary>
         Public Sub AddComment(Text As Object)
             Hoja.Libro.Cambia(Sub()
                                   Dim ayuda = Hoja.Libro.Libro.GetCreationHelper()
                                   Dim ancla = ayuda.CreateClientAnchor()
-                                  ancla.Col1 = c1 : ancla.Col2 = c1 + 3 : ancla.Row1 = f1 - 1 : ancla.Row2 = f1 + 3
+                                  ancla.Col1 = c1 - 1 : ancla.Col2 = c1 + 2 : ancla.Row1 = f1 - 1 : ancla.Row2 = f1 + 3
                                   Dim nota = Hoja.Dibujo().CreateCellComment(ancla)
                                   nota.String = ayuda.CreateRichTextString(CStr(Text))
                                   Hoja.Celda(f1, c1).CellComment = nota
