@@ -62,11 +62,11 @@ Partial Public Class frmExpediente
             ValidaUsuario()
         End If
 
-        CargaDetalleIncidentes()
         CargaBonosListados()
         CargaVacaciones()
         CargaTiempoExtra()
         CargaArchivos()
+        CargaDetalleIncidentes()
         bIdLoading = False
     End Sub
 

@@ -11,6 +11,7 @@ Public Class frmMensaje
     End Sub
 
     Private Sub cmdAceptar_Click(sender As Object, e As EventArgs) Handles cmdAceptar.Click
-        Me.Dispose()
+        ' Close termina el ShowDialog; desechar la ventana modal en Mono deja deshabilitada la que la abrió.
+        Me.Close()
     End Sub
 End Class
