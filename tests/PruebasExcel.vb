@@ -283,8 +283,8 @@ Public Class PruebasExcel
             Dim Nombre = Columnas.FindIndex(Function(c) c.FieldName = "nombre")
             Dim CURP = Columnas.FindIndex(Function(c) c.FieldName = "CURP")
             For n = 0 To Filas.Count - 1
-                Assert.Equal(CStr(Vista.GetRowCellValue(Filas(n), "nombre")), Hoja(n + 4)(Nombre))
-                Assert.Equal(CStr(Vista.GetRowCellValue(Filas(n), "CURP")), Hoja(n + 4)(CURP))
+                Assert.Equal(Vista.GetRowCellValue(Filas(n), "nombre") & "", Hoja(n + 4)(Nombre) & "")
+                Assert.Equal(Vista.GetRowCellValue(Filas(n), "CURP") & "", Hoja(n + 4)(CURP) & "")
             Next
         Finally
             Principal.Close()

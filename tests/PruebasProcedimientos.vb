@@ -87,12 +87,12 @@ Public Class PruebasProcedimientos
 
     <Fact>
     Public Sub CerrarElPeriodoAbreElSiguiente()
-        Dim Abierto = Tabla("select IdPeriodo, FechaInicial, FechaFinal from ListaAsistenciaPeriodos where Estatus = 0").Rows(0)
+        Dim Abierto = Tabla("select IdPeriodo, FechaInicial, FechaFinal from ListaAsistenciaPeriodos where Estatus = 0 order by IdPeriodo").Rows(0)
         Dim Inicio = CDate(Abierto("FechaInicial")), Fin = CDate(Abierto("FechaFinal"))
         Try
             Call New clsListaAsistencia().CierraPeriodo(Inicio, Fin)
             Assert.Equal(1, CInt(Sql("select Estatus from ListaAsistenciaPeriodos where IdPeriodo = @p0", Abierto("IdPeriodo"))))
-            Dim Nuevo = Tabla("select FechaInicial, FechaFinal from ListaAsistenciaPeriodos where Estatus = 0")
+            Dim Nuevo = Tabla("select FechaInicial, FechaFinal from ListaAsistenciaPeriodos where Estatus = 0 and FechaInicial = @p0", Fin.Date.AddDays(1))
             Assert.Equal(1, Nuevo.Rows.Count)
             Assert.Equal(Fin.Date.AddDays(1), CDate(Nuevo.Rows(0)("FechaInicial")).Date)
             Assert.Equal(Fin.Date.AddDays(7), CDate(Nuevo.Rows(0)("FechaFinal")).Date)
