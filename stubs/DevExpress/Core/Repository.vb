@@ -56,7 +56,8 @@ Namespace DevExpress.XtraEditors.Repository
             If _inicializando = 0 Then OwnerEdit?.AplicarPropiedades()
         End Sub
 
-        Friend Sub OnClick(e As EventArgs)
+        ''' <summary>Raised by the grid when its in-place editor is clicked.</summary>
+        Public Sub OnClick(e As EventArgs)
             RaiseEvent Click(Me, e)
         End Sub
 

@@ -936,6 +936,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim c = ColumnaDe(e.ColumnIndex)
             RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(raton, h, c, GetRowCellValue(h, c.FieldName)))
             RaiseEvent RowClick(Me, New RowClickEventArgs(raton, h))
+            ' The click reaches the cell's in-place editor when the column lets it open.
+            If c.ColumnEdit IsNot Nothing AndAlso OptionsBehavior.Editable AndAlso c.OptionsColumn.AllowEdit Then c.ColumnEdit.OnClick(EventArgs.Empty)
             If e.Button = MouseButtons.Left AndAlso EsEditable(c) AndAlso Not TypeOf c.ColumnEdit Is RepositoryItemCheckEdit AndAlso
                Not t.IsCurrentCellInEditMode AndAlso t.CurrentCell IsNot Nothing AndAlso t.CurrentCell.RowIndex = e.RowIndex AndAlso t.CurrentCell.ColumnIndex = e.ColumnIndex Then
                 t.BeginEdit(True)

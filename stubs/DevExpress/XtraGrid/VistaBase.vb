@@ -272,6 +272,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(ds.Tables.Contains(tabla), ds.Tables(tabla).DefaultView, Nothing)
             End If
             If TypeOf origen Is DataTable Then Return DirectCast(origen, DataTable).DefaultView
+            ' A BindingSource over a whole DataSet gives its tables by name.
+            Dim fuente = TryCast(origen, BindingSource)
+            If fuente IsNot Nothing AndAlso TypeOf fuente.DataSource Is DataSet AndAlso String.IsNullOrEmpty(fuente.DataMember) AndAlso Not String.IsNullOrEmpty(miembro) Then Return ResolverLista(fuente.DataSource, miembro, enumerable, tipoElemento)
             If Not String.IsNullOrEmpty(miembro) Then
                 Dim l = ListBindingHelper.GetList(origen, miembro)
                 If TypeOf l Is IList Then Return DirectCast(l, IList)
