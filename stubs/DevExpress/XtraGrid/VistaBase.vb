@@ -275,9 +275,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(ds.Tables.Contains(tabla), ds.Tables(tabla).DefaultView, Nothing)
             End If
             If TypeOf origen Is DataTable Then Return DirectCast(origen, DataTable).DefaultView
-            ' A BindingSource over a whole DataSet gives its tables by name.
-            Dim fuente = TryCast(origen, BindingSource)
-            If fuente IsNot Nothing AndAlso TypeOf fuente.DataSource Is DataSet AndAlso String.IsNullOrEmpty(fuente.DataMember) AndAlso Not String.IsNullOrEmpty(miembro) Then Return ResolverLista(fuente.DataSource, miembro, enumerable, tipoElemento)
             If Not String.IsNullOrEmpty(miembro) Then
                 ' A DataMember the source does not have shows no rows.
                 If ListBindingHelper.GetListItemProperties(origen).Find(miembro.Split("."c)(0), True) Is Nothing Then Return Nothing
