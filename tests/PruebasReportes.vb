@@ -87,6 +87,7 @@ Public Class PruebasReportes
             Assert.DoesNotContain("Laura", Pedro)
         Finally
             Lista.Close()
+            Sql("delete from ListaAsistenciaPeriodos where FechaInicial >= '20330101'")
         End Try
     End Sub
 
@@ -114,6 +115,7 @@ Public Class PruebasReportes
             Next
         Finally
             Lista.Close()
+            Sql("delete from ListaAsistenciaPeriodos where FechaInicial >= '20330101'")
         End Try
     End Sub
 
@@ -137,6 +139,7 @@ Public Class PruebasReportes
             Assert.Equal({"Pedro Martínez Soto 06/06 Falta", "Pedro Martínez Soto 08/06 Falta", "Ana López Hernández 06/06 Retardo", "Laura Díaz Fuentes 07/06 Falta"}, Filas)
         Finally
             Lista.Close()
+            Sql("delete from ListaAsistenciaPeriodos where FechaInicial >= '20330101'")
         End Try
     End Sub
 
