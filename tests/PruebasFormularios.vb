@@ -1,0 +1,142 @@
+Imports System.Reflection
+Imports DX_AdminRelojes
+Imports DevExpress.XtraGrid.Views.Grid
+
+''' <summary>La administración de horarios (frmAdministracionHorarios), abierta desde frmNMain.</summary>
+Public Class PruebasFormularios
+
+    ''' <summary>Un empleado activo sin horario, con nombre propio; devuelve su id y su nombre largo.</summary>
+    Private Shared Function NuevoEmpleado() As Tuple(Of Integer, String)
+        Dim Nombre = "Horario" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim Id = CInt(Sql("insert into Empleados (nombre, apellidopaterno, apellidomaterno, nombrelargo, fechaalta, iddepartamento, idpuesto, estadoempleado) " &
+                          "values (@p0, 'Prueba', 'Formularios', @p1, @p2, 2, 3, 'A'); select SCOPE_IDENTITY()",
+                          Nombre, Nombre & " Prueba Formularios", Date.Today.AddYears(-1)))
+        Return Tuple.Create(Id, Nombre & " Prueba Formularios")
+    End Function
+
+    ''' <summary>Abre frmNMain y, desde su backstage, la administración de horarios.</summary>
+    Private Shared Function AbreHorarios(ByRef Principal As frmNMain) As frmAdministracionHorarios
+        Principal = New frmNMain() With {.IsMdiContainer = True}
+        Principal.Show()
+        Application.DoEvents()
+        Principal.RecentPinItem5.PerformClick()
+        Assert.True(Espera(Function() CatalogoHorarios IsNot Nothing AndAlso CatalogoHorarios.Visible))
+        Return CatalogoHorarios
+    End Function
+
+    Private Shared Sub Cierra(Principal As frmNMain)
+        If CatalogoHorarios IsNot Nothing Then CatalogoHorarios.Close()
+        If Principal IsNot Nothing Then Principal.Close()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function TablaDe(Vista As GridView) As DataGridView
+        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
+        If Not Tabla.IsHandleCreated Then
+            Dim Creada = Tabla.Handle
+            Vista.GridControl.ForceInitialize()
+        End If
+        Return Tabla
+    End Function
+
+    Private Shared Function CeldaDe(Vista As GridView, Fila As Integer, Campo As String) As DataGridViewCell
+        Dim Tabla = TablaDe(Vista)
+        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo))
+        Return Tabla(Columna.Index, Vista.GetVisibleIndex(Fila))
+    End Function
+
+    ''' <summary>Clic del ratón en una celda de la cuadrícula.</summary>
+    Private Shared Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String)
+        Dim Celda = CeldaDe(Vista, Fila, Campo)
+        Dim Tabla = Celda.DataGridView
+        Tabla.CurrentCell = Celda
+        Dim Raton As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Celda.ColumnIndex, Celda.RowIndex, 5, 5, Raton)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Escribe en una celda con su editor, como el usuario, y sale de ella.</summary>
+    Private Shared Sub EscribeCelda(Vista As GridView, Fila As Integer, Campo As String, Texto As String)
+        Dim Celda = CeldaDe(Vista, Fila, Campo)
+        Dim Tabla = Celda.DataGridView
+        Tabla.CurrentCell = Celda
+        Assert.True(Tabla.BeginEdit(True), "la celda " & Campo & " no se puede editar")
+        Tabla.EditingControl.Text = Texto
+        Application.DoEvents()
+        Assert.True(Tabla.EndEdit(), "la celda " & Campo & " no acepta " & Texto)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Elige en la lista de personas al empleado por su nombre.</summary>
+    Private Shared Sub EligeEmpleado(Horarios As frmAdministracionHorarios, Nombre As String)
+        Dim Vista = Horarios.AdvBandedGridView1
+        Dim Fila = Enumerable.Range(0, Vista.RowCount).First(Function(i) CStr(Vista.GetRowCellValue(i, "Nombre")) = Nombre)
+        ClicCelda(Vista, Fila, "Nombre")
+    End Sub
+
+    <Fact>
+    Public Sub NuevoHorarioGuardaLaFrecuenciaYLasHorasEscritasEnLaCuadricula()
+        Comun.Ingresa()
+        Dim Empleado = NuevoEmpleado()
+        Dim FinPeriodo = CDate(Sql("select FechaFinal from ListaAsistenciaPeriodos where Estatus = 0"))
+        Dim Sabado = FinPeriodo.Date.AddDays(1)
+        Do While Sabado.DayOfWeek <> DayOfWeek.Saturday
+            Sabado = Sabado.AddDays(1)
+        Loop
+        Dim Principal As frmNMain = Nothing
+        Try
+            Dim Horarios = AbreHorarios(Principal)
+            EligeEmpleado(Horarios, Empleado.Item2)
+            Horarios.btnNueva.PerformClick()
+            Horarios.lstFrecuencia.SelectedItem = "Semanal"
+            Application.DoEvents()
+            Assert.Equal(Sabado, CDate(Horarios.datInicial.EditValue).Date)
+            Assert.Equal(Sabado.AddDays(6), CDate(Horarios.datFinal.EditValue).Date)
+
+            Dim Dias = Horarios.AdvBandedGridView2
+            For Each Dia In {1, 2, 3, 4, 5}
+                Dim Fila = Enumerable.Range(0, Dias.RowCount).First(Function(i) CInt(Dias.GetRowCellValue(i, "Dia")) = Dia)
+                EscribeCelda(Dias, Fila, "HoraInicial", "07:30")
+                EscribeCelda(Dias, Fila, "HoraFinal", "16:30")
+                Assert.Equal(New TimeSpan(7, 30, 0), CType(Dias.GetRowCellValue(Fila, "HoraInicial"), TimeSpan))
+                Assert.Equal(9, CInt(Dias.GetRowCellValue(Fila, "HorasJornada")))
+            Next
+            Dim Mensajes = ConDialogos(Sub() Horarios.btnGuardar.PerformClick(), "OK")
+            Assert.Contains("Horario agregado", Mensajes)
+        Finally
+            Cierra(Principal)
+        End Try
+
+        Dim Asignacion = Tabla("select IdHorarioAsignacion, FechaInicio, FrecuenciaRotacion, Estatus from HorariosAsignacion where IdEmpleado = @p0", Empleado.Item1)
+        Assert.Equal(1, Asignacion.Rows.Count)
+        Assert.Equal(Sabado, CDate(Asignacion.Rows(0)("FechaInicio")).Date)
+        Assert.Equal("S", CStr(Asignacion.Rows(0)("FrecuenciaRotacion")))
+        Dim Definidos = Tabla("select d.DiaSemana from HorariosDefinicion d inner join HorariosListado h on d.IdHorario = h.IdHorario " &
+                              "where d.IdHorarioAsignacion = @p0 and h.TipoHorario = 1 and h.HoraInicial = '07:30:00' and h.HoraFinal = '16:30:00' order by d.DiaSemana",
+                              Asignacion.Rows(0)("IdHorarioAsignacion"))
+        Assert.Equal({1, 2, 3, 4, 5}, Definidos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EliminarUnHorarioContestandoNoLoConserva()
+        Comun.Ingresa()
+        Dim Empleado = NuevoEmpleado()
+        Dim Asignacion = CInt(Sql("insert into HorariosAsignacion (IdEmpleado, OrdenAplicacion, FechaInicio, Estatus, FrecuenciaRotacion) " &
+                                  "values (@p0, 1, @p1, 1, 'S'); select SCOPE_IDENTITY()", Empleado.Item1, Date.Today.AddMonths(-1)))
+        Sql("insert into HorariosDefinicion (IdHorarioAsignacion, IdHorario, DiaSemana) select @p0, 1, d from generate_series(1, 5) d", Asignacion)
+        Dim Principal As frmNMain = Nothing
+        Try
+            Dim Horarios = AbreHorarios(Principal)
+            EligeEmpleado(Horarios, Empleado.Item2)
+            Assert.True(Espera(Function() Horarios.btnEliminar.Enabled, 3000), "Eliminar no se habilita con el horario del empleado")
+            Dim Mensajes = ConDialogos(Sub() Horarios.btnEliminar.PerformClick(), "No")
+            Assert.True(Mensajes.Any(Function(m) m.StartsWith("Se eliminara la asignación del horario")))
+        Finally
+            Cierra(Principal)
+        End Try
+        Assert.Equal(1, CInt(Sql("select count(*) from HorariosAsignacion where IdHorarioAsignacion = @p0", Asignacion)))
+        Assert.Equal(5, CInt(Sql("select count(*) from HorariosDefinicion where IdHorarioAsignacion = @p0", Asignacion)))
+    End Sub
+
+End Class
