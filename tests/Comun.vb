@@ -53,13 +53,13 @@ Public Module Comun
     End Function
 
     ''' <summary>
-    ''' Ejecuta la acción contestando cada ventana modal que se abra con los botones indicados, en
+    ''' Ejecuta la acción contestando cada ventana modal que se abra durante ella con los botones indicados, en
     ''' orden (por su texto: "Yes", "No", "OK", "Aceptar"...), o con una acción sobre el formulario.
     ''' Devuelve los textos de los mensajes mostrados.
     ''' </summary>
     Public Function ConDialogos(Accion As Action, ParamArray Respuestas() As Object) As List(Of String)
         Dim Mensajes As New List(Of String)
-        Dim Atendidos As New HashSet(Of Form)
+        Dim Atendidos As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim Siguiente As Integer = 0
         Dim Reloj As New Timer With {.Interval = 150}
         AddHandler Reloj.Tick,

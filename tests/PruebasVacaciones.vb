@@ -101,7 +101,7 @@ Public Class PruebasVacaciones
         Dim Principal As New frmMain(UsuarioActivo)
         Try
             Principal.Show()
-            Return Responde(Sub() Principal.BarButtonItem13.PerformClick(), Accion)
+            Return ConDialogos(Sub() Principal.BarButtonItem13.PerformClick(), Accion)
         Finally
             Principal.Close()
         End Try
@@ -126,41 +126,6 @@ Public Class PruebasVacaciones
             Correos.Add(Texto)
         Next
         Return Correos
-    End Function
-
-    ''' <summary>
-    ''' Como ConDialogos, pero solo atiende las ventanas que se abren durante la acción: dentro de una
-    ''' ventana modal, ConDialogos puede tomar por respuesta a la ventana misma.
-    ''' </summary>
-    Private Shared Function Responde(Accion As Action, ParamArray Respuestas() As Object) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim Atendidos As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim Siguiente As Integer = 0
-        Dim Reloj As New Timer With {.Interval = 150}
-        AddHandler Reloj.Tick,
-            Sub()
-                Dim Modal = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Atendidos.Contains(f))
-                If Modal Is Nothing Then Exit Sub
-                Atendidos.Add(Modal)
-                Mensajes.Add(TextoDe(Modal))
-                If Siguiente >= Respuestas.Length Then
-                    Modal.Close()
-                ElseIf TypeOf Respuestas(Siguiente) Is Action(Of Form) Then
-                    Siguiente += 1
-                    DirectCast(Respuestas(Siguiente - 1), Action(Of Form))(Modal)
-                Else
-                    Siguiente += 1
-                    Pulsa(Modal, CStr(Respuestas(Siguiente - 1)))
-                End If
-            End Sub
-        Reloj.Start()
-        Try
-            Accion()
-        Finally
-            Reloj.Stop()
-            Reloj.Dispose()
-        End Try
-        Return Mensajes
     End Function
 
     ' ---------------------------------------------------------------------------------------
@@ -211,12 +176,12 @@ Public Class PruebasVacaciones
                 Dim Personas = De(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "AdvBandedGridView1")
                 ClicFila(Personas, Fila(Personas, "Nombre", Nombre & " Prueba"))
                 Dim Periodos = De(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "grdPeriodosVacaciones")
-                Responde(Sub() DobleClicFila(Periodos, Fila(Periodos, "IdPeriodo", Periodo)),
+                ConDialogos(Sub() DobleClicFila(Periodos, Fila(Periodos, "IdPeriodo", Periodo)),
                             New Action(Of Form)(Sub(a)
                                                     Dim Adm = DirectCast(a, frmAdministracionVacaciones)
                                                     EligeFecha(Adm.datInicial, Lunes)
                                                     EligeFecha(Adm.datFinal, Lunes.AddDays(4))
-                                                    Responde(Sub() Adm.btnAgregar.PerformClick(), Acepta(Textos))
+                                                    ConDialogos(Sub() Adm.btnAgregar.PerformClick(), Acepta(Textos))
                                                     Restantes = Adm.txtDiasSaldo.Text
                                                     Adm.SimpleButton1.PerformClick()
                                                 End Sub))
@@ -248,7 +213,7 @@ Public Class PruebasVacaciones
                 Dim Personas = De(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "AdvBandedGridView1")
                 ClicFila(Personas, Fila(Personas, "Nombre", Nombre & " Prueba"))
                 Dim Periodos = De(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "grdPeriodosVacaciones")
-                Responde(Sub() DobleClicFila(Periodos, Fila(Periodos, "IdPeriodo", Periodo)),
+                ConDialogos(Sub() DobleClicFila(Periodos, Fila(Periodos, "IdPeriodo", Periodo)),
                             New Action(Of Form)(Sub(a)
                                                     Accion(DirectCast(a, frmAdministracionVacaciones))
                                                     DirectCast(a, frmAdministracionVacaciones).SimpleButton1.PerformClick()
@@ -273,7 +238,7 @@ Public Class PruebasVacaciones
                 ' Doble clic en el rango: se carga para cambiarlo; termina el miércoles.
                 DobleClicFila(Adm.grdVacationsPeriod, 0)
                 EligeFecha(Adm.datFinal, Lunes.AddDays(2))
-                Responde(Sub() Adm.btnAgregar.PerformClick(), Acepta(Textos))
+                ConDialogos(Sub() Adm.btnAgregar.PerformClick(), Acepta(Textos))
                 Restantes = Adm.txtDiasSaldo.Text
             End Sub)
 
@@ -299,7 +264,7 @@ Public Class PruebasVacaciones
         EnPeriodo(Nombre, Periodo,
             Sub(Adm)
                 EligeFecha(Adm.datInicial, Lunes)
-                Responde(Sub() EligeFecha(Adm.datFinal, Lunes.AddDays(4)), Acepta(Textos))
+                ConDialogos(Sub() EligeFecha(Adm.datFinal, Lunes.AddDays(4)), Acepta(Textos))
                 Agregar = Adm.btnAgregar.Enabled
             End Sub)
 
@@ -325,7 +290,7 @@ Public Class PruebasVacaciones
             Expediente.IdEmpleado = Id
             Expediente.Show()
             Habilitado = Expediente.btnRegistraVacaciones.Enabled
-            Responde(Sub() Expediente.btnRegistraVacaciones.PerformClick(),
+            ConDialogos(Sub() Expediente.btnRegistraVacaciones.PerformClick(),
                      New Action(Of Form)(Sub(f)
                                              Dim Registro = DirectCast(f, frmRegistraVacaciones)
                                              ' Martes al lunes siguiente: seis días, uno de ellos lunes de descanso.
@@ -360,12 +325,12 @@ Public Class PruebasVacaciones
         Try
             Expediente.IdEmpleado = Id
             Expediente.Show()
-            Responde(Sub() Expediente.btnRegistraVacaciones.PerformClick(),
+            ConDialogos(Sub() Expediente.btnRegistraVacaciones.PerformClick(),
                      New Action(Of Form)(Sub(f)
                                              Dim Registro = DirectCast(f, frmRegistraVacaciones)
                                              ' Tres semanas contra un saldo de 12 días.
                                              Registro.datFechaIniciaVacacion.EditValue = Lunes.AddDays(1)
-                                             Avisos.AddRange(Responde(Sub() Registro.datTerminaVacacion.EditValue = Lunes.AddDays(21), "OK"))
+                                             Avisos.AddRange(ConDialogos(Sub() Registro.datTerminaVacacion.EditValue = Lunes.AddDays(21), "OK"))
                                              Guardar = Registro.btnGuardar.Enabled
                                              Registro.Close()
                                          End Sub))
@@ -396,7 +361,7 @@ Public Class PruebasVacaciones
                 ClicFila(Personas, Fila(Personas, "Nombre", Nombre & " Prueba"))
                 De(Of DevExpress.XtraEditors.CheckButton)(f, "CheckAmp").Checked = True
                 De(Of DevExpress.XtraEditors.DateEdit)(f, "FechAntig").EditValue = New Date(2019, 3, 15)
-                Responde(Sub() De(Of DevExpress.XtraEditors.SimpleButton)(f, "btnAgregar").PerformClick(), Acepta(Textos))
+                ConDialogos(Sub() De(Of DevExpress.XtraEditors.SimpleButton)(f, "btnAgregar").PerformClick(), Acepta(Textos))
                 De(Of DevExpress.XtraBars.BarButtonItem)(f, "BarButtonItem3").PerformClick()
             End Sub)
 
@@ -419,7 +384,7 @@ Public Class PruebasVacaciones
             Principal.RibbonControl.ShowApplicationButtonContentControl()
             Principal.BackstageViewControl1.SelectedTab = Principal.BackstageViewTabItem3
             Application.DoEvents()
-            Return Responde(Sub() Abre(Principal), Respuestas)
+            Return ConDialogos(Sub() Abre(Principal), Respuestas)
         Finally
             Principal.Close()
         End Try
@@ -434,7 +399,7 @@ Public Class PruebasVacaciones
                    Forma.lstPerfil.SelectedItem = "Supervisor"
                    Forma.txtPass.Text = Clave
                    Forma.txtConfirmPass.Text = Confirmacion
-                   Avisos.AddRange(Responde(Sub() Forma.BarButtonItem1.PerformClick(), "OK"))
+                   Avisos.AddRange(ConDialogos(Sub() Forma.BarButtonItem1.PerformClick(), "OK"))
                    If Forma.Visible Then Forma.BarButtonItem3.PerformClick()
                End Sub
     End Function
@@ -529,7 +494,7 @@ Public Class PruebasVacaciones
         Dim Avisos As New List(Of String)
 
         EnUsuarios(Sub(p) ClicUsuario(p, Usuario),
-                   New Action(Of Form)(Sub(f) Avisos.AddRange(Responde(Sub() DirectCast(f, frmUsuarios).btnEliminar.PerformClick(), "Yes"))))
+                   New Action(Of Form)(Sub(f) Avisos.AddRange(ConDialogos(Sub() DirectCast(f, frmUsuarios).btnEliminar.PerformClick(), "Yes"))))
 
         Assert.Equal({"El usuario sera eliminado de la base de datos ,¿Continuar?"}, Avisos)
         Assert.Equal(0, CInt(Sql("select count(*) from Usuarios where Usuario = @p0", Usuario)))
