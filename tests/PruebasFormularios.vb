@@ -139,4 +139,29 @@ Public Class PruebasFormularios
         Assert.Equal(5, CInt(Sql("select count(*) from HorariosDefinicion where IdHorarioAsignacion = @p0", Asignacion)))
     End Sub
 
+    <Fact>
+    Public Sub LaPlantillaResaltaALosEmpleadosSinClaveDeReloj()
+        Comun.Ingresa()
+        Dim Principal As New frmMain(UsuarioActivo)
+        Principal.Show()
+        Try
+            Dim Vista = Principal.GridView1
+            Dim Tabla = TablaDe(Vista)
+            Dim SinReloj = Enumerable.Range(0, Vista.RowCount).First(Function(h) Vista.IsDataRow(h) AndAlso CStr(Vista.GetRowCellValue(h, "ClaveReloj") & "") = "0")
+            Dim ConReloj = Enumerable.Range(0, Vista.RowCount).First(Function(h) Vista.IsDataRow(h) AndAlso Val(Vista.GetRowCellValue(h, "ClaveReloj") & "") > 0)
+            ' El formato que la cuadrícula aplica al pintar la celda del nombre de cada renglón.
+            Dim Estilo = Function(Fila As Integer)
+                             Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns("nombre"))
+                             Dim Formato As New DataGridViewCellFormattingEventArgs(Columna.Index, Vista.GetVisibleIndex(Fila), Nothing, GetType(String), New DataGridViewCellStyle(Tabla.DefaultCellStyle))
+                             GetType(DataGridView).GetMethod("OnCellFormatting", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tabla, {Formato})
+                             Return Formato.CellStyle
+                         End Function
+            Assert.Equal(System.Drawing.Color.FromArgb(140, 140, 140).ToArgb(), Estilo(SinReloj).ForeColor.ToArgb())
+            Assert.True(Estilo(SinReloj).Font.Bold)
+            Assert.NotEqual(System.Drawing.Color.FromArgb(140, 140, 140).ToArgb(), Estilo(ConReloj).ForeColor.ToArgb())
+        Finally
+            Principal.Close()
+        End Try
+    End Sub
+
 End Class
