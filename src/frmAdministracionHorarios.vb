@@ -294,12 +294,11 @@ Public Class frmAdministracionHorarios
 
         btnNueva.Enabled = True
         btnGuardar.Enabled = False
-        Guardar()
-        XtraMessageBox.Show("Horario agregado", "Horario", MessageBoxButtons.OK)
+        If Guardar() Then XtraMessageBox.Show("Horario agregado", "Horario", MessageBoxButtons.OK)
 
     End Sub
 
-    Private Sub Guardar()
+    Private Function Guardar() As Boolean
         Dim HoraInicial As DateTime
         Dim HoraFinal As DateTime
         Dim HoraInicialAlimentos As DateTime
@@ -319,6 +318,22 @@ Public Class frmAdministracionHorarios
 
         If datInicial.EditValue Is Nothing Then
             datInicial.EditValue = Now
+        End If
+
+        TotRec = 0
+        Dia = 0
+        For i = 0 To AdvBandedGridView2.RowCount - 1 Step 1
+            HoraInicial = New DateTime(CType(AdvBandedGridView2.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
+            If HoraInicial.Hour >= 6 Then
+                TotRec = TotRec + 1
+            End If
+        Next
+
+        ' At least five rows must start at 06:00 or later. Placeholder rows at 00:00 never count.
+        ' The check runs before the header row or the day rows are touched.
+        If TotRec < 5 Then
+            XtraMessageBox.Show("Debe de asignar al menos 5 dias para poder guardar el horario", "Aviso", MessageBoxButtons.OK)
+            Return False
         End If
 
         ' A positive IdAsignacion means edit. The day definitions are deleted here and rewritten
@@ -357,18 +372,6 @@ Public Class frmAdministracionHorarios
 
         End If
 
-        TotRec = 0
-        Dia = 0
-        For i = 0 To AdvBandedGridView2.RowCount - 1 Step 1
-            HoraInicial = New DateTime(CType(AdvBandedGridView2.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
-            If HoraInicial.Hour >= 6 Then
-                TotRec = TotRec + 1
-            End If
-        Next
-
-        ' At least five rows must start at 06:00 or later. Placeholder rows at 00:00 never count.
-        ' By this point the header row has already been inserted or updated and, on edit, the old
-        ' day rows deleted.
         If TotRec >= 5 Then
             For i = 0 To AdvBandedGridView2.RowCount - 1 Step 1
                 HoraInicial = New DateTime(CType(AdvBandedGridView2.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
@@ -420,12 +423,9 @@ Public Class frmAdministracionHorarios
             If GridView2.RowCount > 1 Then
                 AdminNETDataSet.vDetalleAsignaciones.Rows.Clear()
             End If
-        Else
-
-            XtraMessageBox.Show("Debe de asignar al menos 5 dias para poder guardar el horario", "Aviso", MessageBoxButtons.OK)
         End If
-
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Builds HHmmHHmm plus a suffix from the two times. For example, 08:00 to 17:30 with "LAB"

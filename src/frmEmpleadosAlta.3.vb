@@ -513,10 +513,11 @@ Partial Public Class frmEmpleadosAlta
 
     ''' <summary>
     ''' Leaving the CLABE box clicks save, so tabbing out of the last field runs the permission
-    ''' check and the field checks.
+    ''' check and the field checks. Once Guardar or Cancelar has set the result, the form is
+    ''' closing and its validation must not save again.
     ''' </summary>
     Private Sub txtClabeBancaria_Validating(sender As Object, e As ComponentModel.CancelEventArgs) Handles txtClabeBancaria.Validating
-        btnGuardar.PerformClick()
+        If Me.DialogResult = DialogResult.None Then btnGuardar.PerformClick()
     End Sub
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click

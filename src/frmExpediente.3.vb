@@ -320,6 +320,22 @@ Partial Public Class frmExpediente
     End Sub
 
     Private Sub GuardaHorarios()
+        Dim HoraInicial As DateTime, HoraFinal As DateTime, HoraIniAlimentos As DateTime, HoraFinalAlimentos As DateTime
+        Dim DiasAgregados As Integer = 0
+        Dim Dia As Integer = 0
+        ' Only rows whose work start is 06:00 or later count as worked days. For example, a shift
+        ' starting at 05:30 counts as a day off.
+        For i As Integer = 0 To GridView1.RowCount - 1
+            HoraInicial = New DateTime(CType(GridView1.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
+            If HoraInicial.Hour >= 6 Then DiasAgregados += 1
+        Next
+
+        ' The check runs before the assignment or its day rows are touched.
+        If DiasAgregados < 5 Then
+            XtraMessageBox.Show("Debe de asignar al menos 5 dias para poder guardar el horario", "Aviso", MessageBoxButtons.OK)
+            Exit Sub
+        End If
+
         ' Each employee reuses one assignment row. Its day definitions are deleted and rewritten
         ' on every save.
         Dim IdHorarioAsignacion As Integer = AdminNET.Select_Int("select idhorarioasignacion from HorariosAsignacion where idempleado=" & iIdEmpleado)
@@ -334,18 +350,6 @@ Partial Public Class frmExpediente
         End If
 
 
-        Dim HoraInicial As DateTime, HoraFinal As DateTime, HoraIniAlimentos As DateTime, HoraFinalAlimentos As DateTime
-        Dim DiasAgregados As Integer = 0
-        Dim Dia As Integer = 0
-        ' Only rows whose work start is 06:00 or later count as worked days. For example, a shift
-        ' starting at 05:30 counts as a day off.
-        For i As Integer = 0 To GridView1.RowCount - 1
-            HoraInicial = New DateTime(CType(GridView1.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
-            If HoraInicial.Hour >= 6 Then DiasAgregados += 1
-        Next
-
-        ' At least five counted days are required before anything is written to
-        ' HorariosDefinicion.
         If DiasAgregados >= 5 Then
             For i As Integer = 0 To GridView1.RowCount - 1
                 HoraInicial = New DateTime(CType(GridView1.GetRowCellValue(i, "HoraInicial"), TimeSpan).Ticks)
@@ -403,9 +407,6 @@ Partial Public Class frmExpediente
             ' Disabling the button marks the schedule as saved, and the tab-change check reads
             ' this flag.
             tnGuardarHorarios.Enabled = False
-        Else
-            XtraMessageBox.Show("Debe de asignar al menos 5 dias para poder guardar el horario", "Aviso", MessageBoxButtons.OK)
-
         End If
 
     End Sub

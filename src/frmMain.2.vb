@@ -315,7 +315,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnGuardarHorario_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuardarHorario.ItemClick
-
+        ' The save prompt on leaving the page clicks this item; the rows are saved by "Guardar".
+        BarButtonItem23.PerformClick()
     End Sub
 
     Private Sub viewHorarios_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles viewHorarios.InitNewRow
@@ -383,8 +384,6 @@ Partial Public Class frmMain
         btnGuardarHorario.Enabled = True
         btnDescartarHorario.Enabled = True
         If e.Column.FieldName.Equals("HoraInicial") Or e.Column.FieldName.Equals("HoraFinal") Then
-            ' Editado = 1 flags the row as changed in its times.
-            viewHorarios.SetRowCellValue(e.RowHandle, "Editado", 1)
             ' Tiempo, CodigoHorario and Descripcion are recomputed only when both times are known
             ' and, for the code and text, when TipoHorario is set.
             If dHoraInicial <> Nothing And dHoraFinal <> Nothing Then
@@ -406,7 +405,7 @@ Partial Public Class frmMain
                 End If
             End If
 
-        ElseIf viewHorarios.FocusedColumn.FieldName.Equals("CodigoHorario") Then
+        ElseIf e.Column.FieldName.Equals("CodigoHorario") Then
             ' An existing schedule with the same code resets Editado to 0 on the focused row.
             Dim idhorario As Integer = AdminNET.Select_Int("select idhorario from horarioslistado where codigohorario='" & Replace(e.Value.ToString, "'", "''") & "'")
             If idhorario > 0 Then

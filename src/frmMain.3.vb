@@ -387,6 +387,7 @@ Partial Public Class frmMain
         ' Save and discard are disabled until a new row is added, and the list is reloaded so
         ' the inserted rows get their IdHorario.
         Me.BarButtonItem23.Enabled = False
+        Me.btnGuardarHorario.Enabled = False
         Me.btnDescartarHorario.Enabled = False
         Me.VListaHorariosTableAdapter1.Fill(Me.AdminNETDataSet.vListaHorarios)
         Me.viewHorarios.RefreshData()

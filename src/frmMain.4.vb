@@ -23,6 +23,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub BarCheckItem1_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BarCheckItem1.CheckedChanged
         ShowWaiter() 'para indicar que se esta consultado la BD
+        Me.AdminNETDataSet.Plantilla.Clear()
         Dim con As New SqlClient.SqlConnection(AdminNET.Conexion)
         If BarCheckItem1.Checked = True Then
             ' Checked hides employees with estadoempleado 'B'. Either way, the list holds only
@@ -66,6 +67,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     ''' </summary>
     Private Sub chAsignados_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles chAsignados.CheckedChanged
         ShowWaiter() 'para indicar que se esta consultado la BD
+        Me.AdminNETDataSet.Plantilla.Clear()
         Dim con As New SqlClient.SqlConnection(AdminNET.Conexion)
         ' Checked lists only active employees with no row in HorariosAsignacion, meaning no
         ' schedule is assigned. That query always drops 'B', so the status toggle is disabled
