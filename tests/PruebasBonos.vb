@@ -404,7 +404,7 @@ Public Class PruebasBonos
     End Function
 
     Private Shared Function NuevoEmpleado(Nombre As String, IdDepartamento As Integer, IdPuesto As Integer) As Integer
-        Sql("insert into Empleados (idempleado,nombre,apellidopaterno,apellidomaterno,nombrelargo,fechanacimiento,codigopostal,estadoempleado,fechaalta,iddepartamento,idpuesto,tienehorario) values ((select max(idempleado)+1 from Empleados),@p4,@p5,@p6,@p0,@p1,'64000','A',@p1,@p2,@p3,0)",
+        Sql("insert into Empleados (nombre,apellidopaterno,apellidomaterno,nombrelargo,fechanacimiento,codigopostal,estadoempleado,fechaalta,iddepartamento,idpuesto,tienehorario) values (@p4,@p5,@p6,@p0,@p1,'64000','A',@p1,@p2,@p3,0)",
             Nombre, Date.Today.AddYears(-25), IdDepartamento, IdPuesto, Nombre.Split(" "c)(0), Nombre.Split(" "c)(1), Nombre.Split(" "c)(2))
         Return CInt(Sql("select max(idempleado) from Empleados where nombrelargo=@p0", Nombre))
     End Function

@@ -244,6 +244,43 @@ Public Class PruebasEmpleados
     End Function
 
     <Fact>
+    Public Sub ElExpedienteGuardaDepartamentoYClaveDeRelojAlSalirDeInformacion()
+        Comun.Ingresa()
+        Dim Nombre = "Reloj" & Unico()
+        Dim IdEmpleado = NuevoEmpleado(Nombre, 2, "PELLETIA", "0")
+        Dim IdNomina = IdEmpleado + 50000
+        Sql("update Empleados set idempleadonominas = @p1 where idempleado = @p0", IdEmpleado, IdNomina)
+        Sql("insert into ctpelletia_del_ba.nom10001 (idempleado, codigoempleado, nombre, apellidopaterno, apellidomaterno, nombrelargo, iddepartamento, idpuesto, estadoempleado) values (@p0, '9' || @p0, @p1, 'Prueba', 'Plantilla', @p1, 2, 3, 'A')", IdNomina, Nombre)
+        Using Expediente = AbreExpediente(IdEmpleado)
+            ' La clave 128 es de Juan Pérez: se elige en la búsqueda, que avisa que se le quitará a él.
+            Dim Mensajes As New List(Of String)
+            ConDialogos(Sub() Expediente.btnClaveReloj.PerformClick(Expediente.btnClaveReloj.Properties.Buttons(0)),
+                New Action(Of Form)(Sub(f)
+                                        Dim Busqueda = DirectCast(f, frmUsuariosRelojBusqueda)
+                                        Dim Fila = FilaDe(Busqueda.GridView1, "ClaveReloj", 128)
+                                        Busqueda.GridView1.FocusedRowHandle = Fila
+                                        Mensajes = ConDialogos(Sub() ClicCelda(Busqueda.GridView1, Fila, "ClaveReloj", Doble:=True), "Yes")
+                                    End Sub))
+            Assert.Contains(Mensajes, Function(m) m.StartsWith("El usuario 128 sera desasignado"))
+            Assert.Equal("128", Expediente.btnClaveReloj.Text)
+            Expediente.lstDepartamento.SelectedItem = "VENTAS"
+            Expediente.txtTelfono.Text = "4775550000"
+            Assert.True(Expediente.btnGuardarExpediente.Enabled)
+            Mensajes = ConDialogos(Sub() Expediente.TabPane1.SelectedPage = Expediente.TabNavigationPage2, "Yes", "Yes")
+            Assert.Contains(Mensajes, Function(m) m.StartsWith("Debes guardar los cambios"))
+            Expediente.Close()
+        End Using
+        Dim Fila2 = Tabla("select iddepartamento, sUserID, telefono from Empleados where idempleado = @p0", IdEmpleado).Rows(0)
+        Assert.Equal(6, CInt(Fila2("iddepartamento")))
+        Assert.Equal("128", Fila2("sUserID").ToString())
+        Assert.Equal("4775550000", Fila2("telefono").ToString())
+        Assert.Equal("0", Sql("select sUserID from Empleados where idempleado = 28").ToString())
+        Assert.Equal(6, CInt(Sql("select iddepartamento from ctpelletia_del_ba.nom10001 where idempleado = @p0", IdNomina)))
+        Sql("update Empleados set sUserID = '128' where idempleado = 28")
+        Sql("update Empleados set sUserID = '0' where idempleado = @p0", IdEmpleado)
+    End Sub
+
+    <Fact>
     Public Sub LosDocumentosDelEmpleadoSeAdjuntanDescarganYEliminan()
         Comun.Ingresa()
         Dim Nombre = "Archivos" & Unico()
@@ -274,6 +311,46 @@ Public Class PruebasEmpleados
     End Sub
 
     ' ------------------------------------------------------------------ J08 departamentos
+
+    <Fact>
+    Public Sub UnDepartamentoNuevoSeGuardaConSuCentroDeCostos()
+        Comun.Ingresa()
+        Dim Nombre = "DEPTO " & Unico()
+        Using Principal = AbrePrincipal()
+            ' Al dejar la plantilla el programa pregunta por los horarios (su "Guardar" nace activo).
+            Dim Pregunta = ConDialogos(Sub() Principal.RibbonControl.SelectedPage = Principal.RibbonPage2, "No")
+            Assert.Equal({"¿Guardar cambios al listado de horarios?"}, Pregunta)
+            Principal.btnNuevoDepto.PerformClick()            ' "Nuevo departamento"
+            Dim Vista = Principal.viewDepartamentos
+            Dim Fila = Vista.FocusedRowHandle
+            Assert.True(EscribeCelda(Vista, Fila, "Departamento", Nombre))
+            Assert.True(EscribeCelda(Vista, Fila, "CCostos", "777"))
+            Principal.btnGuardarDepto.PerformClick()          ' "Guardar"
+            Principal.btnActualizaDepto.PerformClick()
+            Assert.True(FilaDe(Vista, "Departamento", Nombre) >= 0)
+            Principal.Close()
+        End Using
+        Dim Depto = Tabla("select CCostos, NumeroDepartamento, (select max(NumeroDepartamento) from Departamentos) as Mayor from Departamentos where Descripcion = @p0", Nombre)
+        Assert.Equal(1, Depto.Rows.Count)
+        Assert.Equal(777, CInt(Depto.Rows(0)("CCostos")))
+        Assert.Equal(CInt(Depto.Rows(0)("Mayor")), CInt(Depto.Rows(0)("NumeroDepartamento")))
+    End Sub
+
+    <Fact>
+    Public Sub UnDepartamentoNuevoSinNombreNoSeGuarda()
+        Comun.Ingresa()
+        Dim Antes = CInt(Sql("select count(*) from Departamentos"))
+        Using Principal = AbrePrincipal()
+            ConDialogos(Sub() Principal.RibbonControl.SelectedPage = Principal.RibbonPage2, "No")
+            Principal.btnNuevoDepto.PerformClick()
+            Assert.True(EscribeCelda(Principal.viewDepartamentos, Principal.viewDepartamentos.FocusedRowHandle, "CCostos", "778"))
+            Dim Mensajes = ConDialogos(Sub() Principal.btnGuardarDepto.PerformClick(), "OK")
+            Assert.Contains("Debes indicar el nombre del departamento", Mensajes)
+            Principal.btnDescartarDepto.PerformClick()
+            Principal.Close()
+        End Using
+        Assert.Equal(Antes, CInt(Sql("select count(*) from Departamentos")))
+    End Sub
 
     ' ------------------------------------------------------------------ J09 catálogo de horarios
 
@@ -376,6 +453,32 @@ Public Class PruebasEmpleados
     End Sub
 
     ' ------------------------------------------------------------------ J11 horario desde el expediente
+
+    <Fact>
+    Public Sub ElHorarioSeEditaDesdeElExpedienteEligiendoloDelCatalogo()
+        Comun.Ingresa()
+        Dim IdEmpleado = NuevoEmpleado("Jornada" & Unico(), 2)
+        Using Expediente = AbreExpediente(IdEmpleado)
+            Expediente.TabPane1.SelectedPage = Expediente.TabNavigationPage3   ' "Horario"
+            Dim Vista = Expediente.GridView1
+            Assert.Equal(6, Vista.RowCount)
+            For i As Integer = 0 To 4
+                Dim Fila = i
+                ConDialogos(Sub() ClicCelda(Vista, Fila, "HorasJornada"),
+                    New Action(Of Form)(Sub(f)
+                                            Dim Busqueda = DirectCast(f, frmHorariosBusqueda)
+                                            Dim Opcion = FilaDe(Busqueda.GridView1, "CodigoHorario", "08001700LAB")
+                                            Busqueda.GridView1.FocusedRowHandle = Opcion
+                                            ClicCelda(Busqueda.GridView1, Opcion, "CodigoHorario", Doble:=True)
+                                        End Sub))
+            Next
+            Assert.Equal(9, CInt(Vista.GetRowCellValue(0, "HorasJornada")))
+            Assert.True(Expediente.tnGuardarHorarios.Enabled)
+            Expediente.tnGuardarHorarios.PerformClick()        ' "Guardar cambios al horario"
+            Expediente.Close()
+        End Using
+        Assert.Equal(5, CInt(Sql("select count(*) from HorariosDefinicion d inner join HorariosAsignacion a on d.IdHorarioAsignacion = a.IdHorarioAsignacion where a.IdEmpleado = @p0", IdEmpleado)))
+    End Sub
 
     ' ------------------------------------------------------------------ J40 sincronización con nóminas
 
