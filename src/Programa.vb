@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Inicio del programa: crea el acceso a datos y los eventos globales, pide usuario y contraseña
-''' y abre la ventana principal. Con el argumento /nmain abre frmNMain en lugar de frmMain.
+''' Inicio del programa: pide usuario y contraseña y abre la ventana principal. Con el argumento
+''' /nmain abre frmNMain en lugar de frmMain.
 ''' </summary>
 Public Module Programa
 
@@ -10,9 +10,6 @@ Public Module Programa
     Public Sub Main(ByVal Argumentos As String())
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
-
-        Globales.AdminNET = New DataBase_Functions.AdminNet()
-        Global.DX_AdminRelojes.Main.Eventos = New clsEventos()
 
         Using Acceso As New frmLogin()
             If Acceso.ShowDialog() <> DialogResult.OK Then Exit Sub

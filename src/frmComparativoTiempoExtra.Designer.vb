@@ -30,8 +30,6 @@ Partial Class frmComparativoTiempoExtra
         Me.colHorasExtraAuto = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colDiferenciaHoras = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colObservaciones = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.btnActualizar = New DevExpress.XtraEditors.SimpleButton()
-        Me.btnDescargar = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -130,31 +128,11 @@ Partial Class frmComparativoTiempoExtra
         Me.colObservaciones.Visible = True
         Me.colObservaciones.VisibleIndex = 7
         '
-        'btnActualizar
-        '
-        Me.btnActualizar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnActualizar.Location = New System.Drawing.Point(682, 462)
-        Me.btnActualizar.Name = "btnActualizar"
-        Me.btnActualizar.Size = New System.Drawing.Size(100, 26)
-        Me.btnActualizar.TabIndex = 2
-        Me.btnActualizar.Text = "Actualizar"
-        '
-        'btnDescargar
-        '
-        Me.btnDescargar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDescargar.Location = New System.Drawing.Point(788, 462)
-        Me.btnDescargar.Name = "btnDescargar"
-        Me.btnDescargar.Size = New System.Drawing.Size(100, 26)
-        Me.btnDescargar.TabIndex = 3
-        Me.btnDescargar.Text = "Descargar"
-        '
         'frmComparativoTiempoExtra
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(900, 500)
-        Me.Controls.Add(Me.btnDescargar)
-        Me.Controls.Add(Me.btnActualizar)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.lblPeriodo)
         Me.Name = "frmComparativoTiempoExtra"
@@ -177,6 +155,4 @@ Partial Class frmComparativoTiempoExtra
     Friend WithEvents colHorasExtraAuto As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colDiferenciaHoras As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colObservaciones As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnActualizar As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnDescargar As DevExpress.XtraEditors.SimpleButton
 End Class

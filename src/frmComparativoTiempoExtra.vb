@@ -7,10 +7,6 @@ Imports System.Data.SqlClient
 Public Class frmComparativoTiempoExtra
 
     Private Sub frmComparativoTiempoExtra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        CargaDatos()
-    End Sub
-
-    Private Sub CargaDatos()
         Dim Comparativo As New DataTable("TiempoExtra")
         ' El periodo abierto es el de estatus 0; abarca el mes completo.
         Dim drPeriodo As DataRow = AdminNET.Get_Data("select Mes,Anio from BonosPeriodos where estatus=0")
@@ -30,14 +26,6 @@ Public Class frmComparativoTiempoExtra
         End Using
         GridControl1.DataSource = Comparativo
         lblPeriodo.Text = "Periodo activo del " & FechaInicial.ToString("dd/MM/yyyy") & " al " & FechaFinal.ToString("dd/MM/yyyy")
-    End Sub
-
-    Private Sub btnActualizar_Click(sender As Object, e As EventArgs) Handles btnActualizar.Click
-        CargaDatos()
-    End Sub
-
-    Private Sub btnDescargar_Click(sender As Object, e As EventArgs) Handles btnDescargar.Click
-        Functions.DescargarExcel(GridControl1, "Comparativo", "Comparativo de horas extra", "", "ComparativoHorasExtra_" & Now.ToString("yyyyMMdd_HHmmss"))
     End Sub
 
     Private Sub frmComparativoTiempoExtra_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed

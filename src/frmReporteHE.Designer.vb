@@ -30,7 +30,6 @@ Partial Class frmReporteHE
         Me.colSalidaMarcada = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colMinutosExtra = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colHorasCapturadas = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.btnDescargar = New DevExpress.XtraEditors.SimpleButton()
         Me.btnCerrar = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -130,15 +129,6 @@ Partial Class frmReporteHE
         Me.colHorasCapturadas.Visible = True
         Me.colHorasCapturadas.VisibleIndex = 7
         '
-        'btnDescargar
-        '
-        Me.btnDescargar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDescargar.Location = New System.Drawing.Point(682, 462)
-        Me.btnDescargar.Name = "btnDescargar"
-        Me.btnDescargar.Size = New System.Drawing.Size(100, 26)
-        Me.btnDescargar.TabIndex = 2
-        Me.btnDescargar.Text = "Descargar"
-        '
         'btnCerrar
         '
         Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -154,7 +144,6 @@ Partial Class frmReporteHE
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(900, 500)
         Me.Controls.Add(Me.btnCerrar)
-        Me.Controls.Add(Me.btnDescargar)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.lblPeriodo)
         Me.Name = "frmReporteHE"
@@ -177,6 +166,5 @@ Partial Class frmReporteHE
     Friend WithEvents colSalidaMarcada As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colMinutosExtra As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colHorasCapturadas As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnDescargar As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnCerrar As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -32,10 +32,6 @@ Public Class frmReporteHE
         GridControl1.DataSource = HorasExtra
     End Sub
 
-    Private Sub btnDescargar_Click(sender As Object, e As EventArgs) Handles btnDescargar.Click
-        Functions.DescargarExcel(GridControl1, "Horas Extra", "Reporte de horas extra. " & lblPeriodo.Text, "", "HorasExtraPeriodo_" & Now.ToString("yyyyMMdd_HHmmss"))
-    End Sub
-
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub

@@ -29,7 +29,6 @@ Partial Class frmReporteInci
         Me.colIncidencia = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colMinutosRetardo = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colObservaciones = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.btnDescargar = New DevExpress.XtraEditors.SimpleButton()
         Me.btnCerrar = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -121,15 +120,6 @@ Partial Class frmReporteInci
         Me.colObservaciones.Visible = True
         Me.colObservaciones.VisibleIndex = 6
         '
-        'btnDescargar
-        '
-        Me.btnDescargar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDescargar.Location = New System.Drawing.Point(682, 462)
-        Me.btnDescargar.Name = "btnDescargar"
-        Me.btnDescargar.Size = New System.Drawing.Size(100, 26)
-        Me.btnDescargar.TabIndex = 2
-        Me.btnDescargar.Text = "Descargar"
-        '
         'btnCerrar
         '
         Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -145,7 +135,6 @@ Partial Class frmReporteInci
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(900, 500)
         Me.Controls.Add(Me.btnCerrar)
-        Me.Controls.Add(Me.btnDescargar)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.lblPeriodo)
         Me.Name = "frmReporteInci"
@@ -167,6 +156,5 @@ Partial Class frmReporteInci
     Friend WithEvents colIncidencia As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colMinutosRetardo As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colObservaciones As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents btnDescargar As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnCerrar As DevExpress.XtraEditors.SimpleButton
 End Class

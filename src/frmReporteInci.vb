@@ -35,10 +35,6 @@ Public Class frmReporteInci
         GridControl1.DataSource = Incidencias
     End Sub
 
-    Private Sub btnDescargar_Click(sender As Object, e As EventArgs) Handles btnDescargar.Click
-        Functions.DescargarExcel(GridControl1, "Incidencias", "Reporte de incidencias. " & lblPeriodo.Text, "", "Incidencias_" & Now.ToString("yyyyMMdd_HHmmss"))
-    End Sub
-
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub

@@ -15,7 +15,6 @@ Public Module TiposPaquete
     Public Const Rpc As Byte = 3
     Public Const Tabular As Byte = 4
     Public Const Atencion As Byte = 6
-    Public Const BulkLoad As Byte = 7
     Public Const Transaccion As Byte = 14
     Public Const Login7 As Byte = 16
     Public Const PreLogin As Byte = 18

@@ -7,7 +7,6 @@ Imports System.Text
 Public Module Tokens
     Public Const TokColMetadata As Byte = &H81
     Public Const TokError As Byte = &HAA
-    Public Const TokInfo As Byte = &HAB
     Public Const TokReturnValue As Byte = &HAC
     Public Const TokLoginAck As Byte = &HAD
     Public Const TokRow As Byte = &HD1

@@ -223,10 +223,6 @@ Public Class Reescritor
         End Get
     End Property
 
-    Public Sub ReiniciarParametros()
-        _usados = New List(Of ParametroRpc)
-    End Sub
-
     ' ------------------------------------------------------------ utilidades de tokens
 
     Private Function Cierre(i As Integer) As Integer

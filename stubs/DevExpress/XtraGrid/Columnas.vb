@@ -27,7 +27,6 @@ Namespace DevExpress.XtraGrid.Columns
                 _columna?.Cambio()
             End Set
         End Property
-        Public Property AllowFocus As Boolean = True
         Public Property AllowSize As Boolean = True
         Public Property FixedWidth As Boolean
         Public Property ShowCaption As Boolean = True
@@ -36,7 +35,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowMerge As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowInCustomizationForm As Boolean = True
     End Class
 
     Public Class OptionsColumnFilter
@@ -70,7 +68,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property SortMode As ColumnSortMode = ColumnSortMode.Default
         Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
         Public Property UnboundType As UnboundColumnType = UnboundColumnType.Bound
-        Public Property UnboundExpression As String = ""
         Public ReadOnly Property OptionsColumn As OptionsColumn
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter()
         Public ReadOnly Property DisplayFormat As New FormatInfo()
@@ -204,10 +201,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public Sub BestFit()
-            _vista?.AjustarColumna(Me)
-        End Sub
-
         Friend Sub Cambio()
             _vista?.CambioColumnas()
         End Sub
@@ -258,13 +251,6 @@ Namespace DevExpress.XtraGrid.Columns
             Return Nothing
         End Function
 
-        Public Function ColumnByName(name As String) As GridColumn
-            For Each c In _lista
-                If String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            Return Nothing
-        End Function
-
         Public Function Add() As GridColumn
             Dim c As GridColumn = _vista.CrearColumna()
             Add(c)
@@ -278,20 +264,6 @@ Namespace DevExpress.XtraGrid.Columns
             If column.SortOrder <> ColumnSortOrder.None OrElse column.GroupIndex >= 0 Then _vista.CambioOrden()
             _vista.CambioColumnas()
         End Sub
-
-        Public Function AddField(fieldName As String) As GridColumn
-            Dim c As GridColumn = _vista.CrearColumna()
-            c.FieldName = fieldName
-            Add(c)
-            Return c
-        End Function
-
-        Public Function AddVisible(fieldName As String, Optional caption As String = "") As GridColumn
-            Dim c As GridColumn = AddField(fieldName)
-            c.Caption = caption
-            c.Visible = True
-            Return c
-        End Function
 
         Public Sub AddRange(columns As GridColumn())
             For Each c In columns
@@ -367,14 +339,6 @@ Namespace DevExpress.XtraGrid.Columns
             Return i
         End Function
 
-        Public Sub ClearAndAddRange(items As GridColumnSortInfo(), groupCount As Integer)
-            Clear()
-            For Each i In items
-                MyBase.Add(i)
-            Next
-            _vista.GroupCount = groupCount
-            _vista.AplicarSortInfo()
-        End Sub
     End Class
 
 End Namespace

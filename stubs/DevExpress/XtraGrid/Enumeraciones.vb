@@ -31,8 +31,6 @@ Namespace DevExpress.Data
         Public ReadOnly Property ControllerRow As Integer
     End Class
 
-    Public Delegate Sub SelectionChangedEventHandler(sender As Object, e As SelectionChangedEventArgs)
-
 End Namespace
 
 Namespace DevExpress.XtraGrid

@@ -15,11 +15,6 @@ Namespace DevExpress.XtraGrid
         Public Property LevelTemplate As BaseView
         Public Property Parent As GridLevelNode
         Public ReadOnly Property Nodes As GridLevelNodeCollection
-        Public ReadOnly Property HasChildren As Boolean
-            Get
-                Return Nodes.Count > 0
-            End Get
-        End Property
     End Class
 
     Public Class GridLevelTree
@@ -79,8 +74,6 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize, DevExpress.XtraEditors.IClienteBusqueda
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Public Const AutoFilterRowHandle As Integer = Integer.MinValue + 2
 
         Friend ReadOnly _principal As PanelVista
         Friend ReadOnly _detalle As PanelVista
@@ -112,7 +105,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property EmbeddedNavigator As New GridEmbeddedNavigator()
         Public Property MenuManager As Object
         Public Property ShowOnlyPredefinedDetails As Boolean
-        Public Property UseEmbeddedNavigator As Boolean
 
         Public Property DataSource As Object
             Get
@@ -153,17 +145,6 @@ Namespace DevExpress.XtraGrid
             Get
                 Return _mainView
             End Get
-        End Property
-
-        ''' <summary>The view that has the keyboard: the detail view while its table is focused.</summary>
-        Public Property FocusedView As BaseView
-            Get
-                If _vistaDetalle IsNot Nothing AndAlso _detalle.ContainsFocus Then Return _vistaDetalle
-                Return _mainView
-            End Get
-            Set(value As BaseView)
-                If value Is _vistaDetalle Then _detalle.Tabla.Focus() Else _principal.Tabla.Focus()
-            End Set
         End Property
 
         Public ReadOnly Property IsInitializing As Boolean

@@ -275,8 +275,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AutoFillColumn As GridColumn
         Public Property CustomizationFormBounds As Rectangle
         Public Property ViewCaptionHeight As Integer = -1
-        Public Property LevelIndent As Integer = -1
-        Public Property PreviewFieldName As String = ""
 
         Public Event RowClick As EventHandler(Of RowClickEventArgs)
         Public Event RowCellClick As EventHandler(Of RowCellClickEventArgs)
@@ -840,13 +838,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property EditingValue As Object
-            Get
-                If Not IsEditing Then Return Nothing
-                Return Tabla.CurrentCell.EditedFormattedValue
-            End Get
-        End Property
-
         ' ---------------------------------------------------------------- focus, clicks and keys
 
         Friend Overrides Sub SincronizarFoco()
@@ -989,14 +980,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Tabla?.Invalidate()
         End Sub
 
-        Public Sub ExpandMasterRow(rowHandle As Integer)
-            SetMasterRowExpanded(rowHandle, True)
-        End Sub
-
-        Public Sub CollapseMasterRow(rowHandle As Integer)
-            SetMasterRowExpanded(rowHandle, False)
-        End Sub
-
         ' ---------------------------------------------------------------- selection and layout
 
         Public Overrides Function GetSelectedRows() As Integer()
@@ -1028,20 +1011,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Overrides Sub ClearSelection()
             Tabla?.ClearSelection()
-        End Sub
-
-        Public Sub MakeRowVisible(rowHandle As Integer)
-            Dim t = Tabla
-            Dim i = GetVisibleIndex(rowHandle)
-            If t IsNot Nothing AndAlso i >= 0 AndAlso i < t.RowCount Then t.FirstDisplayedScrollingRowIndex = i
-        End Sub
-
-        Public Sub BestFitColumns()
-            Dim t = Tabla
-            If t Is Nothing Then Return
-            For Each dc As DataGridViewColumn In t.Columns
-                AjustarColumna(TryCast(dc.Tag, GridColumn))
-            Next
         End Sub
 
         Friend Overrides Sub AjustarColumna(columna As GridColumn)

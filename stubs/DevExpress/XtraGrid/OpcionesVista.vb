@@ -10,8 +10,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AutoExpandAllGroups As Boolean
         Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowIncrementalSearch As Boolean
-        Public Property EditorShowMode As Integer
     End Class
 
     Public Class GridOptionsView
@@ -23,20 +21,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowColumnHeaders As Boolean = True
         Public Property ShowBands As Boolean = True
         Public Property ShowChildrenInGroupPanel As Boolean
-        Public Property ShowGroupedColumns As Boolean
         Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowFilterPanelMode As Base.ShowFilterPanelMode = Base.ShowFilterPanelMode.Default
         Public Property ColumnAutoWidth As Boolean = True
-        Public Property AllowCellMerge As Boolean
-        Public Property RowAutoHeight As Boolean
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
     End Class
 
     Public Class GridOptionsSelection
         Public Property EnableAppearanceFocusedCell As Boolean = True
-        Public Property EnableAppearanceFocusedRow As Boolean = True
         Public Property MultiSelect As Boolean
     End Class
 
@@ -44,44 +36,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AllowFilter As Boolean = True
         Public Property AllowGroup As Boolean = True
         Public Property AllowSort As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
-        Public Property AllowColumnResizing As Boolean = True
         Public Property AllowMergedGrouping As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     Public Class GridOptionsDetail
         Public Property AllowExpandEmptyDetails As Boolean
-        Public Property EnableMasterViewMode As Boolean = True
-        Public Property ShowDetailTabs As Boolean = True
     End Class
 
     Public Class GridOptionsHint
         Public Property ShowBandHeaderHints As Boolean = True
-        Public Property ShowColumnHeaderHints As Boolean = True
-        Public Property ShowCellHints As Boolean = True
     End Class
 
     Public Class GridOptionsEditForm
         Public Property EditFormColumnCount As Integer = 3
     End Class
 
-    Public Class GridOptionsFind
-        Public Property AlwaysVisible As Boolean
-        Public Property FindNullPrompt As String = ""
-    End Class
-
     Public Class GridViewAppearances
         Public ReadOnly Property FocusedRow As New AppearanceObject()
-        Public ReadOnly Property FocusedCell As New AppearanceObject()
-        Public ReadOnly Property SelectedRow As New AppearanceObject()
         Public ReadOnly Property HeaderPanel As New AppearanceObject()
         Public ReadOnly Property ViewCaption As New AppearanceObject()
         Public ReadOnly Property BandPanel As New AppearanceObject()
         Public ReadOnly Property Row As New AppearanceObject()
-        Public ReadOnly Property EvenRow As New AppearanceObject()
-        Public ReadOnly Property OddRow As New AppearanceObject()
-        Public ReadOnly Property GroupRow As New AppearanceObject()
-        Public ReadOnly Property FooterPanel As New AppearanceObject()
         Public ReadOnly Property Empty As New AppearanceObject()
     End Class
 

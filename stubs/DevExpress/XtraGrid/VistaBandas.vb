@@ -8,7 +8,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     Public Class BandedGridColumn
         Inherits GridColumn
         Friend _banda As GridBand
-        Public Property ColVIndex As Integer
         Public ReadOnly Property OwnerBand As GridBand
             Get
                 Return _banda
@@ -128,7 +127,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Public Property BandPanelRowHeight As Integer = -1
         Public Property ColumnPanelRowHeight As Integer = -1
         Public Property FixedLineWidth As Integer = 2
-        Public Property MinBandPanelRowCount As Integer = 1
 
         Friend Sub AsignarVista(b As GridBand)
             b._vista = Me

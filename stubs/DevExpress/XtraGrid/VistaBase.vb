@@ -74,12 +74,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>The master view when this view shows a detail level, else Nothing.</summary>
         Public Property ParentView As BaseView
 
-        Public ReadOnly Property IsDetailView As Boolean
-            Get
-                Return ParentView IsNot Nothing
-            End Get
-        End Property
-
         Public ReadOnly Property IsInitializing As Boolean
             Get
                 Return _iniciando > 0
@@ -96,10 +90,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Overridable Sub RefreshData()
-        End Sub
-
-        Public Overridable Sub LayoutChanged()
-            CambioPresentacion()
         End Sub
 
         Friend Overridable Sub CambioPresentacion()
@@ -204,7 +194,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property OptionsDetail As New GridOptionsDetail()
         Public ReadOnly Property OptionsHint As New GridOptionsHint()
         Public ReadOnly Property OptionsEditForm As New GridOptionsEditForm()
-        Public ReadOnly Property OptionsFind As New GridOptionsFind()
         Public ReadOnly Property Appearance As New GridViewAppearances()
 
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
@@ -597,12 +586,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             ProgramarRefresco()
         End Sub
 
-        Public ReadOnly Property FindFilterText As String
-            Get
-                Return _filtroBusqueda
-            End Get
-        End Property
-
         ' ---------------------------------------------------------------- values
 
         Friend Function ValorDe(item As Object, campo As String) As Object
@@ -660,18 +643,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(FocusedRowHandle, column)
         End Function
 
-        Public Function GetFocusedRowCellDisplayText(fieldName As String) As String
-            Return GetRowCellDisplayText(FocusedRowHandle, fieldName)
-        End Function
-
-        Public Function GetFocusedDisplayText() As String
-            Return GetRowCellDisplayText(FocusedRowHandle, FocusedColumn)
-        End Function
-
-        Public Function GetFocusedValue() As Object
-            Return GetRowCellValue(FocusedRowHandle, FocusedColumn)
-        End Function
-
         ''' <summary>Writes the value into the bound row and raises CellValueChanged for the column.</summary>
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
             EscribirValor(rowHandle, fieldName, Columns(fieldName), value)
@@ -688,10 +659,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub SetFocusedRowCellValue(column As GridColumn, value As Object)
             SetRowCellValue(FocusedRowHandle, column, value)
-        End Sub
-
-        Public Sub SetFocusedValue(value As Object)
-            SetRowCellValue(FocusedRowHandle, FocusedColumn, value)
         End Sub
 
         Friend Sub EscribirValor(rowHandle As Integer, campo As String, columna As GridColumn, valor As Object)
@@ -803,11 +770,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return IsDataRow(rowHandle) OrElse IsGroupRow(rowHandle)
         End Function
 
-        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Asegurar()
-            Return _nuevo IsNot Nothing AndAlso Item(rowHandle) Is _nuevo
-        End Function
-
         ''' <summary>The row shown at a position (0..RowCount-1).</summary>
         Public Function GetVisibleRowHandle(visibleIndex As Integer) As Integer
             Asegurar()
@@ -820,61 +782,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return _visibles.IndexOf(rowHandle)
         End Function
 
-        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
-            Asegurar()
-            If rowHandle < 0 OrElse rowHandle >= _orden.Count Then Return GridControl.InvalidRowHandle
-            Return _orden(rowHandle)
-        End Function
-
-        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
-            Asegurar()
-            Dim h As Integer = _orden.IndexOf(dataSourceIndex)
-            Return If(h < 0, GridControl.InvalidRowHandle, h)
-        End Function
-
         Public Function GetRow(rowHandle As Integer) As Object
             Asegurar()
             Return Item(rowHandle)
-        End Function
-
-        Public Function GetFocusedRow() As Object
-            Return GetRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Dim fila = TryCast(GetRow(rowHandle), DataRowView)
-            Return If(fila Is Nothing, Nothing, fila.Row)
-        End Function
-
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetRowLevel(rowHandle As Integer) As Integer
-            Asegurar()
-            Dim g = GrupoDe(rowHandle)
-            If g IsNot Nothing Then Return g.Nivel
-            Return If(IsDataRow(rowHandle), ColumnasGrupo().Count, 0)
-        End Function
-
-        Public Function GetGroupRowValue(rowHandle As Integer) As Object
-            Asegurar()
-            Dim g = GrupoDe(rowHandle)
-            Return If(g Is Nothing, Nothing, g.Valor)
-        End Function
-
-        Public Function GetChildRowCount(rowHandle As Integer) As Integer
-            Asegurar()
-            Dim g = GrupoDe(rowHandle)
-            If g Is Nothing Then Return 0
-            Return If(g.Hijos.Count > 0, g.Hijos.Count, g.Fin - g.Inicio + 1)
-        End Function
-
-        Public Function GetChildRowHandle(rowHandle As Integer, childIndex As Integer) As Integer
-            Asegurar()
-            Dim g = GrupoDe(rowHandle)
-            If g Is Nothing OrElse childIndex < 0 OrElse childIndex >= GetChildRowCount(rowHandle) Then Return GridControl.InvalidRowHandle
-            Return If(g.Hijos.Count > 0, g.Hijos(childIndex).Handle, g.Inicio + childIndex)
         End Function
 
         Public Function GetParentRowHandle(rowHandle As Integer) As Integer
@@ -908,23 +818,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Expandir(h, expandido, True)
                 Next
             End If
-        End Sub
-
-        Public Sub ExpandGroupRow(rowHandle As Integer)
-            SetRowExpanded(rowHandle, True)
-        End Sub
-
-        Public Sub CollapseGroupRow(rowHandle As Integer)
-            SetRowExpanded(rowHandle, False)
-        End Sub
-
-        Public Sub ExpandAllGroups()
-            Asegurar()
-            For Each g In _grupos
-                Expandir(g, True, False)
-            Next
-            RecalcularVisibles()
-            ProgramarRefresco()
         End Sub
 
         Public Sub CollapseAllGroups()
@@ -1013,22 +906,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If anterior IsNot c Then RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(anterior, c))
         End Sub
 
-        Public Sub MoveFirst()
-            If RowCount > 0 Then FocusedRowHandle = _visibles(0)
-        End Sub
-
-        Public Sub MoveLast()
-            If RowCount > 0 Then FocusedRowHandle = _visibles(_visibles.Count - 1)
-        End Sub
-
         Public Sub MoveNext()
             Dim i = GetVisibleIndex(FocusedRowHandle)
             If i >= 0 AndAlso i + 1 < _visibles.Count Then FocusedRowHandle = _visibles(i + 1)
-        End Sub
-
-        Public Sub MovePrev()
-            Dim i = GetVisibleIndex(FocusedRowHandle)
-            If i > 0 Then FocusedRowHandle = _visibles(i - 1)
         End Sub
 
         ''' <summary>The columns shown, in display order (grouped columns are left out).</summary>
@@ -1036,12 +916,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return Columns.Where(Function(c) c.Visible AndAlso c.GroupIndex < 0).
                 OrderBy(Function(c) c.VisibleIndex).ThenBy(Function(c) Columns.IndexOf(c)).ToList()
         End Function
-
-        Public ReadOnly Property VisibleColumns As IList(Of GridColumn)
-            Get
-                Return ColumnasMostradas()
-            End Get
-        End Property
 
         ' ---------------------------------------------------------------- editing rows
 
@@ -1097,12 +971,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             ProgramarRefresco()
         End Sub
 
-        Public Sub DeleteSelectedRows()
-            For Each h In GetSelectedRows().Where(Function(x) x >= 0).OrderByDescending(Function(x) x).ToList()
-                DeleteRow(h)
-            Next
-        End Sub
-
         Public Overridable Function PostEditor() As Boolean
             Return True
         End Function
@@ -1117,33 +985,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overridable Sub ShowEditor()
         End Sub
 
-        Public Function UpdateCurrentRow() As Boolean
-            CloseEditor()
-            ConfirmarNuevo()
-            Return _nuevo Is Nothing
-        End Function
-
-        Public Sub CancelUpdateCurrentRow()
-            If _nuevo IsNot Nothing Then
-                Dim editable = TryCast(_nuevo, IEditableObject)
-                _nuevo = Nothing
-                If editable IsNot Nothing Then editable.CancelEdit()
-                _sucio = True
-                ProgramarRefresco()
-            End If
-        End Sub
-
         ' ---------------------------------------------------------------- selection
 
         Public Overridable Function GetSelectedRows() As Integer()
             Return If(IsValidRowHandle(FocusedRowHandle), {FocusedRowHandle}, New Integer() {})
         End Function
-
-        Public ReadOnly Property SelectedRowsCount As Integer
-            Get
-                Return GetSelectedRows().Length
-            End Get
-        End Property
 
         Public Overridable Sub SelectRow(rowHandle As Integer)
             FocusedRowHandle = rowHandle
@@ -1157,10 +1003,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Overridable Sub ClearSelection()
         End Sub
-
-        Public Function IsRowSelected(rowHandle As Integer) As Boolean
-            Return GetSelectedRows().Contains(rowHandle)
-        End Function
 
         ' ---------------------------------------------------------------- sorting and grouping
 
@@ -1186,16 +1028,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             CambioColumnas()
         End Sub
 
-        Public Sub ClearSorting()
-            For Each c As GridColumn In Columns
-                If c.GroupIndex < 0 Then
-                    c._sortOrder = ColumnSortOrder.None
-                    c.SortIndex = -1
-                End If
-            Next
-            CambioOrden()
-        End Sub
-
         Public Sub BeginSort()
             _ordenSuspendido += 1
         End Sub
@@ -1216,14 +1048,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             EndSort()
         End Sub
 
-        Public Sub BeginDataUpdate()
-            BeginSort()
-        End Sub
-
-        Public Sub EndDataUpdate()
-            EndSort()
-        End Sub
-
         Friend Sub CambioOrden()
             _sucio = True
             ProgramarRefresco()
@@ -1233,10 +1057,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overrides Sub RefreshData()
             _sucio = True
             ProgramarRefresco()
-        End Sub
-
-        Public Sub RefreshRow(rowHandle As Integer)
-            RefrescarFila(rowHandle)
         End Sub
 
         Friend Sub LimpiarTextosGrupo()
