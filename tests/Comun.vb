@@ -1,14 +1,16 @@
 Imports System.Reflection
 Imports System.Data.SqlClient
 Imports DX_AdminRelojes
+Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
 ''' Lo que comparten las pruebas: el inicio de sesión del programa, consultas directas para
-''' preparar y comprobar datos, y la respuesta a los cuadros de diálogo como lo haría el usuario.
+''' preparar y comprobar datos, y el ratón, el teclado y la respuesta a los cuadros de diálogo
+''' como los usaría el usuario.
 ''' </summary>
 Public Module Comun
 
-    ''' <summary>Crea el acceso a datos y los eventos como Sub Main e inicia sesión con la clave sembrada.</summary>
+    ''' <summary>Cada prueba empieza con su propio acceso a datos y sus eventos, e inicia sesión con la clave sembrada.</summary>
     Public Sub Ingresa(Optional Usuario As String = "ADMINISTRADOR")
         Globales.AdminNET = New DataBase_Functions.AdminNet()
         DX_AdminRelojes.Main.Eventos = New clsEventos()
@@ -104,6 +106,56 @@ Public Module Comun
         Assert.True(Boton IsNot Nothing, "no hay botón " & Texto & " en " & Ventana.Text)
         DirectCast(Boton, IButtonControl).PerformClick()
     End Sub
+
+    ''' <summary>Abre frmMain con el usuario que inició sesión, sin esperar a que se cierre.</summary>
+    Public Function AbrePrincipal() As frmMain
+        Dim Principal As New frmMain(UsuarioActivo)
+        Principal.Show()
+        Application.DoEvents()
+        Return Principal
+    End Function
+
+    ''' <summary>Un texto numérico que cambia en cada llamada, para nombres de prueba.</summary>
+    Public Function Unico() As String
+        Return (Date.Now.Ticks \ 10000 Mod 10000000).ToString()
+    End Function
+
+    ''' <summary>La celda de la cuadrícula que muestra la vista; la crea si su página aún no se ha mostrado.</summary>
+    Public Function CeldaDe(Vista As GridView, Fila As Integer, Campo As String) As DataGridViewCell
+        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
+        If Not Tabla.IsHandleCreated Then
+            Dim Creada = Tabla.Handle
+            Vista.GridControl.ForceInitialize()
+        End If
+        Dim Columna = Function() Tabla.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Tag Is Vista.Columns(Campo))
+        Espera(Function() Columna() IsNot Nothing AndAlso Tabla.RowCount > Vista.GetVisibleIndex(Fila), 3000)
+        Return Tabla(Columna().Index, Vista.GetVisibleIndex(Fila))
+    End Function
+
+    ''' <summary>Un clic (o doble clic) del ratón sobre la celda.</summary>
+    Public Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String, Optional Doble As Boolean = False)
+        Dim Celda = CeldaDe(Vista, Fila, Campo)
+        Dim Tabla = Celda.DataGridView
+        Tabla.CurrentCell = Celda
+        Dim Protegido = Function(Tipo As Type, Nombre As String) Tipo.GetMethod(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Protegido(GetType(DataGridView), "OnCellMouseClick").Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Celda.ColumnIndex, Celda.RowIndex, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
+        Protegido(GetType(Control), If(Doble, "OnDoubleClick", "OnClick")).Invoke(Tabla, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Escribe en la celda como el usuario: abre el editor, teclea y sale. Devuelve si se aceptó; si no, deshace la edición.</summary>
+    Public Function EscribeCelda(Vista As GridView, Fila As Integer, Campo As String, Texto As String) As Boolean
+        Dim Celda = CeldaDe(Vista, Fila, Campo)
+        Dim Tabla = Celda.DataGridView
+        Tabla.CurrentCell = Celda
+        Assert.True(Tabla.BeginEdit(True), "la celda " & Campo & " no se puede editar")
+        Tabla.EditingControl.Text = Texto
+        Application.DoEvents()
+        Dim Aceptado = Tabla.EndEdit()
+        If Not Aceptado Then Tabla.CancelEdit() : Tabla.EndEdit()
+        Application.DoEvents()
+        Return Aceptado
+    End Function
 
     Public Iterator Function Controles(Padre As Control) As IEnumerable(Of Control)
         For Each Hijo As Control In Padre.Controls

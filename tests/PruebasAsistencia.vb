@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DX_AdminRelojes
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -64,24 +63,6 @@ Public Class PruebasAsistencia
     ' ---------------------------------------------------------------------------------------
     ' Manejo de las ventanas como lo hace el usuario
     ' ---------------------------------------------------------------------------------------
-
-    ''' <summary>Clic del raton en una celda de la cuadricula (la fila y columna quedan enfocadas).</summary>
-    Private Shared Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String)
-        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-        ' La cuadricula de una pagina que aun no se ha mostrado se crea al abrirla.
-        If Not Tabla.IsHandleCreated Then
-            Dim Creada = Tabla.Handle
-            Vista.GridControl.ForceInitialize()
-        End If
-        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo))
-        Dim Renglon = Vista.GetVisibleIndex(Fila)
-        Tabla.CurrentCell = Tabla(Columna.Index, Renglon)
-        Dim Raton As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Columna.Index, Renglon, 5, 5, Raton)})
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tabla, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>La fila de la cuadricula cuyo campo tiene el valor dado; -1 si no esta.</summary>
     Private Shared Function FilaDe(Vista As GridView, Campo As String, Valor As Object) As Integer

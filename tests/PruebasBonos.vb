@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DX_AdminRelojes
 
@@ -246,7 +245,7 @@ Public Class PruebasBonos
             Dim Vista = Registro.GridView1
             Dim h = FilaDe(Vista, "nombrelargo", "Yolanda Prueba Registro", "Descripcion", "Productividad")
             Assert.True(h >= 0)
-            Assert.True(EditaCelda(Vista, h, "PorcBono", "60"))
+            Assert.True(EscribeCelda(Vista, h, "PorcBono", "60"))
             Assert.Equal(300D, CDec(Vista.GetRowCellValue(h, "Monto")))
             Dim Mensajes = ConDialogos(Sub() Registro.btnGuarda.PerformClick(), "OK")
             Assert.Contains("Se guardaron todos los registros correctamente", Mensajes)
@@ -287,8 +286,8 @@ Public Class PruebasBonos
             Application.DoEvents()
             Dim Vista = Registro.GridView1
             Dim h = FilaDe(Vista, "nombrelargo", "Zacarias Prueba Negativo")
-            Assert.False(EditaCelda(Vista, h, "PorcBono", "-10"))
-            Assert.Equal("No puedes establecer un porcentaje en negativo", FilaTabla(Vista, h).ErrorText)
+            Assert.False(EscribeCelda(Vista, h, "PorcBono", "-10"))
+            Assert.Equal("No puedes establecer un porcentaje en negativo", CeldaDe(Vista, h, "PorcBono").OwningRow.ErrorText)
             Vista.HideEditor()
             Assert.Equal(0D, CDec(Vista.GetRowCellValue(h, "PorcBono")))
         Finally
@@ -319,7 +318,7 @@ Public Class PruebasBonos
                                                 Pantalla = Bonos.lblStatus.Caption
                                                 Dim Vista = Bonos.GridView1
                                                 Dim h = FilaDe(Vista, "Descripcion", "Cobranza")
-                                                Assert.True(EditaCelda(Vista, h, "PorcBono", "40"))
+                                                Assert.True(EscribeCelda(Vista, h, "PorcBono", "40"))
                                                 Assert.Equal(320D, CDec(Vista.GetRowCellValue(h, "Monto")))
                                                 Bonos.btnGuarda.PerformClick()
                                             End Sub))
@@ -428,45 +427,6 @@ Public Class PruebasBonos
             If Coincide Then Return h
         Next
         Return -1
-    End Function
-
-    Private Shared Function TablaDe(Vista As GridView) As DataGridView
-        Return Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-    End Function
-
-    Private Shared Function CeldaDe(Vista As GridView, Fila As Integer, Campo As String) As DataGridViewCell
-        Application.DoEvents()
-        Dim Tabla = TablaDe(Vista)
-        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo))
-        Return Tabla(Columna.Index, Vista.GetVisibleIndex(Fila))
-    End Function
-
-    Private Shared Function FilaTabla(Vista As GridView, Fila As Integer) As DataGridViewRow
-        Return TablaDe(Vista).Rows(Vista.GetVisibleIndex(Fila))
-    End Function
-
-    ''' <summary>Clic del raton en una celda de la cuadricula.</summary>
-    Private Shared Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String)
-        Dim Celda = CeldaDe(Vista, Fila, Campo)
-        Dim Tabla = Celda.DataGridView
-        Tabla.CurrentCell = Celda
-        Dim Raton As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Celda.ColumnIndex, Celda.RowIndex, 5, 5, Raton)})
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Escribe en una celda como el usuario y sale de ella; False si la cuadricula no acepta el valor.</summary>
-    Private Shared Function EditaCelda(Vista As GridView, Fila As Integer, Campo As String, Texto As String) As Boolean
-        Dim Celda = CeldaDe(Vista, Fila, Campo)
-        Dim Tabla = Celda.DataGridView
-        Tabla.CurrentCell = Celda
-        Assert.True(Tabla.BeginEdit(True), "la celda " & Campo & " no se puede editar")
-        Tabla.EditingControl.Text = Texto
-        Application.DoEvents()
-        Dim Acepta = Tabla.EndEdit()
-        Application.DoEvents()
-        Return Acepta
     End Function
 
 End Class

@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports DX_AdminRelojes
-Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
 ''' El CURP (J02, J04): la plantilla de frmMain y el alta de empleado consultan el servicio de
@@ -12,10 +10,6 @@ Public Class PruebasCurp
     Private Const CurpRegistrado As String = "RUSL780925MGTZNC08"   ' RUIZ SÁNCHEZ LUCÍA, Guanajuato, León
     Private Const CurpAlta As String = "PEGJ850312HJCXMS09"         ' PEÑA GÓMEZ JOSÉ, Jalisco, Guadalajara
 
-    Private Shared Function Unico() As String
-        Return (Date.Now.Ticks \ 10000 Mod 10000000).ToString()
-    End Function
-
     ''' <summary>Un empleado activo del departamento 2 con el CURP partido en curpi y curpf, sin RFC.</summary>
     Private Shared Function NuevoEmpleado(Nombre As String, Curpi As String, Curpf As String) As Integer
         Sql("insert into Empleados (codigoempleado, nombre, apellidopaterno, apellidomaterno, nombrelargo, sexo, fechanacimiento, curpi, curpf, rfc, homoclave, EntidadFederativa, ClaveEmpresa, iddepartamento, idpuesto, estadoempleado) " &
@@ -24,31 +18,13 @@ Public Class PruebasCurp
         Return CInt(Sql("select idempleado from Empleados where nombre = @p0", Nombre))
     End Function
 
-    Private Shared Function AbrePrincipal() As frmMain
-        Dim Principal As New frmMain(UsuarioActivo)
-        Principal.Show()
-        Application.DoEvents()
-        Return Principal
-    End Function
-
-    ''' <summary>Escribe en la celda del empleado como el usuario: abre el editor, teclea y lo cierra.</summary>
-    Private Shared Sub EscribeCelda(Vista As GridView, IdEmpleado As Integer, Campo As String, Texto As String)
-        Dim Fila = Enumerable.Range(0, Vista.RowCount).First(Function(i) CInt(Vista.GetRowCellValue(i, "IdEmpleado")) = IdEmpleado)
-        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-        Espera(Function() Tabla.RowCount > Vista.GetVisibleIndex(Fila), 3000)
-        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo)).Index
-        Tabla.CurrentCell = Tabla(Columna, Vista.GetVisibleIndex(Fila))
-        Tabla.BeginEdit(True)
-        Tabla.EditingControl.Text = Texto
-        Tabla.EndEdit()
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Escribe el CURP en la plantilla y devuelve los mensajes mostrados.</summary>
     Private Shared Function CapturaCurp(IdEmpleado As Integer, Curp As String, ByRef Estado As String) As List(Of String)
         Dim Principal = AbrePrincipal()
         Try
-            Dim Mensajes = ConDialogos(Sub() EscribeCelda(Principal.GridView1, IdEmpleado, "CURP", Curp), "OK")
+            Dim Vista = Principal.GridView1
+            Dim Fila = Enumerable.Range(0, Vista.RowCount).First(Function(i) CInt(Vista.GetRowCellValue(i, "IdEmpleado")) = IdEmpleado)
+            Dim Mensajes = ConDialogos(Sub() EscribeCelda(Vista, Fila, "CURP", Curp), "OK")
             Estado = Principal.lblStatus.Caption
             Return Mensajes
         Finally

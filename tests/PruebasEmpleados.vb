@@ -11,10 +11,6 @@ Public Class PruebasEmpleados
 
     ' ------------------------------------------------------------------ datos y ayudas
 
-    Private Shared Function Unico() As String
-        Return (Date.Now.Ticks \ 10000 Mod 10000000).ToString()
-    End Function
-
     ''' <summary>Da de alta un empleado con todos los datos que el expediente necesita.</summary>
     Private Shared Function NuevoEmpleado(Nombre As String, Depto As Integer, Optional Empresa As String = "PELLETIA", Optional Reloj As String = "0") As Integer
         Sql("insert into Empleados (codigoempleado, nombre, apellidopaterno, apellidomaterno, nombrelargo, sexo, estadocivil, fechanacimiento, fechaalta, iddepartamento, idpuesto, sueldodiario, curpi, curpf, rfc, homoclave, EntidadFederativa, ClaveEmpresa, lugarnacimiento, numerosegurosocial, UMF, estadoempleado, tipocontrato, basecotizacionimss, tipoempleado, basepago, formapago, zonasalario, TipoRegimen, telefono, correoelectronico, codigopostal, direccion, poblacion, estado, idtipoperiodo, idturno, sUserID, cuentapagoelectronico, sucursalpagoelectronico, bancopagoelectronico, ClabeInterbancaria, nombrepadre, nombremadre, numeroafore, numerofonacot, EnviadoNominas) " &
@@ -28,72 +24,6 @@ Public Class PruebasEmpleados
             If Object.Equals(Vista.GetRowCellValue(i, Campo), Valor) Then Return i
         Next
         Return -1
-    End Function
-
-    Private Shared Function RejillaDe(Vista As GridView) As DataGridView
-        Return Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-    End Function
-
-    Private Shared Function ColumnaDe(Tabla As DataGridView, Vista As GridView, Campo As String) As Integer
-        Dim Columna = Vista.Columns(Campo)
-        Return Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Columna).Index
-    End Function
-
-    ''' <summary>Escribe en la celda como el usuario: abre el editor, teclea y lo cierra. Devuelve si se aceptó.</summary>
-    Private Shared Function EscribeCelda(Vista As GridView, Fila As Integer, Campo As String, Texto As String) As Boolean
-        Dim Tabla = RejillaDe(Vista)
-        Espera(Function() Tabla.RowCount > Vista.GetVisibleIndex(Fila), 3000)
-        Tabla.CurrentCell = Tabla(ColumnaDe(Tabla, Vista, Campo), Vista.GetVisibleIndex(Fila))
-        Tabla.BeginEdit(True)
-        Tabla.EditingControl.Text = Texto
-        Dim Aceptado = Tabla.EndEdit()
-        If Not Aceptado Then Tabla.CancelEdit() : Tabla.EndEdit()
-        Application.DoEvents()
-        Return Aceptado
-    End Function
-
-    ''' <summary>Un clic (o doble clic) del ratón sobre la celda.</summary>
-    Private Shared Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String, Optional Doble As Boolean = False)
-        Dim Tabla = RejillaDe(Vista)
-        Espera(Function() Tabla.RowCount > Vista.GetVisibleIndex(Fila), 3000)
-        Dim Columna = ColumnaDe(Tabla, Vista, Campo)
-        Dim Renglon = Vista.GetVisibleIndex(Fila)
-        Tabla.CurrentCell = Tabla(Columna, Renglon)
-        Dim Protegido = Function(Nombre As String) GetType(DataGridView).GetMethod(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance)
-        Protegido("OnCellMouseClick").Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Columna, Renglon, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
-        If Doble Then GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tabla, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Como ConDialogos, pero contesta solo los cuadros de mensaje (no la ventana modal que los muestra).</summary>
-    Private Shared Function ConMensajes(Accion As Action, ParamArray Respuestas() As String) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim Campo = Function(f As Form) f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim Atendidos As New HashSet(Of Form)
-        Dim Reloj As New Timer With {.Interval = 150}
-        AddHandler Reloj.Tick,
-            Sub()
-                Dim Caja = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Campo(f) IsNot Nothing AndAlso Not Atendidos.Contains(f))
-                If Caja Is Nothing Then Exit Sub
-                Atendidos.Add(Caja)
-                Mensajes.Add(TextoDe(Caja))
-                If Mensajes.Count <= Respuestas.Length Then Pulsa(Caja, Respuestas(Mensajes.Count - 1)) Else Caja.Close()
-            End Sub
-        Reloj.Start()
-        Try
-            Accion()
-        Finally
-            Reloj.Stop()
-            Reloj.Dispose()
-        End Try
-        Return Mensajes
-    End Function
-
-    Private Shared Function AbrePrincipal() As frmMain
-        Dim Principal As New frmMain(UsuarioActivo)
-        Principal.Show()
-        Application.DoEvents()
-        Return Principal
     End Function
 
     ' ------------------------------------------------------------------ J01 plantilla
@@ -390,7 +320,7 @@ Public Class PruebasEmpleados
             Assert.True(EscribeCelda(Vista, Fila, "TipoHorario", "Labores"))
             Assert.True(EscribeCelda(Vista, Fila, "HoraInicial", "15:00"))
             Assert.False(EscribeCelda(Vista, Fila, "HoraFinal", "07:00"))
-            Assert.Equal("La hora inicial no puede ser mayor a la hora final", RejillaDe(Vista).Rows(Vista.GetVisibleIndex(Fila)).ErrorText)
+            Assert.Equal("La hora inicial no puede ser mayor a la hora final", CeldaDe(Vista, Fila, "HoraFinal").OwningRow.ErrorText)
             Dim Mensajes = ConDialogos(Sub() Principal.BarButtonItem23.PerformClick(), "OK")
             Assert.Contains("Debes completar los datos solicitados", Mensajes)
             Principal.Close()
@@ -417,7 +347,7 @@ Public Class PruebasEmpleados
                                         Asignacion.btnNueva.PerformClick()             ' "Nueva"
                                         Asignacion.lstFrecuencia.SelectedItem = "Semanal"
                                         LlenaDias(Asignacion.AdvBandedGridView2, Dias)
-                                        Mensajes.AddRange(ConMensajes(Sub() Asignacion.btnGuardar.PerformClick(), "OK"))   ' "Guardar"
+                                        Mensajes.AddRange(ConDialogos(Sub() Asignacion.btnGuardar.PerformClick(), "OK"))   ' "Guardar"
                                         Asignacion.Close()
                                     End Sub)))
             Principal.Close()

@@ -30,44 +30,6 @@ Public Class PruebasFormularios
         Application.DoEvents()
     End Sub
 
-    Private Shared Function TablaDe(Vista As GridView) As DataGridView
-        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-        If Not Tabla.IsHandleCreated Then
-            Dim Creada = Tabla.Handle
-            Vista.GridControl.ForceInitialize()
-        End If
-        Return Tabla
-    End Function
-
-    Private Shared Function CeldaDe(Vista As GridView, Fila As Integer, Campo As String) As DataGridViewCell
-        Dim Tabla = TablaDe(Vista)
-        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo))
-        Return Tabla(Columna.Index, Vista.GetVisibleIndex(Fila))
-    End Function
-
-    ''' <summary>Clic del ratón en una celda de la cuadrícula.</summary>
-    Private Shared Sub ClicCelda(Vista As GridView, Fila As Integer, Campo As String)
-        Dim Celda = CeldaDe(Vista, Fila, Campo)
-        Dim Tabla = Celda.DataGridView
-        Tabla.CurrentCell = Celda
-        Dim Raton As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Celda.ColumnIndex, Celda.RowIndex, 5, 5, Raton)})
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Escribe en una celda con su editor, como el usuario, y sale de ella.</summary>
-    Private Shared Sub EscribeCelda(Vista As GridView, Fila As Integer, Campo As String, Texto As String)
-        Dim Celda = CeldaDe(Vista, Fila, Campo)
-        Dim Tabla = Celda.DataGridView
-        Tabla.CurrentCell = Celda
-        Assert.True(Tabla.BeginEdit(True), "la celda " & Campo & " no se puede editar")
-        Tabla.EditingControl.Text = Texto
-        Application.DoEvents()
-        Assert.True(Tabla.EndEdit(), "la celda " & Campo & " no acepta " & Texto)
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Elige en la lista de personas al empleado por su nombre.</summary>
     Private Shared Sub EligeEmpleado(Horarios As frmAdministracionHorarios, Nombre As String)
         Dim Vista = Horarios.AdvBandedGridView1
@@ -97,8 +59,8 @@ Public Class PruebasFormularios
             Dim Dias = Horarios.AdvBandedGridView2
             For Each Dia In {1, 2, 3, 4, 5}
                 Dim Fila = Enumerable.Range(0, Dias.RowCount).First(Function(i) CInt(Dias.GetRowCellValue(i, "Dia")) = Dia)
-                EscribeCelda(Dias, Fila, "HoraInicial", "07:30")
-                EscribeCelda(Dias, Fila, "HoraFinal", "16:30")
+                Assert.True(EscribeCelda(Dias, Fila, "HoraInicial", "07:30"))
+                Assert.True(EscribeCelda(Dias, Fila, "HoraFinal", "16:30"))
                 Assert.Equal(New TimeSpan(7, 30, 0), CType(Dias.GetRowCellValue(Fila, "HoraInicial"), TimeSpan))
                 Assert.Equal(9, CInt(Dias.GetRowCellValue(Fila, "HorasJornada")))
             Next
@@ -146,13 +108,13 @@ Public Class PruebasFormularios
         Principal.Show()
         Try
             Dim Vista = Principal.GridView1
-            Dim Tabla = TablaDe(Vista)
             Dim SinReloj = Enumerable.Range(0, Vista.RowCount).First(Function(h) Vista.IsDataRow(h) AndAlso CStr(Vista.GetRowCellValue(h, "ClaveReloj") & "") = "0")
             Dim ConReloj = Enumerable.Range(0, Vista.RowCount).First(Function(h) Vista.IsDataRow(h) AndAlso Val(Vista.GetRowCellValue(h, "ClaveReloj") & "") > 0)
             ' El formato que la cuadrícula aplica al pintar la celda del nombre de cada renglón.
             Dim Estilo = Function(Fila As Integer)
-                             Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns("nombre"))
-                             Dim Formato As New DataGridViewCellFormattingEventArgs(Columna.Index, Vista.GetVisibleIndex(Fila), Nothing, GetType(String), New DataGridViewCellStyle(Tabla.DefaultCellStyle))
+                             Dim Celda = CeldaDe(Vista, Fila, "nombre")
+                             Dim Tabla = Celda.DataGridView
+                             Dim Formato As New DataGridViewCellFormattingEventArgs(Celda.ColumnIndex, Celda.RowIndex, Nothing, GetType(String), New DataGridViewCellStyle(Tabla.DefaultCellStyle))
                              GetType(DataGridView).GetMethod("OnCellFormatting", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tabla, {Formato})
                              Return Formato.CellStyle
                          End Function

@@ -87,16 +87,6 @@ Public Class PruebasRelojes
         Throw New Exception("falló dentro de la ventana", Primero)
     End Sub
 
-    ''' <summary>Hace clic en la celda del campo en el renglón indicado, como el ratón sobre la rejilla.</summary>
-    Private Shared Sub ClicCelda(Vista As DevExpress.XtraGrid.Views.Grid.GridView, Fila As Integer, Campo As String)
-        Vista.FocusedRowHandle = Fila
-        Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()
-        Espera(Function() Tabla.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.Tag Is Vista.Columns(Campo)) AndAlso Tabla.RowCount > Vista.GetVisibleIndex(Fila))
-        Dim Columna = Tabla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is Vista.Columns(Campo))
-        Dim Metodo = GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Metodo.Invoke(Tabla, New Object() {New DataGridViewCellMouseEventArgs(Columna.Index, Vista.GetVisibleIndex(Fila), 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
-    End Sub
-
     Private Shared Sub DobleClic(Vista As DevExpress.XtraGrid.Views.Grid.GridView, Fila As Integer)
         Vista.FocusedRowHandle = Fila
         Dim Tabla = Controles(Vista.GridControl).OfType(Of DataGridView)().First()

@@ -3,13 +3,6 @@ Imports DX_AdminRelojes
 ''' <summary>El tablero de indicadores (J51) y el estilo visual (J54) de frmMain.</summary>
 Public Class PruebasTablero
 
-    Private Shared Function AbrePrincipal() As frmMain
-        Dim Principal As New frmMain(UsuarioActivo)
-        Principal.Show()
-        Application.DoEvents()
-        Return Principal
-    End Function
-
     <Fact>
     Public Sub ElTableroMuestraLaPlantillaActivaPorDepartamento()
         Comun.Ingresa()
