@@ -10,6 +10,8 @@ Public Module Programa
     Public Sub Main(ByVal Argumentos As String())
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
+        ' Como en Windows: un error en el evento de una ventana se muestra y el programa sigue.
+        AddHandler Application.ThreadException, Sub(s, e) XtraMessageBox.Show(e.Exception.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Using Acceso As New frmLogin()
             If Acceso.ShowDialog() <> DialogResult.OK Then Exit Sub

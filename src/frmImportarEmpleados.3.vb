@@ -56,6 +56,16 @@ Partial Public Class frmImportarEmpleados
         Dim ZonaSalario As String = AdvBandedGridView1.GetRowCellValue(RowHandle, "ZonaSalario")
         Dim BancoPagoElectronico As String = AdvBandedGridView1.GetRowCellValue(RowHandle, "BancoPagoElectronico")
         Dim SucursalPagoElectronico As String = AdvBandedGridView1.GetRowCellValue(RowHandle, "SucursalPagoElectronico")
+        ' CInt throws on text that is not a whole number in Integer range. That exception becomes
+        ' the validation message.
+        Dim Prueba As Integer
+        Try
+            Prueba = CInt(CodigoEmpleado)
+        Catch ex As Exception
+            resultado = False
+            Valida(RowHandle, "La clave del empleado es incorrecta", False)
+            GoTo Salir
+        End Try
         ' The code is compared as an integer, so "007" and "7" are the same employee. The row
         ' counts as new only when no employee already has that number. The result only picks which
         ' duplicate-CURP message is shown.
@@ -198,16 +208,6 @@ Partial Public Class frmImportarEmpleados
                 GoTo Salir
             End If
         End If
-        ' CInt throws on text that is not a whole number in Integer range. That exception becomes
-        ' the validation message.
-        Dim Prueba As Integer
-        Try
-            Prueba = CInt(CodigoEmpleado)
-        Catch ex As Exception
-            resultado = False
-            Valida(RowHandle, "La clave del empleado es incorrecta", False)
-            GoTo Salir
-        End Try
         ' This repeats the hire-date check so it also applies to rows filled from the CURP, which
         ' skip the one in the manual branch.
         If FechaAlta = FechaAltaPredeterminada Then

@@ -365,6 +365,7 @@ Partial Class frmMain
         'btnGuardarHorario
         '
         Me.btnGuardarHorario.Caption = "Guardar"
+        Me.btnGuardarHorario.Enabled = False
         Me.btnGuardarHorario.Id = 24
         Me.btnGuardarHorario.ImageOptions.Image = CType(resources.GetObject("btnGuardarHorario.ImageOptions.Image"), System.Drawing.Image)
         Me.btnGuardarHorario.ImageOptions.LargeImage = CType(resources.GetObject("btnGuardarHorario.ImageOptions.LargeImage"), System.Drawing.Image)
@@ -756,6 +757,7 @@ Partial Class frmMain
         '
         Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem3)
         Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem13)
+        Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem5)
         Me.RibbonPageGroup7.Name = "RibbonPageGroup7"
         Me.RibbonPageGroup7.Text = "Acciones"
         '

@@ -434,8 +434,7 @@ Partial Public Class frmMain
             Puestos As p On e.idpuesto = p.idpuesto Where estadoempleado <>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.idempleado in (select X.idempleado from Empleados X inner join usuarios u on X.idempleado=u.idempleado where usuario=@Usuario)
                                  Or Departamentos.IdGerenteZona In (Select X.idempleado From Empleados X inner Join usuarios u on X.idempleado=u.idempleado Where usuario =@Usuario))", cnAdmin)
             da.SelectCommand.Parameters.AddWithValue("@Usuario", CStr(UsuarioActivo) & "")
-            ' The table is not cleared first, so these rows are added to or merged with any
-            ' already loaded.
+            Me.AdminNETDataSet.Plantilla.Clear()
             da.Fill(Me.AdminNETDataSet.Plantilla)
         Else
             Me.PlantillaTableAdapter1.Fill(Me.AdminNETDataSet.Plantilla)

@@ -408,7 +408,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
             ' The grid is detached and attached again so it rebuilds from the binding source after
             ' the user form saved changes.
             GridControl5.DataSource = Nothing
-            Me.UsuariosPerfilesTableAdapter.GetData()
+            Me.UsuariosPerfilesTableAdapter.Fill(Me.AdminNETDataSet.UsuariosPerfiles)
             GridControl5.DataSource = UsuariosPerfilesBindingSource
             GridControl5.RefreshDataSource()
         End If
@@ -424,7 +424,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
 
         If usuarios.DialogResult = Windows.Forms.DialogResult.OK Then
             GridControl5.DataSource = Nothing
-            Me.UsuariosPerfilesTableAdapter.GetData()
+            Me.UsuariosPerfilesTableAdapter.Fill(Me.AdminNETDataSet.UsuariosPerfiles)
             GridControl5.DataSource = UsuariosPerfilesBindingSource
             GridControl5.RefreshDataSource()
         End If

@@ -96,7 +96,8 @@ Public Class PruebasCurp
         Comun.Ingresa()
         Dim Principal = AbrePrincipal()
         Try
-            Principal.BarButtonItem5.PerformClick()            ' Adicionales › Abrir expediente
+            Assert.Same(Principal.RibbonPage1, Principal.RibbonControl.SelectedPage)
+            Principal.RibbonPageGroup7.ItemLinks.Single(Function(l) l.Item Is Principal.BarButtonItem5).Elemento.PerformClick() ' Plantilla › Acciones › Abrir expediente
             Dim Alta = ExpedienteEmpleado
             Assert.NotNull(Alta)
             Assert.Equal("Alta de empleado", Alta.Text)

@@ -50,6 +50,11 @@ Public Class PruebasEmpleados
             Espera(Function() FilaDe(Principal.GridView1, "idempleado", IdPropio) < 0, 2000)
             Assert.Equal(-1, FilaDe(Principal.GridView1, "idempleado", IdPropio))
             Assert.True(FilaDe(Principal.GridView1, "idempleado", 14) >= 0)
+
+            Principal.BarCheckItem1.Checked = False            ' todos los estados: vuelve la baja
+            Assert.True(Espera(Function() FilaDe(Principal.GridView1, "idempleado", IdPropio) >= 0, 2000))
+            Principal.BarButtonItem1.PerformClick()            ' "Actualizar" lista solo los activos
+            Assert.Equal(-1, FilaDe(Principal.GridView1, "idempleado", IdPropio))
             Principal.Close()
         End Using
     End Sub
@@ -84,8 +89,8 @@ Public Class PruebasEmpleados
 
     ' ------------------------------------------------------------------ J03 y J05 expediente
 
-    Private Shared Function AbreExpedienteAlta(Principal As frmMain, IdEmpleado As Integer) As frmEmpleadosAlta
-        Principal.BarButtonItem1.PerformClick()                ' "Actualizar"
+    Private Shared Function AbreExpedienteAlta(Principal As frmMain, IdEmpleado As Integer, Optional Actualiza As Boolean = True) As frmEmpleadosAlta
+        If Actualiza Then Principal.BarButtonItem1.PerformClick() ' "Actualizar"
         Dim Fila = FilaDe(Principal.GridView1, "idempleado", IdEmpleado)
         Assert.True(Fila >= 0)
         ClicCelda(Principal.GridView1, Fila, "nombre", Doble:=True)
@@ -146,7 +151,7 @@ Public Class PruebasEmpleados
             ' Sin "Solo activos" la plantilla del gerente muestra también las bajas.
             Principal.BarCheckItem1.Checked = True
             Principal.BarCheckItem1.Checked = False
-            Expediente = AbreExpedienteAlta(Principal, IdEmpleado)
+            Expediente = AbreExpedienteAlta(Principal, IdEmpleado, Actualiza:=False)
             Assert.False(Expediente.btnBaja.Enabled)
             Assert.True(Expediente.btnReingresar.Enabled)
             Expediente.btnReingresar.PerformClick()            ' "Reingresar"
@@ -247,9 +252,8 @@ Public Class PruebasEmpleados
         Comun.Ingresa()
         Dim Nombre = "DEPTO " & Unico()
         Using Principal = AbrePrincipal()
-            ' Al dejar la plantilla el programa pregunta por los horarios (su "Guardar" nace activo).
-            Dim Pregunta = ConDialogos(Sub() Principal.RibbonControl.SelectedPage = Principal.RibbonPage2, "No")
-            Assert.Equal({"¿Guardar cambios al listado de horarios?"}, Pregunta)
+            ' Sin horarios editados, dejar la plantilla no pregunta nada.
+            Assert.Empty(ConDialogos(Sub() Principal.RibbonControl.SelectedPage = Principal.RibbonPage2))
             Principal.btnNuevoDepto.PerformClick()            ' "Nuevo departamento"
             Dim Vista = Principal.viewDepartamentos
             Dim Fila = Vista.FocusedRowHandle
@@ -303,8 +307,9 @@ Public Class PruebasEmpleados
             Assert.True(FilaDe(Vista, "CodigoHorario", Codigo) >= 0)
             Principal.Close()
         End Using
-        Dim Horario = Tabla("select TipoHorario, Descripcion from HorariosListado where CodigoHorario = @p0", Codigo)
+        Dim Horario = Tabla("select TipoHorario, Descripcion, TiempoTotal from HorariosListado where CodigoHorario = @p0", Codigo)
         Assert.Equal(1, Horario.Rows.Count)
+        Assert.Equal(13 * 60 + 59 - (6 * 60 + Minuto), CInt(Horario.Rows(0)("TiempoTotal")))
         Assert.Equal(1, CInt(Horario.Rows(0)("TipoHorario")))
         Assert.Equal("Horario laboral de " & Inicio & " a 13:59", Horario.Rows(0)("Descripcion").ToString())
     End Sub

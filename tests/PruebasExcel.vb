@@ -8,24 +8,10 @@ Imports NPOI.SS.UserModel
 ''' </summary>
 Public Class PruebasExcel
 
-    ''' <summary>Carpeta propia de las pruebas, con un "xdg-open" que anota lo que el programa abre.</summary>
-    Friend Shared ReadOnly Carpeta As String = PreparaCarpeta()
-    Friend Shared ReadOnly Abiertos As String = Path.Combine(Carpeta, "abiertos.txt")
-
-    Public Sub New()
-        ' El abridor debe estar en el PATH antes de que el programa abra algo por primera vez.
-        Assert.True(Directory.Exists(Carpeta))
-    End Sub
-
-    Private Shared Function PreparaCarpeta() As String
-        Dim c = Path.Combine(Path.GetTempPath(), "PruebasExcel_" & Process.GetCurrentProcess().Id)
-        Directory.CreateDirectory(c)
-        Dim Abridor = Path.Combine(c, "xdg-open")
-        File.WriteAllText(Abridor, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Path.Combine(c, "abiertos.txt") & """" & vbLf)
-        Process.Start("chmod", "+x """ & Abridor & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", c & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Return c
-    End Function
+    ''' <summary>Carpeta propia de las pruebas.</summary>
+    Friend Shared ReadOnly Carpeta As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "PruebasExcel_" & Process.GetCurrentProcess().Id)).FullName
+    ''' <summary>Lo que el programa abrió, según la bitácora del abridor (stubs/xdg-open) en salida/.</summary>
+    Friend Shared ReadOnly Abiertos As String = Path.GetFullPath(Path.Combine(System.Windows.Forms.Application.StartupPath, "..", "abiertos.log"))
 
     ''' <summary>
     ''' Llena un formato descargado: cada fila pone sus valores bajo el encabezado del mismo nombre
@@ -206,15 +192,15 @@ Public Class PruebasExcel
 
 
     <Fact>
-    Public Sub ImportarEmpleadosRechazaUnCURPYaRegistrado()
+    Public Sub ImportarEmpleadosRechazaUnCURPYaRegistradoYUnaClaveNoNumerica()
         Comun.Ingresa()
         Falla = Nothing
         Dim Registrado = CStr(Sql("select curpi + SUBSTRING(CONVERT(varchar, fechanacimiento, 112), 3, 6) + curpf from Empleados where idempleado = 36"))
         Dim Principal = AbrePrincipal()
         Try
             Dim Archivo = DescargaFormato(Principal.btnDescargaLayoutEmpleados, "LayoutEmpleados")
-            Llena(Archivo, FilaEmpleado("9103", Registrado, "Casimiro"))
-            Dim Observacion As String = Nothing
+            Llena(Archivo, FilaEmpleado("9103", Registrado, "Casimiro"), FilaEmpleado("A12", "IMPC900305HGTMRN03", "Damian"))
+            Dim Observacion As String = Nothing, ObservacionClave As String = Nothing
             Dim Importar As Boolean = True
             ConDialogos(Sub() Principal.btnCargaEmpleados.PerformClick(),
                         EligeArchivo(Archivo),
@@ -222,11 +208,13 @@ Public Class PruebasExcel
                         PulsaYLuego("OK", Sub()
                                               Dim Importacion = Application.OpenForms.OfType(Of frmImportarEmpleados)().Single()
                                               Observacion = CStr(Importacion.AdvBandedGridView1.GetRowCellValue(0, "Observaciones"))
+                                              ObservacionClave = CStr(Importacion.AdvBandedGridView1.GetRowCellValue(1, "Observaciones"))
                                               Importar = Importacion.btnImportar.Enabled
                                               Importacion.Close()
                                           End Sub))
             Assert.Null(Falla)
             Assert.Equal("El CURP ya se encuentra registrado", Observacion)
+            Assert.Equal("La clave del empleado es incorrecta", ObservacionClave)
             Assert.False(Importar)
             Assert.Equal(0, CInt(Sql("select count(*) from Empleados where codigoempleado = '9103'")))
         Finally
@@ -309,15 +297,14 @@ Public Class PruebasExcel
     <Fact>
     Public Sub DescargarBonosEscribeUnRenglonPorEmpleadoConCadaBono()
         Comun.Ingresa()
-        Dim Libros = Path.Combine(Carpeta, "bonos")
-        Directory.CreateDirectory(Libros)
-        Environment.SetEnvironmentVariable("EXCEL_LIBROS", Libros)
+        Dim Libros = Directory.CreateDirectory(Environment.GetEnvironmentVariable("EXCEL_LIBROS")).FullName
+        Dim Antes = Directory.GetFiles(Libros, "*.xlsx")
         Dim Principal = AbrePrincipal()
         Try
             Dim Periodos = AbrePeriodos(Principal)
             Assert.True(Periodos.btnDescargaBonos.Enabled)
             Periodos.btnDescargaBonos.PerformClick()
-            Dim Hoja = LeeHoja(LibroAbierto(Libros, New String() {}))
+            Dim Hoja = LeeHoja(LibroAbierto(Libros, Antes))
             Assert.Equal("Periodo: Noviembre de 2030", Hoja(2)(0))
             Dim Encabezados = Hoja(4)
             Assert.Equal({"Asistencia", "Cobranza", "Otros", "Productividad", "Puntualidad", "Bono a entregar", "Comentarios"}, Encabezados.Skip(7).ToArray())
@@ -330,7 +317,6 @@ Public Class PruebasExcel
             Assert.Equal("Puntualidad: Dos retardos", Renglon(Array.IndexOf(Encabezados, "Comentarios")))
             Assert.Equal(6, Hoja.Count)
         Finally
-            Environment.SetEnvironmentVariable("EXCEL_LIBROS", Nothing)
             FPeriodos?.Close()
             Principal.Close()
         End Try
@@ -339,14 +325,13 @@ Public Class PruebasExcel
     <Fact>
     Public Sub DescargarHorasExtraPoneLasHorasDeCadaDiaDelMes()
         Comun.Ingresa()
-        Dim Libros = Path.Combine(Carpeta, "horas")
-        Directory.CreateDirectory(Libros)
-        Environment.SetEnvironmentVariable("EXCEL_LIBROS", Libros)
+        Dim Libros = Directory.CreateDirectory(Environment.GetEnvironmentVariable("EXCEL_LIBROS")).FullName
+        Dim Antes = Directory.GetFiles(Libros, "*.xlsx")
         Dim Principal = AbrePrincipal()
         Try
             Dim Periodos = AbrePeriodos(Principal)
             Periodos.btnDescargaHoras.PerformClick()
-            Dim Hoja = LeeHoja(LibroAbierto(Libros, New String() {}))
+            Dim Hoja = LeeHoja(LibroAbierto(Libros, Antes))
             Assert.Equal("Horas extra del 01/11/2030 al 30/11/2030", Hoja(2)(0))
             Assert.Equal("Total horas", Hoja(4)(6 + 30))
             Dim Renglon = Hoja.Skip(5).Single(Function(r) r.Length > 3 AndAlso r(3) = "Pedro Martínez Soto")
@@ -355,7 +340,6 @@ Public Class PruebasExcel
             Assert.Equal("0", Renglon(6 + 15))
             Assert.Equal("5", Renglon(6 + 30))
         Finally
-            Environment.SetEnvironmentVariable("EXCEL_LIBROS", Nothing)
             FPeriodos?.Close()
             Principal.Close()
         End Try

@@ -412,9 +412,14 @@ Public Class PruebasVacaciones
         Dim Usuario = "U" & Nombre.Split(" "c)(1)
         Dim Avisos As New List(Of String)
 
-        EnUsuarios(Sub(p) p.RecentPinItem1.PerformClick(), LlenaNuevo(Nombre & " Prueba", Usuario, "clave9", "clave9", Avisos))
+        Dim Listado As Boolean
+        EnUsuarios(Sub(p)
+                       p.RecentPinItem1.PerformClick()
+                       Listado = Enumerable.Range(0, p.GridView4.RowCount).Any(Function(h) Object.Equals(p.GridView4.GetRowCellValue(h, "Usuario"), Usuario))
+                   End Sub, LlenaNuevo(Nombre & " Prueba", Usuario, "clave9", "clave9", Avisos))
 
         Assert.Empty(Avisos)
+        Assert.True(Listado)
         Dim Fila = Tabla("select Perfil, Estatus from Usuarios where Usuario = @p0", Usuario)
         Assert.Equal(4, CInt(Fila.Rows(0)("Perfil")))
         Assert.Equal(1, CInt(Fila.Rows(0)("Estatus")))
@@ -493,10 +498,15 @@ Public Class PruebasVacaciones
         Dim Usuario = NuevoUsuario("Baja")
         Dim Avisos As New List(Of String)
 
-        EnUsuarios(Sub(p) ClicUsuario(p, Usuario),
+        Dim Listado As Boolean = True
+        EnUsuarios(Sub(p)
+                       ClicUsuario(p, Usuario)
+                       Listado = Enumerable.Range(0, p.GridView4.RowCount).Any(Function(h) Object.Equals(p.GridView4.GetRowCellValue(h, "Usuario"), Usuario))
+                   End Sub,
                    New Action(Of Form)(Sub(f) Avisos.AddRange(ConDialogos(Sub() DirectCast(f, frmUsuarios).btnEliminar.PerformClick(), "Yes"))))
 
         Assert.Equal({"El usuario sera eliminado de la base de datos ,¿Continuar?"}, Avisos)
+        Assert.False(Listado)
         Assert.Equal(0, CInt(Sql("select count(*) from Usuarios where Usuario = @p0", Usuario)))
     End Sub
 
