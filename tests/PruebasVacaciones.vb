@@ -140,7 +140,7 @@ Public Class PruebasVacaciones
         Dim Periodo = NuevoPeriodo(Id, 2, Date.Today.AddYears(-1).AddDays(-10), 14, 1)
         Sql("insert into ControlVacacionesDias (IdPeriodo, FechaInicial, FechaFinal, DiasVacaciones, DiasDescanso) values (@p0, @p1, @p2, 3, 0)", Periodo, Date.Today.AddDays(-40), Date.Today.AddDays(-38))
 
-        Dim Detalle As String = Nothing, Saldo As Object = Nothing, Filas As Integer
+        Dim Detalle As String = Nothing, Saldo As Object = Nothing, Filas As Integer, Dias As Object = Nothing
         EnVacaciones(
             Sub(f)
                 Dim Personas = De(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "AdvBandedGridView1")
@@ -149,11 +149,16 @@ Public Class PruebasVacaciones
                 Detalle = String.Join("|", {"txtNombre", "txtPuesto", "txtAntiguedad"}.Select(Function(n) De(Of Control)(f, n).Text))
                 Filas = Periodos.RowCount
                 Saldo = Periodos.GetRowCellValue(0, "SaldoDias")
+                ' Clic en el "+" del periodo: sus días programados quedan debajo.
+                Dim Renglon = TablaDe(Periodos).GetRowDisplayRectangle(0, False)
+                Llama(TablaDe(Periodos), GetType(Control), "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, Renglon.Top + 5, 0))
+                Dias = DirectCast(Periodos.GetDetailView(0, 0), DevExpress.XtraGrid.Views.Grid.GridView).GetRowCellValue(0, "DiasVacaciones")
                 De(Of DevExpress.XtraBars.BarButtonItem)(f, "BarButtonItem3").PerformClick()
             End Sub)
         Assert.Equal(Nombre & " Prueba|Cobrador|2 Años", Detalle)
         Assert.Equal(1, Filas)
         Assert.Equal(11, CInt(Saldo))
+        Assert.Equal(3, CInt(Dias))
     End Sub
 
     ' ---------------------------------------------------------------------------------------

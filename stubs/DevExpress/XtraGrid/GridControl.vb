@@ -82,7 +82,7 @@ Namespace DevExpress.XtraGrid
         Private _dataSource As Object
         Private _dataMember As String = ""
         Private _mainView As BaseView
-        Private ReadOnly _plantillas As New Dictionary(Of GridLevelNode, GridView)
+        Private ReadOnly _plantillas As New Dictionary(Of String, GridView)
         Private _maestro As GridView
         Private _filaMaestra As Integer = InvalidRowHandle
         Private _relacionMaestra As Integer = -1
@@ -208,22 +208,30 @@ Namespace DevExpress.XtraGrid
 
         ' ------------------------------------------------------------ master-detail
 
+        ''' <summary>The detail levels: the level nodes; without any (and not ShowOnlyPredefinedDetails), one per list field of the main view's rows.</summary>
+        Private Function Niveles() As IList(Of GridLevelNode)
+            Dim vista = TryCast(_mainView, ColumnView)
+            If LevelTree.Nodes.Count > 0 OrElse ShowOnlyPredefinedDetails OrElse vista Is Nothing Then Return LevelTree.Nodes
+            Return vista.CamposLista().Select(Function(campo) New GridLevelNode With {.RelationName = campo}).ToList()
+        End Function
+
         Friend Function EsMaestro(vista As GridView) As Boolean
-            Return vista Is _mainView AndAlso LevelTree.Nodes.Count > 0
+            Return vista Is _mainView AndAlso Niveles().Count > 0
         End Function
 
         ''' <summary>Shows the first detail level that the master row has, under the main table.</summary>
         Friend Function MostrarDetalle(maestro As GridView, rowHandle As Integer) As Boolean
             If Not EsMaestro(maestro) Then Return False
-            For i As Integer = 0 To LevelTree.Nodes.Count - 1
-                Dim nodo = LevelTree.Nodes(i)
+            Dim niveles = Me.Niveles()
+            For i As Integer = 0 To niveles.Count - 1
+                Dim nodo = niveles(i)
                 Dim lista = maestro.ListaHija(rowHandle, nodo.RelationName)
                 If lista Is Nothing Then Continue For
                 If lista.Count = 0 AndAlso Not maestro.OptionsDetail.AllowExpandEmptyDetails Then Return False
                 Dim plantilla = TryCast(nodo.LevelTemplate, GridView)
-                If plantilla Is Nothing AndAlso Not _plantillas.TryGetValue(nodo, plantilla) Then
+                If plantilla Is Nothing AndAlso Not _plantillas.TryGetValue(nodo.RelationName, plantilla) Then
                     plantilla = New GridView()
-                    _plantillas(nodo) = plantilla
+                    _plantillas(nodo.RelationName) = plantilla
                 End If
                 plantilla._grid = Me
                 plantilla.ParentView = maestro
@@ -232,7 +240,8 @@ Namespace DevExpress.XtraGrid
                 _filaMaestra = rowHandle
                 _relacionMaestra = i
                 _vistaDetalle = plantilla
-                _detalle.Height = Math.Max(80, Math.Min(If(maestro.DetailHeight > 0, maestro.DetailHeight, 180), Height \ 2))
+                ' Right under the master rows when they leave room, else in the lower part.
+                _detalle.Height = Math.Max(Height - _principal.AltoContenido() - _divisor.Height, Math.Max(80, Math.Min(If(maestro.DetailHeight > 0, maestro.DetailHeight, 180), Height \ 2)))
                 _detalle.Visible = True
                 _divisor.Visible = True
                 plantilla.Conectar(_detalle)

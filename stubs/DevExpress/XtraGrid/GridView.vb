@@ -33,6 +33,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
             Vista?.SincronizarFoco()
         End Sub
+
+        ''' <summary>Mono raises CellMouseClick for cells only; a row header's click reaches the view as .NET's (column -1) does.</summary>
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            Dim hit = HitTest(e.X, e.Y)
+            If hit.Type = DataGridViewHitTestType.RowHeader Then Vista?.AlClicCelda(New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+        End Sub
     End Class
 
     ''' <summary>A text cell whose edited text is handed to the view as typed; the view converts it to the field's type.</summary>
@@ -234,6 +241,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                           Me.Grid.ElevarMouseUp(e)
                                       End Sub
         End Sub
+
+        ''' <summary>The height that shows the caption, the column headers, every row and the footer.</summary>
+        Friend Function AltoContenido() As Integer
+            Dim alto = Tabla.Rows.GetRowsHeight(DataGridViewElementStates.Visible) + SystemInformation.HorizontalScrollBarHeight
+            If Tabla.ColumnHeadersVisible Then alto += Tabla.ColumnHeadersHeight
+            If Titulo.Visible Then alto += Titulo.Height
+            If Pie.Visible Then alto += Pie.Height
+            Return alto
+        End Function
 
         Friend Sub MostrarError(texto As String)
             If String.IsNullOrEmpty(texto) OrElse Tabla.CurrentCell Is Nothing Then Return

@@ -363,6 +363,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetType(IEnumerable).IsAssignableFrom(pd.PropertyType) AndAlso pd.PropertyType IsNot GetType(String) AndAlso pd.PropertyType IsNot GetType(Byte())
         End Function
 
+        ''' <summary>The list-typed fields of the bound rows.</summary>
+        Friend Function CamposLista() As IEnumerable(Of String)
+            Return _propsOrden.Where(AddressOf EsCampoLista).Select(Function(pd) pd.Name)
+        End Function
+
         ''' <summary>Creates one visible column per field of the bound list.</summary>
         Public Sub PopulateColumns()
             Columns.Clear()
