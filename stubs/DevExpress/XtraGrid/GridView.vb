@@ -405,7 +405,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim dc As DataGridViewColumn = CrearColumnaTabla(c)
                 dc.Tag = c
                 dc.Name = If(String.IsNullOrEmpty(c.Name), "col" & c.FieldName, c.Name)
-                dc.HeaderText = If(c.OptionsColumn.ShowCaption, TextoEncabezado(c, bandas), "")
+                dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetCaption(), "")
                 dc.SortMode = DataGridViewColumnSortMode.Programmatic
                 dc.ReadOnly = Not EsEditable(c)
                 dc.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, c.Width))
@@ -420,10 +420,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
             t.RowHeadersVisible = OptionsView.ShowIndicator
             t.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
-            t.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+            t.ColumnHeadersHeightSizeMode = If(bandas, DataGridViewColumnHeadersHeightSizeMode.EnableResizing, DataGridViewColumnHeadersHeightSizeMode.AutoSize)
             t.ColumnHeadersDefaultCellStyle.WrapMode = DataGridViewTriState.True
             t.MultiSelect = OptionsSelection.MultiSelect
-            t.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            ' Banded columns keep their widths; the table scrolls sideways.
+            t.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth AndAlso Not bandas, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             If RowHeight > 0 Then t.RowTemplate.Height = RowHeight
             Dim horizontales As Boolean = OptionsView.ShowHorizontalLines <> DefaultBoolean.False
             Dim verticales As Boolean = OptionsView.ShowVerticalLines <> DefaultBoolean.False
@@ -432,6 +433,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                 If(verticales, DataGridViewCellBorderStyle.SingleVertical, DataGridViewCellBorderStyle.None)))
             Dim encabezado As Font = Fuente(t.Font, Appearance.HeaderPanel)
             If encabezado IsNot Nothing Then t.ColumnHeadersDefaultCellStyle.Font = encabezado
+            If bandas Then t.ColumnHeadersHeight = 2 * (If(encabezado, t.Font).Height + 12)
             Dim foco = Appearance.FocusedRow
             If foco.BackColor <> Color.Empty Then t.DefaultCellStyle.SelectionBackColor = foco.BackColor
         End Sub
@@ -440,8 +442,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return False
         End Function
 
-        Friend Overridable Function TextoEncabezado(c As GridColumn, bandas As Boolean) As String
-            Return c.GetCaption()
+        Friend Overridable Function TextoBanda(c As GridColumn) As String
+            Return ""
         End Function
 
         Private Function CrearColumnaTabla(c As GridColumn) As DataGridViewColumn
@@ -637,6 +639,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Friend Sub AlPintarCelda(e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso MostrarBandas() Then PintarBanda(e)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim h = GetVisibleRowHandle(e.RowIndex)
             If h >= 0 OrElse h = GridControl.InvalidRowHandle Then Return
@@ -645,6 +648,38 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 e.Graphics.FillRectangle(fondo, e.CellBounds)
             End Using
             e.Graphics.DrawLine(SystemPens.ControlDark, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right, e.CellBounds.Bottom - 1)
+            e.Handled = True
+        End Sub
+
+        ''' <summary>A column header under bands: the column's caption below, its band's caption across the top of all the band's columns.</summary>
+        Private Sub PintarBanda(e As DataGridViewCellPaintingEventArgs)
+            Dim t = Tabla
+            Dim texto = TextoBanda(ColumnaDe(e.ColumnIndex))
+            Dim izquierda = e.CellBounds.Left, derecha = e.CellBounds.Right, alto = e.CellBounds.Height \ 2
+            Dim i = e.ColumnIndex - 1
+            While i >= 0 AndAlso TextoBanda(ColumnaDe(i)) = texto
+                izquierda -= t.Columns(i).Width
+                i -= 1
+            End While
+            i = e.ColumnIndex + 1
+            While i < t.ColumnCount AndAlso TextoBanda(ColumnaDe(i)) = texto
+                derecha += t.Columns(i).Width
+                i += 1
+            End While
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim posicion = If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter, TextFormatFlags.HorizontalCenter, If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight, TextFormatFlags.Right, TextFormatFlags.Left))
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(e.Value), e.CellStyle.Font, New Rectangle(e.CellBounds.Left + 2, e.CellBounds.Top + alto, e.CellBounds.Width - 4, e.CellBounds.Height - alto),
+                                  e.CellStyle.ForeColor, posicion Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            Dim franja As New Rectangle(e.CellBounds.Left, e.CellBounds.Top, e.CellBounds.Width - If(derecha = e.CellBounds.Right, 1, 0), alto - 1)
+            Using fondo As New SolidBrush(e.CellStyle.BackColor)
+                e.Graphics.FillRectangle(fondo, franja)
+            End Using
+            e.Graphics.DrawLine(SystemPens.ControlDark, e.CellBounds.Left, e.CellBounds.Top + alto - 1, e.CellBounds.Right, e.CellBounds.Top + alto - 1)
+            Dim recorte = e.Graphics.Clip
+            e.Graphics.SetClip(franja)
+            TextRenderer.DrawText(e.Graphics, texto, If(Fuente(e.CellStyle.Font, Appearance.BandPanel), e.CellStyle.Font), New Rectangle(izquierda, e.CellBounds.Top, derecha - izquierda, alto),
+                                  e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            e.Graphics.Clip = recorte
             e.Handled = True
         End Sub
 

@@ -163,16 +163,15 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             Return OptionsView.ShowBands AndAlso Bands.Count > 0
         End Function
 
-        Friend Overrides Function TextoEncabezado(c As GridColumn, bandas As Boolean) As String
-            Dim bc = TryCast(c, BandedGridColumn)
-            If Not bandas OrElse bc Is Nothing OrElse bc.OwnerBand Is Nothing OrElse bc.OwnerBand.Caption = "" Then Return c.GetCaption()
+        ''' <summary>The caption of the column's band, after its parent bands' ("" for none).</summary>
+        Friend Overrides Function TextoBanda(c As GridColumn) As String
             Dim ruta As New List(Of String)
-            Dim b = bc.OwnerBand
+            Dim b = TryCast(c, BandedGridColumn)?.OwnerBand
             While b IsNot Nothing
                 If b.Caption <> "" Then ruta.Insert(0, b.Caption)
                 b = b.ParentBand
             End While
-            Return String.Join(" / ", ruta) & Environment.NewLine & c.GetCaption()
+            Return String.Join(" / ", ruta)
         End Function
     End Class
 
