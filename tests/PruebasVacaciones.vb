@@ -179,7 +179,8 @@ Public Class PruebasVacaciones
                 ConDialogos(Sub() DobleClicFila(Periodos, Fila(Periodos, "IdPeriodo", Periodo)),
                             New Action(Of Form)(Sub(a)
                                                     Dim Adm = DirectCast(a, frmAdministracionVacaciones)
-                                                    EligeFecha(Adm.datInicial, Lunes)
+                                                    ' La fecha final que trae el formulario es anterior al inicio: se cierra su aviso.
+                                                    ConDialogos(Sub() EligeFecha(Adm.datInicial, Lunes))
                                                     EligeFecha(Adm.datFinal, Lunes.AddDays(4))
                                                     ConDialogos(Sub() Adm.btnAgregar.PerformClick(), Acepta(Textos))
                                                     Restantes = Adm.txtDiasSaldo.Text
@@ -263,7 +264,7 @@ Public Class PruebasVacaciones
 
         EnPeriodo(Nombre, Periodo,
             Sub(Adm)
-                EligeFecha(Adm.datInicial, Lunes)
+                ConDialogos(Sub() EligeFecha(Adm.datInicial, Lunes))
                 ConDialogos(Sub() EligeFecha(Adm.datFinal, Lunes.AddDays(4)), Acepta(Textos))
                 Agregar = Adm.btnAgregar.Enabled
             End Sub)

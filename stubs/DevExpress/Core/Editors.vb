@@ -106,11 +106,21 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Enter Then TomarTexto()
             If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso _propiedades.ValidateOnEnterKey Then
                 Dim c As New CancelEventArgs()
                 OnValidating(c)
                 If Not c.Cancel Then OnValidated(EventArgs.Empty)
             End If
+        End Sub
+
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            TomarTexto()
+            MyBase.OnLeave(e)
+        End Sub
+
+        ''' <summary>Takes what the user typed, for editors that take it when the user presses Enter or leaves them.</summary>
+        Protected Overridable Sub TomarTexto()
         End Sub
 
         Protected Overridable Function NormalizarValor(valor As Object) As Object
@@ -151,12 +161,6 @@ Namespace DevExpress.XtraEditors
             AlCambiarValor()
         End Sub
 
-        Protected ReadOnly Property Mostrando As Boolean
-            Get
-                Return _mostrando
-            End Get
-        End Property
-
         Protected Overridable Sub AlCambiarValor()
             OnEditValueChanged(EventArgs.Empty)
             OnTextChanged(EventArgs.Empty)
@@ -184,8 +188,13 @@ Namespace DevExpress.XtraEditors
         Protected Sub New(propiedades As RepositoryItem, interno As Control)
             MyBase.New(propiedades, interno)
             Dim caja = TryCast(interno, TextBox)
-            If caja IsNot Nothing Then AddHandler caja.TextChanged, Sub() ValorDelUsuario(caja.Text)
+            If caja IsNot Nothing Then AddHandler caja.TextChanged, Sub() TextoEscrito(caja.Text)
             AplicarPropiedades()
+        End Sub
+
+        ''' <summary>Each change of the text box's text: the value follows it as typed.</summary>
+        Protected Overridable Sub TextoEscrito(texto As String)
+            ValorDelUsuario(texto)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemTextEdit
@@ -503,11 +512,16 @@ Namespace DevExpress.XtraEditors
     End Class
 
 
-    ''' <summary>A date editor: EditValue is a Date (or Nothing when empty).</summary>
+    ''' <summary>
+    ''' A date editor: a text box (a typed date is taken on Enter or on leaving it) and a drop-down
+    ''' calendar (a click or Enter takes the day). EditValue is a Date (or Nothing when empty). The
+    ''' editor keeps MinValue/MaxValue and DisableCalendarDate itself: a date outside is refused and the
+    ''' previous value stays. Closed follows each date taken and each closing of the calendar.
+    ''' </summary>
     Public Class DateEdit
         Inherits ButtonEdit
 
-        Private _anterior As Date
+        Private _mes As MonthCalendar
 
         Public Event Closed As ClosedEventHandler
         Public Event DisableCalendarDate As Calendar.DisableCalendarDateEventHandler
@@ -516,35 +530,12 @@ Namespace DevExpress.XtraEditors
             Me.New(New RepositoryItemDateEdit())
         End Sub
         Public Sub New(propiedades As RepositoryItem)
-            MyBase.New(propiedades, New DateTimePicker() With {.Format = DateTimePickerFormat.Custom})
-            Selector.CustomFormat = " "
-            AddHandler Selector.ValueChanged, AddressOf SelectorCambio
-            AddHandler Selector.CloseUp, Sub()
-                                             ' An empty editor takes the day picked even when it equals the picker's hidden value.
-                                             If EditValue Is Nothing Then SelectorCambio(Selector, EventArgs.Empty)
-                                             OnClosed(New ClosedEventArgs(PopupCloseMode.Normal))
-                                         End Sub
-            AddHandler Selector.KeyDown, Sub(s, e)
-                                             If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
-                                         End Sub
-            AplicarPropiedades()
+            MyBase.New(propiedades)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
             Get
                 Return TryCast(MyBase.Properties, RepositoryItemDateEdit)
-            End Get
-        End Property
-
-        Private ReadOnly Property Selector As DateTimePicker
-            Get
-                Return TryCast(Interno, DateTimePicker)
-            End Get
-        End Property
-
-        Protected Overrides ReadOnly Property MuestraBotones As Boolean
-            Get
-                Return False
             End Get
         End Property
 
@@ -569,15 +560,80 @@ Namespace DevExpress.XtraEditors
             Return e.IsDisabled
         End Function
 
-        Private Sub SelectorCambio(sender As Object, e As EventArgs)
-            If Mostrando Then Return
-            Dim nueva = Selector.Value.Date
-            If FechaDeshabilitada(nueva) Then
+        Private Function Permitida(fecha As Date) As Boolean
+            Dim p = Properties
+            If p.MinValue <> Date.MinValue AndAlso fecha.Date < p.MinValue.Date Then Return False
+            If p.MaxValue <> Date.MinValue AndAlso fecha.Date > p.MaxValue.Date Then Return False
+            Return Not FechaDeshabilitada(fecha)
+        End Function
+
+        ''' <summary>Typing changes nothing until the user is done (TomarTexto).</summary>
+        Protected Overrides Sub TextoEscrito(texto As String)
+        End Sub
+
+        ''' <summary>Leaving the editor closes its calendar; a typed date is taken when it is one.</summary>
+        Protected Overrides Sub TomarTexto()
+            If _mes IsNot Nothing Then
+                CerrarCalendario(PopupCloseMode.Cancel)
+            ElseIf Caja.Text <> TextoMostrado() Then
+                Dim fecha = NormalizarValor(Caja.Text)
+                If fecha Is Nothing AndAlso Caja.Text.Trim() <> "" Then MostrarValor() Else Tomar(fecha)
+            End If
+        End Sub
+
+        ''' <summary>The editor keeps the focus while its calendar is open: arrows move the calendar's day, Enter takes it, Escape closes it.</summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If _mes IsNot Nothing Then
+                Dim dias = New Dictionary(Of Keys, Integer) From {{Keys.Left, -1}, {Keys.Right, 1}, {Keys.Up, -7}, {Keys.Down, 7}}
+                If dias.ContainsKey(e.KeyCode) Then _mes.SetDate(_mes.SelectionStart.AddDays(dias(e.KeyCode)))
+                If e.KeyCode = Keys.Enter Then Tomar(_mes.SelectionStart)
+                If e.KeyCode = Keys.Escape Then CerrarCalendario(PopupCloseMode.Cancel)
+                e.Handled = True
+            End If
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnButtonClick(e As ButtonPressedEventArgs)
+            If e.Button.Kind = ButtonPredefines.Combo Then
+                If _mes Is Nothing Then MostrarCalendario() Else CerrarCalendario(PopupCloseMode.Cancel)
+            End If
+            MyBase.OnButtonClick(e)
+        End Sub
+
+        ''' <summary>Opens the calendar under the editor on its date (today when empty).</summary>
+        Private Sub MostrarCalendario()
+            If Properties.ReadOnly Then Return
+            ' Mono's calendar draws a day only where a line of its font fits in Font.Height: a smaller font until it does.
+            Dim letra = Font
+            While TextRenderer.MeasureText("30", letra).Height > letra.Height AndAlso letra.Size > 6
+                letra = New Font(letra.FontFamily, letra.Size - 0.25F)
+            End While
+            _mes = New MonthCalendar() With {.MaxSelectionCount = 1, .Font = letra}
+            If TypeOf EditValue Is Date Then _mes.SetDate(CDate(EditValue))
+            Dim ventana As New Form() With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
+                                            .Location = PointToScreen(New Point(0, Height)), .ClientSize = _mes.Size}
+            ventana.Controls.Add(_mes)
+            AddHandler _mes.DateSelected, Sub(s, e) Tomar(e.Start)
+            ventana.Show(FindForm())
+            Caja.Focus()
+        End Sub
+
+        ''' <summary>Takes a date picked or typed (Nothing: cleared), closes the calendar and raises Closed; a refused date leaves the previous value and the calendar open.</summary>
+        Private Sub Tomar(fecha As Object)
+            If fecha IsNot Nothing AndAlso Not Permitida(CDate(fecha)) Then
                 MostrarValor()
                 Return
             End If
-            Selector.CustomFormat = Application.CurrentCulture.DateTimeFormat.ShortDatePattern
-            ValorDelUsuario(nueva)
+            EditValue = fecha
+            MostrarValor()
+            CerrarCalendario(PopupCloseMode.Normal)
+        End Sub
+
+        Private Sub CerrarCalendario(modo As PopupCloseMode)
+            Dim mes = _mes
+            _mes = Nothing
+            If mes IsNot Nothing Then mes.FindForm().Close()
+            OnClosed(New ClosedEventArgs(modo))
         End Sub
 
         Protected Overrides Function NormalizarValor(valor As Object) As Object
@@ -597,29 +653,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function TextoMostrado() As String
             Return MyBase.Properties.FormatearValor(EditValue)
         End Function
-
-        Protected Overrides Sub PonerEnInterno(valor As Object)
-            If Selector Is Nothing Then Return
-            If TypeOf valor Is Date Then
-                Dim f = CDate(valor)
-                If f < Selector.MinDate Then f = Selector.MinDate
-                If f > Selector.MaxDate Then f = Selector.MaxDate
-                Selector.Value = f
-                Selector.CustomFormat = Application.CurrentCulture.DateTimeFormat.ShortDatePattern
-            Else
-                Selector.CustomFormat = " "
-            End If
-        End Sub
-
-        Protected Friend Overrides Sub AplicarPropiedades()
-            MyBase.AplicarPropiedades()
-            Dim p = Properties
-            If p Is Nothing OrElse Selector Is Nothing Then Return
-            Selector.MinDate = If(p.MinValue > DateTimePicker.MinimumDateTime, p.MinValue, DateTimePicker.MinimumDateTime)
-            Selector.MaxDate = If(p.MaxValue > DateTimePicker.MinimumDateTime AndAlso p.MaxValue >= Selector.MinDate, p.MaxValue, DateTimePicker.MaximumDateTime)
-            Selector.Enabled = Not p.ReadOnly
-            MostrarValor()
-        End Sub
     End Class
 
     ''' <summary>A time editor: EditValue is a Date whose time part is edited.</summary>
@@ -771,6 +804,11 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function TextoMostrado() As String
             Return Convert.ToString(Value, CultureInfo.CurrentCulture)
         End Function
+
+        ''' <summary>Reading the inner control's Value makes it take the number typed in it.</summary>
+        Protected Overrides Sub TomarTexto()
+            ValorDelUsuario(Numero.Value)
+        End Sub
 
         Protected Overrides Sub AlCambiarValor()
             MyBase.AlCambiarValor()
