@@ -326,11 +326,15 @@ Namespace DevExpress.XtraBars
             AddHandler editor.EditValueChanged, Sub() EditValue = editor.EditValue
             Dim etiqueta As New Label() With {.AutoSize = True, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(0, 4, 2, 0)}
             AddHandler etiqueta.Click, Sub() OnItemClick(link)
-            editor.Dock = DockStyle.Fill
-            Dim panel As New Panel() With {.Height = 22, .Width = EditWidth + 80}
+            editor.Dock = DockStyle.Left
+            editor.Width = EditWidth
+            Dim panel As New Panel() With {.Height = 22}
             panel.Controls.Add(editor)
             panel.Controls.Add(etiqueta)
-            Return New ToolStripControlHost(panel) With {.AutoSize = False, .Width = panel.Width, .Height = 24}
+            Dim host As New ToolStripControlHost(panel) With {.AutoSize = False, .Height = 24}
+            ' The host widens to the caption and the editor beside it (also after the form scales them).
+            AddHandler panel.Layout, Sub() host.Width += panel.GetPreferredSize(Size.Empty).Width - panel.Width
+            Return host
         End Function
 
         Protected Friend Overrides Sub MostrarEn(elemento As ToolStripItem)

@@ -665,6 +665,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New(propiedades As RepositoryItem)
             MyBase.New(propiedades, New DateTimePicker() With {.Format = DateTimePickerFormat.Time, .ShowUpDown = True})
             AddHandler Selector.ValueChanged, Sub() ValorDelUsuario(Selector.Value)
+            ' Mono's picker takes no focus from a click inside a tool strip (a ribbon's edit item): the keys would go elsewhere.
+            AddHandler Selector.MouseDown, Sub() Selector.Focus()
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemTimeEdit
