@@ -192,6 +192,12 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Friend Sub ArmarMenu()
             If _inicializando > 0 Then Return
+            ' A hidden tab shows nothing: the first visible tab is the selected one.
+            Dim primera = Items.OfType(Of BackstageViewTabItem)().FirstOrDefault(Function(t) t.Visible)
+            If (_seleccionada Is Nothing OrElse Not _seleccionada.Visible) AndAlso primera IsNot _seleccionada Then
+                SelectedTab = primera
+                Return
+            End If
             _menu.SuspendLayout()
             _menu.Controls.Clear()
             Dim volver As New Button() With {.Text = "←", .Width = 200, .Height = 30, .FlatStyle = FlatStyle.Flat}
