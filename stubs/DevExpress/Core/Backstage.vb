@@ -132,7 +132,7 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' </summary>
     Public Class BackstageViewControl
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, LookAndFeel.IConEnfasis
 
         Private ReadOnly _menu As New FlowLayoutPanel() With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True, .BackColor = SystemColors.ControlDark}
         Private _seleccionada As BackstageViewTabItem
@@ -216,6 +216,12 @@ Namespace DevExpress.XtraBars.Ribbon
                 _menu.Controls.Add(b)
             Next
             _menu.ResumeLayout()
+        End Sub
+
+        ''' <summary>The menu takes the skin's accent.</summary>
+        Private Sub PintarEnfasis(enfasis As Color, texto As Color) Implements LookAndFeel.IConEnfasis.PintarEnfasis
+            _menu.BackColor = enfasis
+            _menu.ForeColor = texto
         End Sub
 
         Private Sub Pulsar(item As BackstageViewItemBase)

@@ -351,12 +351,9 @@ Namespace DevExpress.XtraBars
     Public Class SkinDropDownButtonItem
         Inherits BarButtonItem
 
-        Friend Shared ReadOnly Skins As String() = {"Office 2019 Colorful", "Office 2019 White", "Office 2019 Black", "Office 2019 Dark Gray", "The Bezier", "Basic"}
-        Friend Shared ReadOnly Paletas As String() = {"Default", "Darkness", "Fire", "Ice", "Sky"}
-
-        Protected Overridable ReadOnly Property Opciones As String()
+        Protected Overridable ReadOnly Property Opciones As IEnumerable(Of String)
             Get
-                Return Skins
+                Return LookAndFeel.UserLookAndFeel.Skins.Keys
             End Get
         End Property
 
@@ -384,15 +381,21 @@ Namespace DevExpress.XtraBars
                                           End Sub
             Return b
         End Function
+
+        ''' <summary>The gallery's own caption (the designer leaves none, or its name).</summary>
+        Protected Friend Overrides Sub MostrarEn(elemento As ToolStripItem)
+            MyBase.MostrarEn(elemento)
+            elemento.Text = If(TypeOf Me Is SkinPaletteDropDownButtonItem, "Paleta", "Estilo")
+        End Sub
     End Class
 
     ''' <summary>Palette chooser: a drop-down of palette names; choosing one keeps the skin and sets its palette.</summary>
     Public Class SkinPaletteDropDownButtonItem
         Inherits SkinDropDownButtonItem
 
-        Protected Overrides ReadOnly Property Opciones As String()
+        Protected Overrides ReadOnly Property Opciones As IEnumerable(Of String)
             Get
-                Return Paletas
+                Return LookAndFeel.UserLookAndFeel.Paletas.Keys
             End Get
         End Property
 

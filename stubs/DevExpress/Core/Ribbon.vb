@@ -272,7 +272,7 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' </summary>
     Public Class RibbonControl
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, LookAndFeel.IConEnfasis
 
         Private ReadOnly _pestanas As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = False}
         Private ReadOnly _cuerpo As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = False}
@@ -429,6 +429,12 @@ Namespace DevExpress.XtraBars.Ribbon
             Reconstruir()
         End Sub
 
+        ''' <summary>The page tabs take the skin's accent.</summary>
+        Private Sub PintarEnfasis(enfasis As Color, texto As Color) Implements LookAndFeel.IConEnfasis.PintarEnfasis
+            _pestanas.BackColor = enfasis
+            _pestanas.ForeColor = texto
+        End Sub
+
         ''' <summary>True between the designer's BeginInit and EndInit.</summary>
         Friend ReadOnly Property Inicializando As Boolean
             Get
@@ -498,12 +504,17 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    ''' <summary>A Windows form with a ribbon on top and a status bar at the bottom; merges an active MDI child's status bar.</summary>
+    ''' <summary>A Windows form with a ribbon on top and a status bar at the bottom; merges an active MDI child's status bar; painted with the application's skin once one is chosen.</summary>
     Public Class RibbonForm
         Inherits Form
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property FormBorderEffect As FormBorderEffect
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            LookAndFeel.UserLookAndFeel.Default.PintarNueva(Me)
+            MyBase.OnLoad(e)
+        End Sub
 
         Protected Overrides Sub OnMdiChildActivate(e As EventArgs)
             MyBase.OnMdiChildActivate(e)
