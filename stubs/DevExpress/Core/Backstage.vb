@@ -132,7 +132,7 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' </summary>
     Public Class BackstageViewControl
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, LookAndFeel.IConEnfasis
 
         Private ReadOnly _menu As New FlowLayoutPanel() With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True, .BackColor = SystemColors.ControlDark}
         Private _seleccionada As BackstageViewTabItem
@@ -192,6 +192,12 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Friend Sub ArmarMenu()
             If _inicializando > 0 Then Return
+            ' A hidden tab shows nothing: the first visible tab is the selected one.
+            Dim primera = Items.OfType(Of BackstageViewTabItem)().FirstOrDefault(Function(t) t.Visible)
+            If (_seleccionada Is Nothing OrElse Not _seleccionada.Visible) AndAlso primera IsNot _seleccionada Then
+                SelectedTab = primera
+                Return
+            End If
             _menu.SuspendLayout()
             _menu.Controls.Clear()
             Dim volver As New Button() With {.Text = "←", .Width = 200, .Height = 30, .FlatStyle = FlatStyle.Flat}
@@ -210,6 +216,12 @@ Namespace DevExpress.XtraBars.Ribbon
                 _menu.Controls.Add(b)
             Next
             _menu.ResumeLayout()
+        End Sub
+
+        ''' <summary>The menu takes the skin's accent.</summary>
+        Private Sub PintarEnfasis(enfasis As Color, texto As Color) Implements LookAndFeel.IConEnfasis.PintarEnfasis
+            _menu.BackColor = enfasis
+            _menu.ForeColor = texto
         End Sub
 
         Private Sub Pulsar(item As BackstageViewItemBase)
