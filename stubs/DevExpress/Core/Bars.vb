@@ -292,6 +292,12 @@ Namespace DevExpress.XtraBars
             AddHandler l.Click, Sub() OnItemClick(link)
             Return l
         End Function
+
+        ''' <summary>A status text with no caption shows nothing.</summary>
+        Protected Friend Overrides Sub MostrarEn(elemento As ToolStripItem)
+            MyBase.MostrarEn(elemento)
+            If String.IsNullOrEmpty(Caption) Then elemento.Text = ""
+        End Sub
     End Class
 
     ''' <summary>An editor in a bar: each link hosts an editor made from Edit; EditValue is shared.</summary>
@@ -331,9 +337,17 @@ Namespace DevExpress.XtraBars
             Dim panel As New Panel() With {.Height = 22}
             panel.Controls.Add(editor)
             panel.Controls.Add(etiqueta)
-            Dim host As New ToolStripControlHost(panel) With {.AutoSize = False, .Height = 24}
-            ' The host widens to the caption and the editor beside it (also after the form scales them).
-            AddHandler panel.Layout, Sub() host.Width += panel.GetPreferredSize(Size.Empty).Width - panel.Width
+            ' An editor stays on the strip: in the overflow drop-down its keys would move between the items.
+            Dim host As New ToolStripControlHost(panel) With {.AutoSize = False, .Height = 24, .Overflow = ToolStripItemOverflow.Never}
+            ' The host widens to the caption and the editor beside it (also after the form scales them);
+            ' the strip then lays its items out again, once its own pending layout is done.
+            AddHandler panel.Layout, Sub()
+                                         Dim falta = panel.GetPreferredSize(Size.Empty).Width - panel.Width
+                                         If falta = 0 Then Return
+                                         host.Width += falta
+                                         Dim tira = host.Owner
+                                         If tira IsNot Nothing AndAlso tira.IsHandleCreated Then tira.BeginInvoke(New MethodInvoker(AddressOf tira.PerformLayout))
+                                     End Sub
             Return host
         End Function
 

@@ -708,10 +708,38 @@ Namespace DevExpress.XtraEditors
             Return MyBase.Properties.FormatearValor(EditValue)
         End Function
 
+        ''' <summary>A time of day (before the picker's first date) shows on today; a full date shows as it is.</summary>
         Protected Overrides Sub PonerEnInterno(valor As Object)
             If Selector Is Nothing Then Return
             Dim f = If(TypeOf valor Is Date, CDate(valor), Date.Today)
-            Selector.Value = Date.Today.Add(f.TimeOfDay)
+            Selector.Value = If(f < DateTimePicker.MinimumDateTime, Date.Today.Add(f.TimeOfDay), f)
+        End Sub
+
+        ''' <summary>
+        ''' A custom date-time DisplayFormat is what the picker shows and takes (a date and a 24-hour time,
+        ''' say); the editor is wide enough for that text beside the up-down buttons.
+        ''' </summary>
+        Protected Friend Overrides Sub AplicarPropiedades()
+            MyBase.AplicarPropiedades()
+            Dim p = MyBase.Properties
+            If p Is Nothing OrElse Selector Is Nothing Then Return
+            If p.DisplayFormat.FormatType = FormatType.DateTime AndAlso p.DisplayFormat.FormatString.Length > 1 Then
+                Selector.Format = DateTimePickerFormat.Custom
+                Selector.CustomFormat = p.DisplayFormat.FormatString
+            End If
+            Ensanchar()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            Ensanchar()
+        End Sub
+
+        Private Sub Ensanchar()
+            If Selector Is Nothing Then Return
+            Dim formato = If(Selector.Format = DateTimePickerFormat.Custom, Selector.CustomFormat, CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern)
+            Dim muestra = New Date(2000, 12, 28, 23, 59, 59).ToString(formato.Replace("\", "'\'"), CultureInfo.CurrentCulture)
+            MinimumSize = New Size(TextRenderer.MeasureText(muestra, Font).Width + 28, 0)
         End Sub
     End Class
 
@@ -807,8 +835,12 @@ Namespace DevExpress.XtraEditors
             Return Convert.ToString(Value, CultureInfo.CurrentCulture)
         End Function
 
-        ''' <summary>Reading the inner control's Value makes it take the number typed in it.</summary>
+        ''' <summary>Takes the number in the box (Mono's NumericUpDown may not have taken the first key typed as the user's).</summary>
         Protected Overrides Sub TomarTexto()
+            Dim d As Decimal
+            If Decimal.TryParse(Numero.Text, NumberStyles.Number, CultureInfo.CurrentCulture, d) Then
+                Numero.Value = Math.Min(Math.Max(d, Numero.Minimum), Numero.Maximum)
+            End If
             ValorDelUsuario(Numero.Value)
         End Sub
 

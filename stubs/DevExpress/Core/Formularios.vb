@@ -213,7 +213,7 @@ Namespace DevExpress.LookAndFeel
         End Function
 
         ''' <summary>
-        ''' Forms, MDI areas and tool strips take the background and text colours (the controls in
+        ''' Forms, MDI areas, tab pages and tool strips take the background and text colours (the controls in
         ''' them take these unless they have their own); ribbons and backstage views paint their accent.
         ''' </summary>
         Private Shared Sub Pintar(c As Control, colores As Color())
@@ -223,7 +223,7 @@ Namespace DevExpress.LookAndFeel
                 tira.RenderMode = ToolStripRenderMode.System
                 tira.BackColor = colores(0)
                 tira.ForeColor = colores(1)
-            ElseIf TypeOf c Is Form OrElse TypeOf c Is MdiClient Then
+            ElseIf TypeOf c Is Form OrElse TypeOf c Is MdiClient OrElse TypeOf c Is TabPage Then
                 c.BackColor = colores(0)
                 c.ForeColor = colores(1)
             End If

@@ -198,7 +198,8 @@ Namespace DevExpress.XtraBars.ToastNotifications
             Dim botones As New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False}
             For Each a As XmlElement In doc.GetElementsByTagName("action")
                 Dim argumentos = a.GetAttribute("arguments")
-                Dim b As New Button() With {.Text = a.GetAttribute("content"), .AutoSize = True, .Name = argumentos}
+                ' Its buttons act on a click only: none is a tab stop, so none has the keys.
+                Dim b As New Button() With {.Text = a.GetAttribute("content"), .AutoSize = True, .Name = argumentos, .TabStop = False}
                 AddHandler b.Click, Sub() Responder(argumentos)
                 botones.Controls.Add(b)
             Next
@@ -209,6 +210,13 @@ Namespace DevExpress.XtraBars.ToastNotifications
             Dim area = Screen.PrimaryScreen.WorkingArea
             Location = New Point(area.Right - Width - 8, area.Bottom - Height - 8)
         End Sub
+
+        ''' <summary>A toast shows without taking the keyboard from the window the user works in.</summary>
+        Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
+            Get
+                Return True
+            End Get
+        End Property
 
         Private Sub Responder(argumentos As String)
             Close()

@@ -31,6 +31,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 Creando = False
             End Try
+            ' A closing MDI child is taken out of its MDI area first: its grids keep their current cell.
+            Dim forma = FindForm()
+            If forma IsNot Nothing AndAlso forma.IsMdiChild AndAlso forma.Parent Is Nothing Then Return
             Vista?.SincronizarFoco()
         End Sub
 
@@ -192,7 +195,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 .MultiSelect = False, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2, .BackgroundColor = SystemColors.Window,
                 .BorderStyle = BorderStyle.None, .RowHeadersWidth = 24, .StandardTab = True}
             Titulo = New Label With {.Dock = DockStyle.Top, .Visible = False, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(4, 0, 0, 0)}
-            Pie = New Label With {.Dock = DockStyle.Bottom, .Visible = False, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(4, 0, 0, 0), .BackColor = SystemColors.Control}
+            Pie = New Label With {.Dock = DockStyle.Bottom, .Visible = False, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(4, 0, 0, 0)}
             Titulo.Font = New Font(Titulo.Font, FontStyle.Bold)
             Controls.Add(Tabla)
             Controls.Add(Titulo)
