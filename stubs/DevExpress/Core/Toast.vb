@@ -218,6 +218,13 @@ Namespace DevExpress.XtraBars.ToastNotifications
             End Get
         End Property
 
+        ''' <summary>Mono still hands a window it shows the keyboard: it goes straight back to the control that had it.</summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_SETFOCUS As Integer = 7
+            MyBase.WndProc(m)
+            If m.Msg = WM_SETFOCUS AndAlso m.WParam <> IntPtr.Zero Then Control.FromHandle(m.WParam)?.Focus()
+        End Sub
+
         Private Sub Responder(argumentos As String)
             Close()
             RaiseEvent Activado(Me, argumentos)
