@@ -211,14 +211,7 @@ Namespace DevExpress.XtraBars.ToastNotifications
             Location = New Point(area.Right - Width - 8, area.Bottom - Height - 8)
         End Sub
 
-        ''' <summary>A toast shows without taking the keyboard from the window the user works in.</summary>
-        Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
-        ''' <summary>Mono still hands a window it shows the keyboard: it goes straight back to the control that had it.</summary>
+        ''' <summary>A toast leaves the keyboard to the window the user works in: when Mono gives it the focus, it goes straight back to the control that had it.</summary>
         Protected Overrides Sub WndProc(ByRef m As Message)
             Const WM_SETFOCUS As Integer = 7
             MyBase.WndProc(m)
