@@ -31,8 +31,8 @@ Module modFormularios
 
         MainMenu = New frmMain(Usuario)
         MainMenu.IsMdiContainer = True
-        ' ShowDialog blocks until the main window closes, so IniciaSistema returns only then.
-        MainMenu.ShowDialog()
+        ' Application.Run blocks until the main window closes, so IniciaSistema returns only then.
+        Application.Run(MainMenu)
 
     End Sub
 

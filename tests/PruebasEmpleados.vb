@@ -130,6 +130,8 @@ Public Class PruebasEmpleados
             Expediente.btnGuardar.PerformClick()
             Application.DoEvents()
             Assert.True(Expediente.Visible)
+            ' Cerrarlo (la X de la ventana) tampoco lo guarda, aunque ya tenga estado civil.
+            Expediente.lstEstadoCivil.SelectedItem = "SOLTERO"
             Expediente.Close()
             Principal.Close()
         End Using

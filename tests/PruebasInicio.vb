@@ -28,14 +28,24 @@ Public Class PruebasInicio
     ''' <summary>Abre frmMain como el inicio y devuelve si muestra la pestaña de importación y los renglones de la plantilla.</summary>
     Private Function AbrePrincipal(Usuario As String) As Tuple(Of Boolean, Integer)
         Comun.Ingresa(Usuario)
-        Dim Visible As Boolean, Filas As Integer
-        ConDialogos(Sub() IniciaSistema(UsuarioActivo),
-                    New Action(Of Form)(Sub(f)
-                                            Dim Principal = DirectCast(f, frmMain)
-                                            Visible = Principal.BackstageViewTabItem4.Visible
-                                            Filas = Principal.GridView1.RowCount
-                                            Principal.Close()
-                                        End Sub))
+        Dim Visible As Boolean, Filas As Integer, Modal As Boolean = True
+        ' IniciaSistema vuelve cuando se cierra la ventana principal, que no es modal: un reloj la lee y la cierra.
+        Dim Reloj As New Timer With {.Interval = 150}
+        AddHandler Reloj.Tick,
+            Sub()
+                Dim Principal = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault(Function(f) f.Visible)
+                If Principal Is Nothing Then Exit Sub
+                Reloj.Stop()
+                Modal = Principal.Modal
+                Visible = Principal.BackstageViewTabItem4.Visible
+                Filas = Principal.GridView1.RowCount
+                Principal.Close()
+            End Sub
+        Reloj.Start()
+        IniciaSistema(UsuarioActivo)
+        Reloj.Dispose()
+        ' Una ventana modal le quitaria la activacion a las demas ventanas del programa.
+        Assert.False(Modal)
         Return Tuple.Create(Visible, Filas)
     End Function
 

@@ -299,7 +299,7 @@ UPDATE Empleados SET fechaalta = (current_date - interval '3 years 6 months')::d
 INSERT INTO EmpleadosDirecciones (idempleado, calle, Numero, Interior, Colonia, Ciudad, Municipio, Estado, CodigoPostal)
 SELECT idempleado, 'Calle Hidalgo', (100 + idempleado)::text, '', 'León de los Aldama Centro', 'León',
        'León', 'Guanajuato', 37000
-  FROM Empleados WHERE idempleado IN (1, 10, 11, 12, 14, 28, 29, 30);
+  FROM Empleados;
 
 -- Nomina (servidor vinculado): el mismo personal con su clave de nomina.
 INSERT INTO ctpelletia_del_ba.nom10001 (idempleado, codigoempleado, nombre, apellidopaterno,

@@ -74,6 +74,30 @@ Namespace DevExpress.XtraEditors
         Public Property MenuManager As Object
         Public Property ToolTip As String = ""
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
+
+        Private _pintando As Boolean
+
+        ''' <summary>While the Windows button paints, it sees no text: the text is drawn afterwards, see OnPaint.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return If(_pintando, "", MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ''' <summary>The text, centred on the whole button, shows at any size the form gives it.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            _pintando = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                _pintando = False
+            End Try
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        End Sub
     End Class
 
     ''' <summary>A button that stays pressed: each click toggles Checked.</summary>

@@ -1,5 +1,6 @@
 ' Part of the stand-in for DevExpress WinForms: DevExpress.XtraEditors forms, message box and file/folder dialogs.
 Imports System.ComponentModel
+Imports System.Reflection
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraEditors
@@ -11,14 +12,55 @@ Namespace DevExpress.XtraEditors
         Glow
     End Enum
 
-    ''' <summary>A plain Windows form, painted with the application's skin once one is chosen.</summary>
+    ''' <summary>A plain Windows form, painted with the application's skin once one is chosen; closing it validates as .NET does.</summary>
     Public Class XtraForm
         Inherits Form
         Public Property FormBorderEffect As FormBorderEffect
+        Private _cerrando As Boolean
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             LookAndFeel.UserLookAndFeel.Default.PintarNueva(Me)
             MyBase.OnLoad(e)
         End Sub
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CLOSE As Integer = &H10
+            If m.Msg <> WM_CLOSE Then
+                MyBase.WndProc(m)
+                Return
+            End If
+            _cerrando = True
+            Try
+                MyBase.WndProc(m)
+            Finally
+                _cerrando = False
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Mono validates every child of a closing form; .NET validates only the focused control and
+        ''' its containers, which the focus leaves, and nothing when a modal form closes.
+        ''' </summary>
+        Public Overrides Function ValidateChildren() As Boolean
+            If Not _cerrando Then Return MyBase.ValidateChildren()
+            _cerrando = False
+            If Modal Then Return True
+            Dim c As Control = ActiveControl
+            While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+                c = DirectCast(c, ContainerControl).ActiveControl
+            End While
+            Dim todos = BindingFlags.Instance Or BindingFlags.NonPublic
+            While c IsNot Nothing AndAlso c IsNot Me
+                If c.CausesValidation Then
+                    Dim e As New CancelEventArgs()
+                    GetType(Control).GetMethod("OnValidating", todos).Invoke(c, {e})
+                    If e.Cancel Then Return False
+                    GetType(Control).GetMethod("OnValidated", todos).Invoke(c, {EventArgs.Empty})
+                End If
+                c = c.Parent
+            End While
+            Return True
+        End Function
     End Class
 
     ''' <summary>Shows a message box and returns the user's answer.</summary>

@@ -504,17 +504,11 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    ''' <summary>A Windows form with a ribbon on top and a status bar at the bottom; merges an active MDI child's status bar; painted with the application's skin once one is chosen.</summary>
+    ''' <summary>An XtraForm with a ribbon on top and a status bar at the bottom; merges an active MDI child's status bar.</summary>
     Public Class RibbonForm
-        Inherits Form
+        Inherits XtraForm
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
-        Public Property FormBorderEffect As FormBorderEffect
-
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            LookAndFeel.UserLookAndFeel.Default.PintarNueva(Me)
-            MyBase.OnLoad(e)
-        End Sub
 
         Protected Overrides Sub OnMdiChildActivate(e As EventArgs)
             MyBase.OnMdiChildActivate(e)

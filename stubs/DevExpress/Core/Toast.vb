@@ -171,7 +171,7 @@ Namespace DevExpress.XtraBars.ToastNotifications
         End Sub
     End Class
 
-    ''' <summary>The window of one toast, at the bottom right of the screen.</summary>
+    ''' <summary>The window of one toast, at the bottom right of the screen, for the default duration.</summary>
     Friend Class VentanaAviso
         Inherits Form
 
@@ -209,6 +209,11 @@ Namespace DevExpress.XtraBars.ToastNotifications
             Height = Math.Min(400, panel.PreferredSize.Height + 40)
             Dim area = Screen.PrimaryScreen.WorkingArea
             Location = New Point(area.Right - Width - 8, area.Bottom - Height - 8)
+            ' As the system's toasts, it hides itself after the default duration (seven seconds) unless clicked first.
+            Dim reloj As New Timer With {.Interval = 7000}
+            AddHandler reloj.Tick, Sub() Close()
+            AddHandler FormClosed, Sub() reloj.Dispose()
+            reloj.Start()
         End Sub
 
         ''' <summary>A toast leaves the keyboard to the window the user works in: when Mono gives it the focus, it goes straight back to the control that had it.</summary>

@@ -616,12 +616,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>A cell's own colours; the focused row keeps the selection's colours over them.</summary>
         Private Sub AplicarApariencia(a As AppearanceObject, estilo As DataGridViewCellStyle, base As Font)
             If a Is Nothing Then Return
-            If a.ForeColor <> Color.Empty Then
-                estilo.ForeColor = a.ForeColor
-                estilo.SelectionForeColor = a.ForeColor
-            End If
+            If a.ForeColor <> Color.Empty Then estilo.ForeColor = a.ForeColor
             If a.BackColor <> Color.Empty Then estilo.BackColor = a.BackColor
             Dim f = Fuente(base, a)
             If f IsNot Nothing Then estilo.Font = f
