@@ -669,8 +669,8 @@ Namespace AdminNETDataSetTableAdapters
             Me._commandCollection(0).CommandText = "Select a.FechaInicial, a.FechaFinal, b.IdEmpleado, c.nombrelargo AS NombreColabo"& _ 
                 "rador from ControlVacacionesDias a " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            Inner Jo"& _ 
                 "in ControlVacaciones b On a.idPeriodo = b.IdPeriodo" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "       "& _ 
-                "     Left Join Empleados c On b.IdEmpleado = c.idempleado where a.FechaInicial > GE"& _ 
-                "TDATE() And a.FechaFinal < GETDATE()"
+                "     Left Join Empleados c On b.IdEmpleado = c.idempleado where a.FechaInicial <= GE"& _ 
+                "TDATE() And a.FechaFinal >= GETDATE()"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
