@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=192.168.2.14;Initial Catalog=AdminNET;User ID=sa;Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=192.168.2.14;Initial Catalog=AdminNET")>  _
         Public ReadOnly Property AdminNETConnectionString() As String
             Get
                 Return CType(Me("AdminNETConnectionString"),String)
