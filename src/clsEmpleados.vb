@@ -325,21 +325,22 @@ Public Class clsEmpleados
         Dim res As Boolean = False
 
         Try
-            Dim Conn As New SqlConnection(Globales.AdminNET.Conexion)
-            Dim CmdW As New SqlCommand
-            CmdW.Connection = Conn
-            ' The id is an Integer, so the text joined into the SQL here can only hold digits.
-            CmdW.CommandText = "update empleados set fotografia=@fotografia where idempleado=" & IdEmpleado
-            CmdW.Parameters.Add("@fotografia", SqlDbType.Image)
+            Using Conn As New SqlConnection(Globales.AdminNET.Conexion)
+                Dim CmdW As New SqlCommand
+                CmdW.Connection = Conn
+                ' The id is an Integer, so the text joined into the SQL here can only hold digits.
+                CmdW.CommandText = "update empleados set fotografia=@fotografia where idempleado=" & IdEmpleado
+                CmdW.Parameters.Add("@fotografia", SqlDbType.Image)
 
-            Dim ms As New MemoryStream
-            Imagen.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim ms As New MemoryStream
+                Imagen.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
 
-            CmdW.Parameters("@fotografia").Value = ms.GetBuffer()
+                CmdW.Parameters("@fotografia").Value = ms.ToArray()
 
-            Conn.Open()
-            CmdW.ExecuteNonQuery()
-            Conn.Close()
+                Conn.Open()
+                CmdW.ExecuteNonQuery()
+                Conn.Close()
+            End Using
 
             res = True
         Catch ex As Exception
