@@ -37,7 +37,13 @@ Public Class clsFunciones
         Dim SalidaParams = New wsCURP.CurpRes()
 
         Dim wsSalida = New wsCURP.CurpResponse()
-        wsSalida = Ws.wsCURP_ValidateMexicoPortType_Curp(wsParams)
+        Try
+            wsSalida = Ws.wsCURP_ValidateMexicoPortType_Curp(wsParams)
+            Ws.Close()
+        Catch
+            Ws.Abort()
+            Throw
+        End Try
         SalidaParams = wsSalida.Return
 
         Dim ResponseRes As String = SalidaParams.Response
@@ -87,7 +93,13 @@ Public Class clsFunciones
         Dim SalidaParams = New wsCURP.ConsultaSaldoRes()
 
         Dim wsSalida = New wsCURP.ConsultaSaldoResponse()
-        wsSalida = Ws.wsCURP_ValidateMexicoPortType_ConsultaSaldo(wsParams)
+        Try
+            wsSalida = Ws.wsCURP_ValidateMexicoPortType_ConsultaSaldo(wsParams)
+            Ws.Close()
+        Catch
+            Ws.Abort()
+            Throw
+        End Try
         SalidaParams = wsSalida.Return
 
         Dim ResponseRes As String = SalidaParams.Response
