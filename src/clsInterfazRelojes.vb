@@ -83,8 +83,8 @@ Public Class clsInterfazRelojes
     ''' <summary>
     ''' Uploads this clock's pending fingerprints (Estatus=0, FP not null). Each row is marked 1
     ''' after the upload and -1 on an exception, so a -1 row is not picked up again unless it is
-    ''' reset to 0. Only an exception sets -1; the Boolean result of SetUserTmpExStr is not
-    ''' consulted.
+    ''' reset to 0. A False result from SetUserTmpExStr also sets -1, and a later success for the
+    ''' same user does not overwrite a -1.
     ''' </summary>
     Public Sub sta_SetAllUserFPInfo(IdReloj As Integer)
         If Not GetConnectState() Then
@@ -109,8 +109,11 @@ Public Class clsInterfazRelojes
                     Flag = DirectCast(dr("Flag"), Integer)
                     TmpData = DirectCast(dr("FP"), String)
                     UserID = DirectCast(dr("UserID"), String)
-                    axCZKEM1.SetUserTmpExStr(iMachineNumber, UserID, FingerIndex, Flag, TmpData)
-                    AdminNET.Execute_SQL("update ControlHuellas set estatus=1 where idusuario=" & dr("IdUsuario") & " and idreloj=" & IdReloj)
+                    If axCZKEM1.SetUserTmpExStr(iMachineNumber, UserID, FingerIndex, Flag, TmpData) Then
+                        AdminNET.Execute_SQL("update ControlHuellas set estatus=1 where idusuario=" & dr("IdUsuario") & " and idreloj=" & IdReloj & " and estatus=0")
+                    Else
+                        AdminNET.Execute_SQL("update ControlHuellas set estatus=-1 where idusuario=" & dr("IdUsuario") & " and idreloj=" & IdReloj)
+                    End If
                 Catch ex As Exception
                     AdminNET.Execute_SQL("update ControlHuellas set estatus=-1 where idusuario=" & dr("IdUsuario") & " and idreloj=" & IdReloj)
                 End Try
