@@ -59,6 +59,7 @@ Public Class clsListaAsistencia
         Finally
             If mcnConexion.State = ConnectionState.Open Then
 
+                mcnConexion.Close()
             End If
         End Try
     End Function
@@ -207,6 +208,7 @@ Public Class clsListaAsistencia
 
         Try
             cmdComando.ExecuteScalar()
+            ReviertePermiso = True
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "Ocurrio un error")
         Finally

@@ -72,7 +72,7 @@ Public Class PruebasProcedimientos
         Semana = Tabla("select * from dbo.fn_ObtieneTablaAsistenciaEmpleado(@p0, '20250303', '20250309')", Id).Rows(0)
         Assert.Equal("Descanso", CStr(Semana("dia3")))
         ' Y al revertirlo vuelve a ser falta.
-        Lista.ReviertePermiso(New Date(2025, 3, 5), Id)
+        Assert.True(Lista.ReviertePermiso(New Date(2025, 3, 5), Id))
         Semana = Tabla("select * from dbo.fn_ObtieneTablaAsistenciaEmpleado(@p0, '20250303', '20250309')", Id).Rows(0)
         Assert.Equal("Falta", CStr(Semana("dia3")))
 
