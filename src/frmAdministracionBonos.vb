@@ -20,8 +20,8 @@ Public Class frmAdministracionBonos
             End If
 
 
-            If UsuarioActivo = "USUARIO03" Then
-                sqlDatos = New SqlClient.SqlDataAdapter("select nombrelargo as Nombre,p.descripcion as Puesto,D.Descripcion as Departamento from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto inner join Departamentos d on d.IdDepartamento = e.iddepartamento where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" + UsuarioActivo + "'))", mcnxDatos)
+            If UsuarioActivo <> "USUARIO01" And UsuarioActivo <> "USUARIO02" Then
+                sqlDatos = New SqlClient.SqlDataAdapter("select nombrelargo as Nombre,p.descripcion as Puesto,D.Descripcion as Departamento from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto inner join Departamentos d on d.IdDepartamento = e.iddepartamento where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" + Replace(UsuarioActivo, "'", "''") + "'))", mcnxDatos)
             End If
 
             If UsuarioActivo = "USUARIO01" Then
@@ -217,22 +217,22 @@ Public Class frmAdministracionBonos
     End Sub
 
     ''' <summary>
-    ''' Enables buttons from the list counts. The assigned count is only checked when more than one
-    ''' bonus is available.
+    ''' Enables buttons from the list counts. The unassign buttons stay off while no bonus is
+    ''' assigned.
     ''' </summary>
     Private Sub ValidaBotones()
         If lstDisponibles.Items.Count = 0 Then
             btnAsignar.Enabled = False
             btnAsignarTodos.Enabled = False
 
-            btnDesasignar.Enabled = True
-            btnDesasignarTodos.Enabled = True
+            btnDesasignar.Enabled = lstAsignados.Items.Count > 0
+            btnDesasignarTodos.Enabled = lstAsignados.Items.Count > 0
         ElseIf lstDisponibles.Items.Count = 1 Then
             btnAsignar.Enabled = True
             btnAsignarTodos.Enabled = False
 
-            btnDesasignar.Enabled = True
-            btnDesasignarTodos.Enabled = True
+            btnDesasignar.Enabled = lstAsignados.Items.Count > 0
+            btnDesasignarTodos.Enabled = lstAsignados.Items.Count > 0
         ElseIf lstDisponibles.Items.Count > 1 Then
             btnAsignar.Enabled = True
             btnAsignarTodos.Enabled = True

@@ -224,6 +224,25 @@ Public Class PruebasBonos
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ElContactoDeBonosAsignaALosEmpleadosDeSuDepartamento()
+        ' BONOSUSR es el contacto de bonos de COBRANZA.
+        Comun.Ingresa("BONOSUSR")
+        Dim Emp = NuevoEmpleado("Yolanda Prueba Contacto", 3, 5)
+        Dim Principal As frmMain = Nothing
+        Try
+            Principal = AbrePrincipal()
+            Principal.BarButtonItem12.PerformClick()
+            Dim Vista = fBonos.AdvBandedGridView1
+            Assert.True(FilaDe(Vista, "Nombre", "Yolanda Prueba Contacto") >= 0)
+            Assert.Equal({"COBRANZA"}, Enumerable.Range(0, Vista.RowCount).Select(Function(h) CStr(Vista.GetRowCellValue(h, "Departamento"))).Distinct().ToArray())
+            fBonos.Close()
+        Finally
+            Cierra(Principal)
+            BorraEmpleado(Emp)
+        End Try
+    End Sub
+
     ' ---------------------------------------------------------------------------------------
     ' J31 Registro de bonos del mes (todos los empleados)
     ' ---------------------------------------------------------------------------------------
