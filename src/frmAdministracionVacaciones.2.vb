@@ -105,8 +105,8 @@ Partial Public Class frmAdministracionVacaciones
 
 
     ''' <summary>
-    ''' This overload only stores the id and name. It never calls InitializeComponent, Deshablitar
-    ''' or GetData, so it creates no controls and loads no data.
+    ''' This overload stores the id and name, then creates the controls and loads the data like the
+    ''' parameterless constructor.
     ''' </summary>
     Sub New(ByVal idEmpleado As Integer, ByVal nombreLargo As String)
 
@@ -115,6 +115,12 @@ Partial Public Class frmAdministracionVacaciones
         Me.IdEmpleadoNomina = IdEmpleadoNomina
 
         daysRest = 0 ' Este hace falta? si lo pongo se resetea.
+
+        InitializeComponent()
+        Deshablitar()
+        GetData()
+        datInicial.Properties.MinValue = Date.Today
+        datFinal.Properties.MinValue = Date.Today
     End Sub
 
 
