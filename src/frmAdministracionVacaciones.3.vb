@@ -37,8 +37,9 @@ Partial Public Class frmAdministracionVacaciones
             txtDiasVacaciones.Text = dr("DiasVacaciones").ToString
             txtDiasDisfrutados.Text = dr("DiasDisfrutados").ToString
             txtDiasSaldo.Text = dr("SaldoDias").ToString
+            If txtDiasSaldo.Text = "" Then txtDiasSaldo.Text = "0"
 
-            ' SaldoDias of this row must not be NULL, because empty text makes CInt throw.
+            ' A NULL SaldoDias of this row is shown as "0", because empty text makes CInt throw.
             If CInt(txtDiasSaldo.Text) = 0 Then
                 XtraMessageBox.Show("Ya no cuenta con días de saldo a favor",
                                     "Asignacion de Vacaciones",
@@ -57,9 +58,9 @@ Partial Public Class frmAdministracionVacaciones
             ' GetVacationsDays runs its query here and again on the next line.
             If GetVacationsDays.Count > 0 Then
                 Vacaciones = GetVacationsDays()
-                ' Upcoming ranges start today or later, and past ranges ended before today. A
-                ' range that started before today and ends today or later is in neither grid.
-                grdVacationDays.DataSource = Vacaciones.Where(Function(rangeDays) rangeDays.FechaInicial.Date >= Date.Now.Date)
+                ' Upcoming and current ranges end today or later, and past ranges ended before
+                ' today.
+                grdVacationDays.DataSource = Vacaciones.Where(Function(rangeDays) rangeDays.FechaFinal.Date >= Date.Now.Date)
                 grdVacationsLeft.DataSource = Vacaciones.Where(Function(rangeDays) rangeDays.FechaFinal.Date < Date.Now.Date)
                 grdVacationsPeriod.OptionsBehavior.Editable = False
                 ' Column indexes follow the property order of ControlVacacionesDias. Column 0 is
@@ -165,7 +166,7 @@ Partial Public Class frmAdministracionVacaciones
 
         If datFinal.Text <> "" Then
             Dim ContainsRangeDate = From rangeDays In Vacaciones
-                Where rangeDays.FechaInicial <= CDate(datFinal.Text) And rangeDays.FechaFinal >= CDate(datFinal.Text) And Not rangeDays.IdControlDia = Me.idControlDia
+                Where rangeDays.FechaInicial <= CDate(datFinal.Text) And rangeDays.FechaFinal >= CDate(If(datInicial.Text <> "", datInicial.Text, datFinal.Text)) And Not rangeDays.IdControlDia = Me.idControlDia
             If ContainsRangeDate.Count > 0 Then
                 xMensaje &= vbCrLf & " La fecha final ya se encuentra en un rango previamente seleccionado en este u otro periodo de vacaciones (" & datFinal.Text & ")"
                 datFinal.Text = ""
@@ -232,7 +233,7 @@ Partial Public Class frmAdministracionVacaciones
                         txtTotalRequerido.Text = Nothing
                         Dim xMessage = New frmMensaje()
                         xMessage.xDonde = "Vacaciones"
-                        xMessage.xMensaje = " Los días solicitados(" & Convert.ToString(allDaysCount - relevantDayCount - holiday) & ") superan los días restantes(" & txtDiasSaldo.Text.ToString() & ")."
+                        xMessage.xMensaje = " Los días solicitados(" & Convert.ToString(allDaysCount - relevantDayCount - holiday - If(CheckButton1.Checked, saturdayCount, 0)) & ") superan los días restantes(" & txtDiasSaldo.Text.ToString() & ")."
                         xMessage.ShowDialog()
                         TextSabDesc.Enabled = False
                         btnAgregar.Enabled = False
@@ -246,7 +247,7 @@ Partial Public Class frmAdministracionVacaciones
                         txtTotalRequerido.Text = Nothing
                         Dim xMessage = New frmMensaje()
                         xMessage.xDonde = "Vacaciones"
-                        xMessage.xMensaje = " Los días solicitados(" & Convert.ToString(allDaysCount - relevantDayCount - holiday) & ") superan los días restantes(" & txtDiasRestantes.Text.ToString() & ")."
+                        xMessage.xMensaje = " Los días solicitados(" & Convert.ToString(allDaysCount - relevantDayCount - holiday - If(CheckButton1.Checked, saturdayCount, 0)) & ") superan los días restantes(" & txtDiasRestantes.Text.ToString() & ")."
                         xMessage.ShowDialog()
                         TextSabDesc.Enabled = False
                         btnAgregar.Enabled = False
@@ -288,7 +289,10 @@ Partial Public Class frmAdministracionVacaciones
         Dim queryF As String
 
         ' BETWEEN includes both end dates, so holidays on the first and last day are counted.
-        queryF = "Select COUNT(*) As 'DIAS' FROM  [DiasFeriados]  WITH(NOLOCK) WHERE FECHA BETWEEN '" & FromDate.ToString("dd-MM-yyyy") & "' AND '" & ToDate.ToString("dd-MM-yyyy") & "'"
+        ' Sundays, and Saturdays when they are discounted, are left out because they are
+        ' subtracted separately.
+        queryF = "Select COUNT(*) As 'DIAS' FROM  [DiasFeriados]  WITH(NOLOCK) WHERE FECHA BETWEEN '" & FromDate.ToString("dd-MM-yyyy") & "' AND '" & ToDate.ToString("dd-MM-yyyy") & "' AND (DATEPART(weekday, FECHA) + @@DATEFIRST) % 7 <> 1"
+        If CheckButton1.Checked AndAlso ToDate >= FromDate.AddDays(1) Then queryF &= " AND (DATEPART(weekday, FECHA) + @@DATEFIRST) % 7 <> 0"
         Dim dtF As DataTable = AdminNET.Get_Data(queryF, "Vacaciones")
         ' COUNT(*) returns one row. If no row came back, holiday would keep the value from the
         ' previous check.
