@@ -65,14 +65,16 @@ Partial Public Class frmAdministracionVacaciones
                             Else
                                 insert = Globales.AdminNET.Execute_SQL("INSERT INTO ControlVacacionesDias(IdPeriodo,	IdTControlVacaciones, FechaInicial, FechaFinal, DiasVacaciones,	DiasDescanso )
 				                                    VALUES( " & IdPeriodoF & ",	0, '" & CDate(datInicial.Text).ToString("yyyyMMdd") & "', '" & CDate(datFinal.Text).ToString("yyyyMMdd") & "', " & SaldoDias & ",	0 )")
+                                If saldoSacado > 0 Then Exit For
                                 saldoSacado = CInt(txtTotalRequerido.Text) - SaldoDias
                             End If
+                            If calc <= 0 OrElse Not insert Then Exit For
 
                         Next
 
                     End If
 
-                    ' insert only reflects the last Execute_SQL call. If the period has no rows,
+                    ' The loop stops at the first failed Execute_SQL call, so insert is False if any failed. If the period has no rows,
                     ' nothing is inserted, insert stays False and the error message is shown.
                     If insert Then
                         oMsg.xMensaje = "Las vacaciones se registraron correctamente."
@@ -88,7 +90,7 @@ Partial Public Class frmAdministracionVacaciones
                 End If
 
             Else
-                daysRest = CInt(txtDiasRestantes.Text) - CInt(txtTotalRequerido.Text)
+                daysRest = CInt(txtDiasRestantes.Text)
                 txtDiasRestantes.Text = daysRest
                 Dim update As Boolean = Globales.AdminNET.Execute_SQL("	UPDATE ControlVacacionesDias SET FechaInicial = '" + CDate(datInicial.Text).ToString("yyyyMMdd") + "', FechaFinal = '" + CDate(datFinal.Text).ToString("yyyyMMdd") + "', DiasVacaciones = " & CInt(txtTotalRequerido.Text) & " WHERE IdControlDia = " + CStr(idControlDia))
                 If update Then
@@ -117,6 +119,9 @@ Partial Public Class frmAdministracionVacaciones
             ' confirms.
             If idControlDia <> 0 Then
                 Dim delete As Boolean = Globales.AdminNET.Execute_SQL("	DELETE FROM ControlVacacionesDias WHERE IdControlDia = " + CStr(idControlDia))
+                If Not delete Then
+                    XtraMessageBox.Show("Se generó un error al eliminar el registro, por favor contacte al Departamento de TI")
+                End If
                 CleanData()
                 TextSabDesc.Enabled = False
             End If
