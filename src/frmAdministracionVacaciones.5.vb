@@ -24,64 +24,64 @@ Partial Public Class frmAdministracionVacaciones
 
 
         Try
-            Dim mail = New MailMessage()
-            Dim smtp = New SmtpClient()
-            mail.From = New MailAddress(My.Settings.SMTPUsuario, "AdminNET - Movimientos", System.Text.Encoding.UTF8)
+            Using mail As New MailMessage(), smtp As New SmtpClient()
+                mail.From = New MailAddress(My.Settings.SMTPUsuario, "AdminNET - Movimientos", System.Text.Encoding.UTF8)
 
-            Dim dt_users = Globales.AdminNET.Get_Data("select Correo from Usuarios where Usuario = '" & Replace(wuser, "'", "''") & "'", "Mail")
+                Dim dt_users = Globales.AdminNET.Get_Data("select Correo from Usuarios where Usuario = '" & Replace(wuser, "'", "''") & "'", "Mail")
 
-            For Each r As DataRow In dt_users.Rows
-                Dim mail1 = r.Item("Correo").ToString
-                Dim index As Integer = InStr(mail1, "@")
-                ' InStr is 1-based and returns 0 when "@" is absent; an empty address compares
-                ' equal to Nothing and gets the missing-address warning.
-                If mail1 <> Nothing And index > 0 Then
-                    ' A value containing "@" can still be rejected by To.Add, which aborts the
-                    ' whole send.
-                    mail.To.Add(r.Item("Correo").ToString)
-                Else
-                    If mail1 = Nothing Then
-                        MessageBox.Show("El usuario " & wuser & " no tiene correo electronico por tal motivo no le llegara a su bandeja. Favor de registrar su correo en AdminNet")
+                For Each r As DataRow In dt_users.Rows
+                    Dim mail1 = r.Item("Correo").ToString
+                    Dim index As Integer = InStr(mail1, "@")
+                    ' InStr is 1-based and returns 0 when "@" is absent; an empty address compares
+                    ' equal to Nothing and gets the missing-address warning.
+                    If mail1 <> Nothing And index > 0 Then
+                        ' A value containing "@" can still be rejected by To.Add, which aborts the
+                        ' whole send.
+                        mail.To.Add(r.Item("Correo").ToString)
                     Else
-                        MessageBox.Show("El usuario " & wuser & " no tiene un correo valido. Favor de corregirlo en AdminNet")
+                        If mail1 = Nothing Then
+                            MessageBox.Show("El usuario " & wuser & " no tiene correo electronico por tal motivo no le llegara a su bandeja. Favor de registrar su correo en AdminNet")
+                        Else
+                            MessageBox.Show("El usuario " & wuser & " no tiene un correo valido. Favor de corregirlo en AdminNet")
+                        End If
                     End If
-                End If
-            Next
+                Next
 
-            Dim dt = Globales.AdminNET.Get_Data("select Correo from CorreosDCH where activo = 1", "Mail")
-            For Each r As DataRow In dt.Rows
-                Dim mail1 = r.Item("Correo").ToString
-                Dim index As Integer = InStr(mail1, "@")
-                ' HR addresses without "@" are skipped silently, unlike the user's own address.
-                If mail1 <> Nothing And index > 0 Then
-                    mail.To.Add(r.Item("Correo").ToString)
-                Else
+                Dim dt = Globales.AdminNET.Get_Data("select Correo from CorreosDCH where activo = 1", "Mail")
+                For Each r As DataRow In dt.Rows
+                    Dim mail1 = r.Item("Correo").ToString
+                    Dim index As Integer = InStr(mail1, "@")
+                    ' HR addresses without "@" are skipped silently, unlike the user's own address.
+                    If mail1 <> Nothing And index > 0 Then
+                        mail.To.Add(r.Item("Correo").ToString)
+                    Else
 
-                End If
-            Next
+                    End If
+                Next
 
 
-            mail.SubjectEncoding = System.Text.Encoding.UTF8
-            mail.Subject = "Solicitud de Vacaciones"
-            mail.Body = "Se envia solicitud de vacaciones para el empleado: " & NombreLargo
-            mail.BodyEncoding = System.Text.Encoding.UTF8
-            mail.IsBodyHtml = False
-            mail.Priority = MailPriority.High
+                mail.SubjectEncoding = System.Text.Encoding.UTF8
+                mail.Subject = "Solicitud de Vacaciones"
+                mail.Body = "Se envia solicitud de vacaciones para el empleado: " & NombreLargo
+                mail.BodyEncoding = System.Text.Encoding.UTF8
+                mail.IsBodyHtml = False
+                mail.Priority = MailPriority.High
 
-            Dim adjunto = New Mail.Attachment(htmli)
-            mail.Attachments.Add(adjunto)
+                Dim adjunto = New Mail.Attachment(htmli)
+                mail.Attachments.Add(adjunto)
 
-            smtp.Host = My.Settings.SMTPServidor ' Servidor smtp.
-            smtp.Credentials = New NetworkCredential(My.Settings.SMTPUsuario, My.Settings.SMTPClave) ' Correo electrónico y contraseña
-            smtp.Port = My.Settings.SMTPPuerto
-            smtp.EnableSsl = My.Settings.SMTPSSL
+                smtp.Host = My.Settings.SMTPServidor ' Servidor smtp.
+                smtp.Credentials = New NetworkCredential(My.Settings.SMTPUsuario, My.Settings.SMTPClave) ' Correo electrónico y contraseña
+                smtp.Port = My.Settings.SMTPPuerto
+                smtp.EnableSsl = My.Settings.SMTPSSL
 
-            smtp.Send(mail)
-            EnviarReporte = True
+                smtp.Send(mail)
+                EnviarReporte = True
 
-            ' Disposing the attachment releases its open handle on the request file.
-            adjunto.Dispose()
-            mail.Attachments.Clear()
+                ' Disposing the attachment releases its open handle on the request file.
+                adjunto.Dispose()
+                mail.Attachments.Clear()
+            End Using
         Catch ex As Exception
 
         End Try
