@@ -264,7 +264,7 @@ Partial Class frmCatalogoDeptos
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.RibbonStatusBar)
         Me.Controls.Add(Me.RibbonControl)
-        Me.Name = vbCrLf & vbCrLf
+        Me.Name = "frmCatalogoDeptos"
         Me.Ribbon = Me.RibbonControl
         Me.StatusBar = Me.RibbonStatusBar
         Me.Text = "Catálogo de departamentos"
