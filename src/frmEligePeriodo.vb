@@ -54,6 +54,7 @@ Public Class frmEligePeriodo
         ' first.
         Dim dtDias As DataTable = Globales.AdminNET.Get_Data("SELECT IdPeriodo,Estatus,FechaInicial,FechaFinal FROM ListaAsistenciaPeriodos WHERE Estatus <> 0", "ListaAsistenciaPeriodos")
         GridControl.DataSource = dtDias
+        bsiRecordsCount.Caption = "RECORDS : " & dtDias.Rows.Count
     End Sub
 
 
