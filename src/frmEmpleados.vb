@@ -65,6 +65,7 @@ FROM            Empleados AS e LEFT OUTER JOIN
     End Sub
 
     Private Sub frmEmpleados_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler Eventos.eActualizoCatalogo, AddressOf RefrescaDatos
         Empleados.Dispose()
         Empleados = Nothing
     End Sub
