@@ -236,9 +236,8 @@ Partial Public Class frmEmpleadosAlta
 
     End Sub
     Private Sub InicializaEmpleado()
-        ' Each statement that fails is skipped and the next one runs, so one bad field leaves its
-        ' control as it was and the rest are still filled.
-        On Error Resume Next
+        ' If any statement fails, the error is reported and saving is disabled.
+        On Error GoTo ErrorCarga
         empleado_Funciones = New clsEmpleados(mintIdEmpleado)
 
         Empleado = empleado_Funciones.Empleado
@@ -380,6 +379,10 @@ Partial Public Class frmEmpleadosAlta
 
         ' The timer starts only after every field is filled.
         Timer1.Enabled = True
+        Exit Sub
+ErrorCarga:
+        MsgBox("No fue posible cargar los datos del empleado: " & Err.Description, MsgBoxStyle.Critical, "Aviso")
+        btnGuardar.Enabled = False
     End Sub
 
     ''' <summary>
