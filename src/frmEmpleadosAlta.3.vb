@@ -138,6 +138,12 @@ Partial Public Class frmEmpleadosAlta
             Exit Sub
         End If
 
+        If Not IsNumeric(txtUMF.Text) Then
+            XtraTabControl1.SelectedTabPage = XtraTabPage1
+            txtUMF.Focus()
+            Exit Sub
+        End If
+
         If txtEmail.Text.Length = 0 Then
             XtraTabControl1.SelectedTabPage = XtraTabPage1
             txtEmail.Focus()
@@ -153,9 +159,9 @@ Partial Public Class frmEmpleadosAlta
         ' The address fields are required only for a new employee (mintIdEmpleado = 0). Edits skip
         ' these checks.
         If mintIdEmpleado = 0 Then
-            ' The length is counted on the text of the numeric value. For example, 44100 passes
-            ' and 4410 fails.
-            If txtPostal.Value.ToString.Length <> 5 Then
+            ' The numeric value must fit in five digits. A leading zero is not kept by the value,
+            ' so 04410 is held as 4410 and passes.
+            If CDec(txtPostal.Value) <= 0 Or CDec(txtPostal.Value) > 99999 Then
                 XtraTabControl1.SelectedTabPage = XtraTabPage1
                 txtPostal.Focus()
                 Exit Sub
@@ -230,15 +236,15 @@ Partial Public Class frmEmpleadosAlta
 
     ''' <summary>
     ''' Copies every field into Empleado, saves it and keeps the returned id. It then updates the
-    ''' photo if it changed and closes the form with OK.
+    ''' photo if it changed and closes the form with OK, unless the photo update fails.
     ''' </summary>
     Private Sub Guardar()
 
 
         ' The NSS is stored without dashes.
         Empleado.NSS = Replace(txtNSS.Text, "-", "")
-        ' CInt raises an exception on empty or non-numeric UMF text, so the save stops at this
-        ' line.
+        ' ValidaCampos has already checked that the UMF text is numeric, so CInt can convert
+        ' it.
         Empleado.UMF = CInt(txtUMF.Text)
         Empleado.EstadoCivil = lstEstadoCivil.SelectedItem.ToString
         ' The RFC is stored as the prefix and the homoclave joined together, e.g. 10 + 3 = 13
@@ -297,6 +303,8 @@ Partial Public Class frmEmpleadosAlta
                 Dim resultado As Boolean
                 resultado = empleado_Funciones.ActualizaImagen(mintIdEmpleado, mPicture)
                 If resultado = False Then
+                    MsgBox("No se pudo actualizar la fotografía del empleado.", MsgBoxStyle.Exclamation, "Atención...")
+                    Exit Sub
                 End If
             End If
         End If

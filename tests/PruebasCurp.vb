@@ -113,11 +113,31 @@ Public Class PruebasCurp
             Assert.Equal("GUADALAJARA, JALISCO", Alta.txtLugarNacimiento.Text)
             Assert.True(Alta.txtDirección.Enabled)
             Assert.Equal(0, Alta.IdEmpleado)
-            Alta.Close()
+
+            ' El resto de la ficha, con un código postal de la Ciudad de México (empieza en cero).
+            Alta.txtHomoclave.Text = "AB1"
+            Alta.txtUMF.Text = "12"
+            Alta.txtEmail.Text = "jose.pena@pelletia.example"
+            Alta.txtPostal.Value = 6600
+            Alta.txtDirección.Text = "Calle Londres"
+            Alta.txtNumero.Text = "10"
+            Alta.txtColonia.Text = "Juárez"
+            Alta.lstEstadoCivil.SelectedItem = "SOLTERO"
+            Alta.datFechaAlta.EditValue = Date.Today
+            Alta.lstDepartamento.SelectedItem = "VENTAS"
+            Alta.lstPuesto.SelectedItem = "COBRADOR"
+            Alta.txtSueldo.Value = 300
+            Alta.btnGuardar.PerformClick()
+            Assert.True(Espera(Function() Alta.IsDisposed OrElse Not Alta.Visible, 5000))
         Finally
             Principal.Close()
         End Try
         Assert.Null(ExpedienteEmpleado)
+        Dim Id = CInt(Sql("select idempleado from Empleados where curpi = 'PEGJ' and curpf = 'HJCXMS09'"))
+        Dim Postal = CInt(Sql("select codigopostal from Empleados where idempleado = @p0", Id))
+        Sql("delete from EmpleadosDirecciones where idempleado = @p0", Id)
+        Sql("delete from Empleados where idempleado = @p0", Id)
+        Assert.Equal(6600, Postal)
     End Sub
 
 End Class
