@@ -100,40 +100,43 @@ Partial Public Class frmExpediente
     Private Sub CargaVacaciones()
         ' Opened explicitly so the procedure and both adapters share one connection, which is
         ' closed at the end.
-        Dim cnxVacaciones = New SqlConnection(Globales.AdminNET.Conexion)
-        cnxVacaciones.Open()
+        Using cnxVacaciones = New SqlConnection(Globales.AdminNET.Conexion)
+            cnxVacaciones.Open()
 
-        ' Generates this employee's vacation periods before they are read, so the balances below
-        ' include any period the procedure adds.
-        If bIdLoading Then
-            Dim cmdSP = New SqlCommand("sp_GeneraPeriodosVacacionales", cnxVacaciones)
-            Dim Parameter_mIdEmpleado As SqlParameter = cmdSP.Parameters.Add("@mIdEmpleado", SqlDbType.Int)
-            Parameter_mIdEmpleado.Value = iIdEmpleado
-            cmdSP.ExecuteNonQuery()
-        End If
+            ' Generates this employee's vacation periods before they are read, so the balances below
+            ' include any period the procedure adds.
+            If bIdLoading Then
+                Dim cmdSP = New SqlCommand("sp_GeneraPeriodosVacacionales", cnxVacaciones)
+                cmdSP.CommandType = CommandType.StoredProcedure
+                Dim Parameter_mIdEmpleado As SqlParameter = cmdSP.Parameters.Add("@mIdEmpleado", SqlDbType.Int)
+                Parameter_mIdEmpleado.Value = iIdEmpleado
+                cmdSP.ExecuteNonQuery()
+            End If
 
-        AdminNETDataSet1.ControlVacaciones.Clear()
-        Dim svel As String = "select IdPeriodo,IdEmpleado,NoAnio,FechaInicial,FechaFinal,FechaVence,DiasVacaciones,DiasAnteriores,DiasTotales,DiasDisfrutados,SaldoDias,Estatus from ControlVacaciones where IdEmpleado=" & iIdEmpleado
-        Dim dataAdapter = New SqlDataAdapter(svel, cnxVacaciones)
-        dataAdapter.Fill(AdminNETDataSet1.ControlVacaciones)
+            AdminNETDataSet1.ControlVacacionesDias.Clear()
+            AdminNETDataSet1.ControlVacaciones.Clear()
+            Dim svel As String = "select IdPeriodo,IdEmpleado,NoAnio,FechaInicial,FechaFinal,FechaVence,DiasVacaciones,DiasAnteriores,DiasTotales,DiasDisfrutados,SaldoDias,Estatus from ControlVacaciones where IdEmpleado=" & iIdEmpleado
+            Dim dataAdapter = New SqlDataAdapter(svel, cnxVacaciones)
+            dataAdapter.Fill(AdminNETDataSet1.ControlVacaciones)
 
-        ' Day rows carry no employee column, so they are filtered by employee through their period
-        ' in ControlVacaciones.
-        svel = "select IdControlDia,d.IdPeriodo,IdTControlVacaciones,d.FechaInicial,d.FechaFinal,d.DiasVacaciones,DiasDescanso from ControlVacacionesDias d inner join ControlVacaciones v on d.IdPeriodo=v.IdPeriodo where IdEmpleado=" & iIdEmpleado
-        dataAdapter = New SqlDataAdapter(svel, cnxVacaciones)
-        dataAdapter.Fill(AdminNETDataSet1.ControlVacacionesDias)
+            ' Day rows carry no employee column, so they are filtered by employee through their period
+            ' in ControlVacaciones.
+            svel = "select IdControlDia,d.IdPeriodo,IdTControlVacaciones,d.FechaInicial,d.FechaFinal,d.DiasVacaciones,DiasDescanso from ControlVacacionesDias d inner join ControlVacaciones v on d.IdPeriodo=v.IdPeriodo where IdEmpleado=" & iIdEmpleado
+            dataAdapter = New SqlDataAdapter(svel, cnxVacaciones)
+            dataAdapter.Fill(AdminNETDataSet1.ControlVacacionesDias)
 
-        Dim iPeriodos As Integer
-        ' The register button is enabled only if a period with estatus 1 and a positive balance
-        ' exists; a result of 0 is read as no such period.
-        iPeriodos = Globales.AdminNET.Select_Int("select IdPeriodo from ControlVacaciones where idempleado=" & iIdEmpleado & " and estatus=1 and saldodias>0")
-        If iPeriodos = 0 Then
-            btnRegistraVacaciones.Enabled = False
-        Else
-            btnRegistraVacaciones.Enabled = True
-        End If
+            Dim iPeriodos As Integer
+            ' The register button is enabled only if a period with estatus 1 and a positive balance
+            ' exists; a result of 0 is read as no such period.
+            iPeriodos = Globales.AdminNET.Select_Int("select IdPeriodo from ControlVacaciones where idempleado=" & iIdEmpleado & " and estatus=1 and saldodias>0")
+            If iPeriodos = 0 Then
+                btnRegistraVacaciones.Enabled = False
+            Else
+                btnRegistraVacaciones.Enabled = True
+            End If
 
-        If cnxVacaciones.State = ConnectionState.Open Then cnxVacaciones.Close()
+            If cnxVacaciones.State = ConnectionState.Open Then cnxVacaciones.Close()
+        End Using
     End Sub
     Private Sub CargaBonosListados()
         Dim dtbDatosDisponibles As DataTable
