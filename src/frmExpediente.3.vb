@@ -273,6 +273,7 @@ Partial Public Class frmExpediente
                 Dim res As DialogResult = XtraMessageBox.Show("Debes guardar los cambios antes de continuar" & Environment.NewLine & "¿Guardar horario?", "Aviso", MessageBoxButtons.YesNoCancel)
                 If res = DialogResult.Yes Then
                     GuardaHorarios()
+                    If tnGuardarHorarios.Enabled = True Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -289,6 +290,8 @@ Partial Public Class frmExpediente
             End If
 
         End If
+
+        If e.Cancel Then Exit Sub
 
         ' All ribbon pages are hidden, and then only the one matching the target tab is shown.
         RibbonPage1.Visible = False
@@ -444,8 +447,6 @@ Partial Public Class frmExpediente
     Private Function GuardarCambios() As Boolean
         Dim bResp As Boolean = False
 
-        Call ShowWaiter()
-
         ' Department and post ids are looked up by description text, so descriptions must be
         ' unique.
         Dim IdDepartamento As Integer = AdminNET.Select_Int("select iddepartamento from departamentos where descripcion='" & lstDepartamento.SelectedItem.ToString.Replace("'", "''") & "'")
@@ -454,6 +455,8 @@ Partial Public Class frmExpediente
 
         ' Finds another employee who already holds this clock user ID.
         Dim IdEmpleadoClave As Integer = AdminNET.Select_Int("select idempleado from empleados where idempleado<>" & iIdEmpleado & " and suserid=" & CInt(btnClaveReloj.Text))
+
+        Call ShowWaiter()
 
         ' Returns False only when the user declines to take the clock ID from the other employee.
         ' Every other path returns True.
@@ -522,7 +525,7 @@ Partial Public Class frmExpediente
         Dim userid As Integer = CInt(row("userid"))
         Dim Nombre As String = row("nombre").ToString
 
-        AdminNET.Execute_SQL("insert into UsuariosRelojEliminar (idusuario,userid,nombre,idreloj,estatus) select " & IdUsuario & " as idusuario," & userid & " as userid,'" & Nombre.Replace("'", "''") & " ' as nombre,idreloj,0 as estatus from relojeschecadores")
+        AdminNET.Execute_SQL("insert into UsuariosRelojEliminar (idusuario,userid,nombre,idreloj,estatus) select " & IdUsuario & " as idusuario," & userid & " as userid,'" & Nombre.Replace("'", "''") & "' as nombre,idreloj,0 as estatus from relojeschecadores")
         AdminNET.Execute_SQL("update UsuariosRelojRegistro set estatus=0 where idempleado=" & iIdEmpleado)
 
 

@@ -21,7 +21,7 @@ Partial Public Class frmExpediente
         ' Queues one removal row per time clock in relojeschecadores, each starting at estatus 0.
         ' Quotes in the name are doubled so it stays inside the SQL literal.
         AdminNET.Execute_SQL("insert into UsuariosRelojEliminar (idusuario,userid,nombre,idreloj,estatus) " & _
-                             "select " & iIdUsuario & " as idusuario," & iUserId & " as userid,'" & Replace(sNombre, "'", "''") & " ' as nombre,idreloj,0 as estatus " & _
+                             "select " & iIdUsuario & " as idusuario," & iUserId & " as userid,'" & Replace(sNombre, "'", "''") & "' as nombre,idreloj,0 as estatus " & _
                              "from relojeschecadores")
 
         ' After the removals are queued, the employee's clock registration and this user's
