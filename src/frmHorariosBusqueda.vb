@@ -68,6 +68,8 @@ Public Class frmHorariosBusqueda
     Private Sub GridView1_DoubleClick(sender As Object, e As EventArgs) Handles GridView1.DoubleClick
         ' Double-clicks on headers or group rows leave the dialog open.
         If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
+        Dim hitInfo = GridView1.CalcHitInfo(GridView1.GridControl.PointToClient(Control.MousePosition))
+        If Not hitInfo.InDataRow Then Exit Sub
         dFechaInicial = DirectCast(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "HoraInicial"), DateTime)
         dFechaFinal = DirectCast(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "HoraFinal"), DateTime)
         Me.DialogResult = DialogResult.OK

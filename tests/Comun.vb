@@ -137,6 +137,8 @@ Public Module Comun
         Dim Celda = CeldaDe(Vista, Fila, Campo)
         Dim Tabla = Celda.DataGridView
         Tabla.CurrentCell = Celda
+        ' El ratón queda sobre la celda, donde lo tendría el usuario al hacer clic.
+        Cursor.Position = Tabla.PointToScreen(Tabla.GetCellDisplayRectangle(Celda.ColumnIndex, Celda.RowIndex, False).Location + New Drawing.Size(2, 2))
         Dim Protegido = Function(Tipo As Type, Nombre As String) Tipo.GetMethod(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance)
         Protegido(GetType(DataGridView), "OnCellMouseClick").Invoke(Tabla, {New DataGridViewCellMouseEventArgs(Celda.ColumnIndex, Celda.RowIndex, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
         Protegido(GetType(Control), If(Doble, "OnDoubleClick", "OnClick")).Invoke(Tabla, {EventArgs.Empty})

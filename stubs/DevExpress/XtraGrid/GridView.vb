@@ -1003,6 +1003,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>What lies at a point given in the grid control's client coordinates: a data row's handle when the point is on one of its cells.</summary>
+        Public Function CalcHitInfo(pt As Point) As ViewInfo.GridHitInfo
+            Dim info As New ViewInfo.GridHitInfo()
+            If _panel Is Nothing OrElse _grid Is Nothing Then Return info
+            Dim t = _panel.Tabla
+            Dim p = t.PointToClient(_grid.PointToScreen(pt))
+            Dim hit = t.HitTest(p.X, p.Y)
+            Dim h = GetVisibleRowHandle(hit.RowIndex)
+            If (hit.Type = DataGridViewHitTestType.Cell OrElse hit.Type = DataGridViewHitTestType.RowHeader) AndAlso IsDataRow(h) Then info.RowHandle = h
+            Return info
+        End Function
+
         ' ---------------------------------------------------------------- master-detail
 
         Public Function GetDetailView(rowHandle As Integer, relationIndex As Integer) As BaseView
@@ -1100,6 +1112,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             MyBase.Dispose(disposing)
         End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+    ''' <summary>The result of GridView.CalcHitInfo.</summary>
+    Public Class GridHitInfo
+        Public Property RowHandle As Integer = GridControl.InvalidRowHandle
+
+        Public ReadOnly Property InDataRow As Boolean
+            Get
+                Return RowHandle >= 0
+            End Get
+        End Property
     End Class
 
 End Namespace
