@@ -67,10 +67,11 @@ Partial Public Class frmImportarEmpleados
             GoTo Salir
         End Try
         ' The code is compared as an integer, so "007" and "7" are the same employee. The row
-        ' counts as new only when no employee already has that number. The result only picks which
-        ' duplicate-CURP message is shown.
-        Dim NuevoEmpleado As Boolean = IIf(AdminNET.Select_Int("select IdEmpleado from Empleados where cast(CodigoEmpleado as int)=" &
-                                                                    CInt(CodigoEmpleado)) > 0, False, True)
+        ' counts as new only when no employee already has that number. The result picks which
+        ' duplicate-CURP message is shown, and an existing employee's own record is not counted.
+        Dim IdEmpleadoExistente As Integer = AdminNET.Select_Int("select IdEmpleado from Empleados where cast(CodigoEmpleado as int)=" &
+                                                                    CInt(CodigoEmpleado))
+        Dim NuevoEmpleado As Boolean = IIf(IdEmpleadoExistente > 0, False, True)
         If CURP = "" Then
             resultado = False
             Valida(RowHandle, "No se especifico el CURP", False)
@@ -78,7 +79,7 @@ Partial Public Class frmImportarEmpleados
         End If
         Dim CURPCorrecto As Boolean
         Dim FechaAltaPredeterminada As Date
-        ' Only an 18-character CURP goes on. For a new employee, duplicates are found by the first
+        ' Only an 18-character CURP goes on. Duplicates are found by the first
         ' four characters (curpi) plus the last eight (curpf), as the CURP is stored.
         If CURP.Length = 18 Then
             Dim Contador As Integer = 0
@@ -92,8 +93,8 @@ Partial Public Class frmImportarEmpleados
                     GoTo Salir
                 End If
             Else
-                ' This query is the same as the one for a new employee. Only the message differs.
-                Contador = AdminNET.Select_Int("select count(*) from empleados where curpi='" & Replace(Mid(CURP, 1, 4), "'", "''") & "' and curpf='" & Replace(Mid(CURP, 5, 6), "'", "''") & "'")
+                ' This query is the one for a new employee, leaving out the employee's own record.
+                Contador = AdminNET.Select_Int("select count(*) from empleados where curpi='" & Replace(Mid(CURP, 1, 4), "'", "''") & "' and curpf='" & Replace(Mid(CURP, 11, 8), "'", "''") & "' and IdEmpleado<>" & IdEmpleadoExistente)
                 If Contador > 0 Then
                     resultado = False
                     Valida(RowHandle, "El CURP ya se encuentra registrado en otro empleado", False)
