@@ -289,7 +289,7 @@ Partial Class frmImportarHorarios
         Me.colInicia.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colInicia.AppearanceHeader.Options.UseTextOptions = True
         Me.colInicia.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.colInicia.DisplayFormat.FormatString = "hh:mm:ss"
+        Me.colInicia.DisplayFormat.FormatString = "HH:mm:ss"
         Me.colInicia.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colInicia.FieldName = "Inicia"
         Me.colInicia.Name = "colInicia"
@@ -306,7 +306,7 @@ Partial Class frmImportarHorarios
         Me.colTermina.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colTermina.AppearanceHeader.Options.UseTextOptions = True
         Me.colTermina.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.colTermina.DisplayFormat.FormatString = "hh:mm:ss"
+        Me.colTermina.DisplayFormat.FormatString = "HH:mm:ss"
         Me.colTermina.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colTermina.FieldName = "Termina"
         Me.colTermina.Name = "colTermina"
@@ -323,7 +323,7 @@ Partial Class frmImportarHorarios
         Me.colTiempo.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.colTiempo.AppearanceHeader.Options.UseTextOptions = True
         Me.colTiempo.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.colTiempo.DisplayFormat.FormatString = "hh:mm:ss"
+        Me.colTiempo.DisplayFormat.FormatString = "HH:mm:ss"
         Me.colTiempo.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colTiempo.FieldName = "Tiempo"
         Me.colTiempo.Name = "colTiempo"
