@@ -39,6 +39,7 @@ Public Class frmImportarHorarios
             If IsDBNull(Fila("CodigoEmpleado")) Then
                 XtraMessageBox.Show("No se indicaron todas las claves de empleado", "Error", MessageBoxButtons.OK)
                 Me.Close()
+                Exit For
             Else
                 Clave = DirectCast(Fila("CodigoEmpleado"), String)
                 ' Single quotes are doubled so the key fits inside the SQL literal.
@@ -152,6 +153,7 @@ Public Class frmImportarHorarios
         Dim IdHorarioAsignacion As Integer = 0
         Dim TipoHorario As Integer = 0
 
+        btnActualizar.Enabled = False
         For I As Integer = 0 To GridView1.RowCount - 1
             ' The view is grouped, so group header rows are skipped here.
             If GridView1.IsDataRow(I) = True Then
@@ -160,12 +162,12 @@ Public Class frmImportarHorarios
                 Application.DoEvents()
                 IdHorario = Globales.AdminNET.Select_Int("select idhorario from HorariosListado where codigoHorario='" & Replace(GridView1.GetRowCellValue(I, "Codigohorario").ToString, "'", "''") & "'")
                 TipoHorario = Globales.AdminNET.Select_Int("Select TipoHorario from HorariosListado where IdHorario=" & IdHorario)
-                ' Employee changes are detected by comparing Nombre with the previous row, so each
+                ' Employee changes are detected by comparing Clave with the previous row, so each
                 ' employee's rows must be contiguous. The view's ascending sort on Nombre provides
-                ' that. Two employees with the same Nombre are handled as one.
+                ' that.
                 If chBorrar.Checked = True Then
                     'Borramos el horario existente
-                    If NombreViejo <> GridView1.GetRowCellValue(I, "Nombre").ToString Then
+                    If NombreViejo <> GridView1.GetRowCellValue(I, "Clave").ToString Then
                         IdEmpleado = Globales.AdminNET.Select_Int("Select IdEmpleado from empleados where codigoempleado='" & Replace(GridView1.GetRowCellValue(I, "Clave").ToString, "'", "''") & "'")
                         ' Definitions are deleted before their assignments because they reference
                         ' HorariosAsignacion by id.
@@ -176,13 +178,13 @@ Public Class frmImportarHorarios
                         IdHorarioAsignacion = Globales.AdminNET.Insert_SQL("Insert into HorariosAsignacion (idEmpleado,FechaInicio,Estatus,FrecuenciaRotacion,OrdenAplicacion) values (" & IdEmpleado & ",getdate(),1,'S',1) SELECT SCOPE_IDENTITY()")
                         Globales.AdminNET.Execute_SQL("Update Empleados set TieneHorario=1 where IdEmpleado=" & IdEmpleado)
                     End If
-                    NombreViejo = GridView1.GetRowCellValue(I, "Nombre").ToString
+                    NombreViejo = GridView1.GetRowCellValue(I, "Clave").ToString
                     Globales.AdminNET.Execute_SQL("Insert into HorariosDefinicion (IdHorarioAsignacion,IdHorario,DiaSemana) values (" & IdHorarioAsignacion & "," & IdHorario & "," & GetDay(GridView1.GetRowCellValue(I, "Dia").ToString) & ")")
                     ' TipoHorario 2 is "Alimentos", matching the mapping in Load. Any meal row
                     ' flags the whole assignment.
                     If TipoHorario = 2 Then Globales.AdminNET.Execute_SQL("Update HorariosAsignacion set HorarioAlimentos=1 where IdHorarioAsignacion=" & IdHorarioAsignacion)
                 Else
-                    If NombreViejo <> GridView1.GetRowCellValue(I, "Nombre").ToString Then
+                    If NombreViejo <> GridView1.GetRowCellValue(I, "Clave").ToString Then
                         IdEmpleado = Globales.AdminNET.Select_Int("Select IdEmpleado from empleados where codigoempleado='" & Replace(GridView1.GetRowCellValue(I, "Clave").ToString, "'", "''") & "'")
                         ' Without deletion, the employee's existing assignment is reused. A new
                         ' one is created only when the lookup gives 0.
@@ -192,7 +194,7 @@ Public Class frmImportarHorarios
                         End If
                         Globales.AdminNET.Execute_SQL("Update Empleados set TieneHorario=1 where IdEmpleado=" & IdEmpleado)
                     End If
-                    NombreViejo = GridView1.GetRowCellValue(I, "Nombre").ToString
+                    NombreViejo = GridView1.GetRowCellValue(I, "Clave").ToString
                     ' Matches on assignment, schedule type and weekday, so a day can hold one
                     ' shift and one meal definition. A match has its code replaced instead of
                     ' gaining a duplicate.
