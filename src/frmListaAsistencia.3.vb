@@ -65,8 +65,8 @@ Partial Public Class frmListaAsistencia
             Suma = Suma + 1
         End While
         If (Suma + 1) <> 7 Then
-            dia = Suma
-            nDia = Convert.ToInt32(Mid(mdatFechaFinal.ToString, 1, 2))
+            dia = Suma + 1
+            nDia = mdatFechaFinal.Day
             If nDia = 31 Then
                 While dia <> 7
                     mdatFechaFinal = mdatFechaFinal.Date.AddDays(1)
@@ -111,12 +111,15 @@ Partial Public Class frmListaAsistencia
     End Sub
 
     Private Sub ActualizaFila(ByVal IdEmpleado As Integer)
+        Dim encontrado As Boolean = False
         For i = 0 To AdvBandedGridView1.RowCount - 1
             If DirectCast(AdvBandedGridView1.GetRowCellValue(i, "idempleado"), Integer) = IdEmpleado Then
                 mIndex = i
+                encontrado = True
                 Exit For
             End If
         Next
+        If Not encontrado Then Exit Sub
 
         Dim row As DataRow = AdminNET.Get_Data("Select dia1,dia2,dia3,dia4,dia5,dia6,dia7 from dbo.fn_ObtieneTablaAsistenciaEmpleado(" & IdEmpleado & _
                                         ",'" & mdatFechaInicial.Date.ToString("yyyyMMdd") & "'," & _
