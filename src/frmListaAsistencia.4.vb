@@ -50,9 +50,12 @@ Partial Public Class frmListaAsistencia
             .FormatOptions = pdfopt
         End With
 
-        objReporte.Export()  'Exporta el reporte
-        ' Disposing releases the report engine resources once the file is written.
-        objReporte.Dispose()
+        Try
+            objReporte.Export()  'Exporta el reporte
+        Finally
+            ' Disposing releases the report engine resources once the export ends.
+            objReporte.Dispose()
+        End Try
         objReporte = Nothing
     End Sub
 
@@ -133,7 +136,11 @@ Partial Public Class frmListaAsistencia
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
-        lblStatus.Caption = "Se descargaron los reportes"
+        If e.Error IsNot Nothing Then
+            lblStatus.Caption = "Error al descargar los reportes: " & e.Error.Message
+        Else
+            lblStatus.Caption = "Se descargaron los reportes"
+        End If
         CloseWaitrer()
     End Sub
 
@@ -272,11 +279,16 @@ Partial Public Class frmListaAsistencia
         CloseWaitrer()
         appXL.Visible = True
         appXL.UserControl = True
+        wbXl.Save()
         shXL = Nothing
         wbXl = Nothing
         appXL.Quit()
         appXL = Nothing
-        lblStatus.Caption = "Se descargo a excel"
+        If e.Error IsNot Nothing Then
+            lblStatus.Caption = "Error al descargar a excel: " & e.Error.Message
+        Else
+            lblStatus.Caption = "Se descargo a excel"
+        End If
     End Sub
 
     Private Sub btnMarcaPermiso_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarcaPermiso.ItemClick

@@ -148,6 +148,10 @@ Namespace Microsoft.Office.Interop.Excel
             End SyncLock
         End Sub
 
+        Public Sub Save()
+            SaveAs(ruta)
+        End Sub
+
         Public Sub SaveAs(Filename As Object)
             ruta = CStr(Filename)
             pendiente = True
