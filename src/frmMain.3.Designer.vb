@@ -549,7 +549,7 @@ Partial Class frmMain
         '
         Me.rHoraActual.AutoHeight = False
         Me.rHoraActual.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.rHoraActual.DisplayFormat.FormatString = "dd\MM\yyyy HH:mm:ss"
+        Me.rHoraActual.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.rHoraActual.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.rHoraActual.Name = "rHoraActual"
         '
