@@ -108,9 +108,9 @@ FROM            Empleados AS e LEFT OUTER JOIN
                          e.ClaveEmpresa, e.sUserID AS ClaveReloj
 FROM            Empleados AS e LEFT OUTER JOIN
                          Departamentos AS d ON e.iddepartamento = d.IdDepartamento LEFT OUTER JOIN
-                         Puestos AS p ON e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.idempleado in (select X.idempleado from Empleados X inner join usuarios u 
+                         Puestos AS p ON e.idpuesto = p.idpuesto WHERE  e.iddepartamento in (select iddepartamento from departamentos where departamentos.idempleado in (select X.idempleado from Empleados X inner join usuarios u 
                          on X.idempleado=u.idempleado where usuario=@Usuario) Or Departamentos.IdGerenteZona In (Select X.idempleado From Empleados X inner Join usuarios u on X.idempleado=u.idempleado Where 
-                         usuario =@Usuario)) and estadoempleado<>'B'", con)
+                         usuario =@Usuario))", con)
                 sdadepartamentos.SelectCommand.Parameters.AddWithValue("@Usuario", UsuarioActivo)
                 sdadepartamentos.Fill(Me.AdminNETDataSet.Plantilla)
             End If
@@ -473,7 +473,11 @@ FROM            Empleados AS e LEFT OUTER JOIN
                 ToastNotificationsManager1.ShowNotification(Notif1)
             Else
                 mTipoNotificacion = 2
-                AdminNET.Execute_SQL("update IncidentesAutorizaciones set Notificada=1 ")
+                Dim ids As String = ""
+                For Each r As DataRow In dtAuths.Rows
+                    ids &= If(ids = "", "", ",") & CInt(r("IdAuth")).ToString
+                Next
+                AdminNET.Execute_SQL("update IncidentesAutorizaciones set Notificada=1 where IdAuth in (" & ids & ")")
                 Dim Notif1 As New ToastNotification
                 Notif1.ID = IdNot
                 Notif1.Header = ""
