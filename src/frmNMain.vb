@@ -80,17 +80,22 @@ Public Class frmNMain
 
         ShowWaiter()
 
-        Dim RecCls As New clsEmpleados(0)
-        RecCls.ObtenerRegistros()
-        lblStatus.Caption = "Plantilla actualizada correctamente"
-        ' Timer1 fires once after 10000 ms, which is 10 seconds, and puts the caption back to
-        ' "Listo". The tick handler disables the timer, so it does not repeat.
-        Timer1.Enabled = True
+        Try
+            Dim RecCls As New clsEmpleados(0)
+            RecCls.ObtenerRegistros()
+            lblStatus.Caption = "Plantilla actualizada correctamente"
+            ' Timer1 fires once after 10000 ms, which is 10 seconds, and puts the caption back to
+            ' "Listo". The tick handler disables the timer, so it does not repeat.
+            Timer1.Enabled = True
 
-        Eventos.ActualizoCatalogo()
-
-        ' The waiter is closed only after the catalog update call returns.
-        CloseWaitrer()
+            Eventos.ActualizoCatalogo()
+        Catch
+            lblStatus.Caption = "Listo"
+            Throw
+        Finally
+            ' The waiter is closed after the catalog update call returns or fails.
+            CloseWaitrer()
+        End Try
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
