@@ -23,7 +23,6 @@ Public Class frmRegistraBonos
 
     Private Sub frmRegistraBonos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         VBonosDetalleTableAdapter.Fill(AdminNETDataSet.vBonosDetalle)
-        Call CargaPeriodos()
         ' A status of 0 marks the open period. When none is open, the period after the latest one
         ' is created.
         iPeriodo = AdminNET.Select_Int("select periodo from BonosPeriodos where estatus=0")
@@ -31,6 +30,7 @@ Public Class frmRegistraBonos
         If (iPeriodo = 0) Then
             Call CreaPeriodo()
         End If
+        Call CargaPeriodos()
         ' iPeriodo holds the year in its first four digits and the month in the last two, as built
         ' by Anio * 100 + Mes.
         Dim Anio As String = Mid(iPeriodo, 1, 4)
@@ -183,28 +183,34 @@ Public Class frmRegistraBonos
         ' unique in the catalog.
         AdminNET.Execute_SQL("delete from BonosDetalle where Periodo=" & iPeriodo & " and IdEmpleado=" & iIdEmpleado)
         Dim iIdGerente As Integer = AdminNET.Select_Int("select d.IdEmpleado from Empleados e inner join Departamentos d on e.iddepartamento=d.IdDepartamento where e.idempleado=" & iIdEmpleado)
+        Dim sError As String = ""
         For i As Integer = 0 To GridView1.RowCount - 1
             Try
                 ' Only data rows are inserted; group rows carry no bonus.
                 If (GridView1.IsGroupRow(i) = False) Then
-                    AdminNET.Execute_SQL("insert into BonosDetalle (IdBono,IdEmpleado,Periodo,PorcBono,Monto,FechaRegistro,IdGerente,Estatus,Observaciones) values ((select idbono from bonoscatalogo where descripcion='" & Replace(GridView1.GetRowCellValue(i, "Descripcion").ToString, "'", "''") & "')," & iIdEmpleado & "," & iPeriodo & "," & CDbl(GridView1.GetRowCellValue(i, "PorcBono")) & "," & CDbl(GridView1.GetRowCellValue(i, "Monto")) & ",Getdate()," & iIdGerente & ",0,'" & Replace(GridView1.GetRowCellValue(i, "Observaciones").ToString, "'", "''") & "')")
+                    AdminNET.Execute_SQL("insert into BonosDetalle (IdBono,IdEmpleado,Periodo,PorcBono,Monto,FechaRegistro,IdGerente,Estatus,Observaciones) values ((select idbono from bonoscatalogo where descripcion='" & Replace(GridView1.GetRowCellValue(i, "Descripcion").ToString, "'", "''") & "')," & iIdEmpleado & "," & iPeriodo & "," & CDbl(GridView1.GetRowCellValue(i, "PorcBono")).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & CDbl(GridView1.GetRowCellValue(i, "Monto")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",Getdate()," & iIdGerente & ",0,'" & Replace(GridView1.GetRowCellValue(i, "Observaciones").ToString, "'", "''") & "')")
                     lblStatus.Caption = (i + 1) & " de " & GridView1.RowCount & " registros"
                     ' Lets the status label repaint between inserts.
                     Application.DoEvents()
                 End If
 
             Catch ex As Exception
-
+                sError = ex.Message
             End Try
 
         Next i
-        bGuardado = True
+        If (sError <> "") Then
+            XtraMessageBox.Show("No se pudieron guardar todos los registros: " & sError, "Aviso")
+        End If
+        bGuardado = (sError = "")
     End Sub
     Private Sub btnGuarda_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuarda.ItemClick
         Guardar()
-        btnGuarda.Enabled = False
-        ' The Save button is disabled before closing, so FormClosing does not ask again.
-        Me.Close()
+        If (bGuardado) Then
+            btnGuarda.Enabled = False
+            ' The Save button is disabled before closing, so FormClosing does not ask again.
+            Me.Close()
+        End If
     End Sub
 
     Private Sub btnResetear_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnResetear.ItemClick
