@@ -48,7 +48,7 @@ Public Class frmRegistraHorasExtra
         Dim lValidaJefeDepartamento As Integer = AdminNET.Select_Int("Select COUNT(IdDepartamento) from Departamentos where IdBonos In (Select X.idempleado from Empleados X inner join usuarios u On X.idempleado=u.idempleado where usuario='" + TextoSQL(UsuarioActivo) + "')")
         If lValidaJefeDepartamento <> 0 Or UsuarioActivo = "USRALMACEN" Or UsuarioActivo = "USRCOBRANZA" Then
             If UsuarioActivo = "USRCOBRANZA" Then tblEmpleados = AdminNET.Get_Data("select Nombrelargo from Empleados where estadoempleado<>'B' AND idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera'))))", "Empleados")
-            If UsuarioActivo = "USRDEPTO" Then tblEmpleados = AdminNET.Get_Data("select Nombrelargo from Empleados where estadoempleado<>'B' AND idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" + TextoSQL(UsuarioActivo) + "')))", "Empleados")
+            If UsuarioActivo <> "USRCOBRANZA" And UsuarioActivo <> "USRALMACEN" Then tblEmpleados = AdminNET.Get_Data("select Nombrelargo from Empleados where estadoempleado<>'B' AND idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" + TextoSQL(UsuarioActivo) + "')))", "Empleados")
             If UsuarioActivo = "USRALMACEN" Then tblEmpleados = AdminNET.Get_Data("select Nombrelargo from Empleados where estadoempleado<>'B' AND idempleado IN (SELECT idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Jefe De Almacen','Almacenista','Chofer')))", "Empleados")
         Else
             ' Profile 1 lists staff from every department whose head is linked to any user. Other
@@ -145,7 +145,7 @@ Public Class frmRegistraHorasExtra
             Exit Sub
         End If
         ' Selections of five characters or fewer skip the existing-entry lookup.
-        If Len(lstNombre.SelectedItem.ToString()) <= 5 Then Exit Sub
+        If lstNombre.SelectedItem Is Nothing OrElse Len(lstNombre.SelectedItem.ToString()) <= 5 Then Exit Sub
         ' This lookup only finds entries with hours above zero. Guardar's lookup has no such
         ' filter, so an entry stored with zero hours is updated on save rather than inserted a
         ' second time.
@@ -157,7 +157,7 @@ Public Class frmRegistraHorasExtra
 
     Private Sub lstNombre_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstNombre.SelectedIndexChanged
         If mIsLoading Then Exit Sub
-        If Len(lstNombre.SelectedItem.ToString()) <= 5 Then Exit Sub
+        If lstNombre.SelectedItem Is Nothing OrElse Len(lstNombre.SelectedItem.ToString()) <= 5 Then Exit Sub
         If datFecha.EditValue Is Nothing Then Exit Sub
         mIdHoraExtra = AdminNET.Select_Int("select IdHoraExtra from TiempoExtra t inner join Empleados e on t.idempleado=e.idempleado where upper(nombrelargo)='" + TextoSQL(lstNombre.SelectedItem.ToString().ToUpper()) + "' and Fecha='" + CType(datFecha.EditValue, Date).ToString("yyyyMMdd") + "' and HorasExtraCap>0")
         If mIdHoraExtra > 0 Then
@@ -192,6 +192,10 @@ Public Class frmRegistraHorasExtra
     Private Sub Guardar()
         ' Insert or update is decided by employee name and date, not by mIdHoraExtra. Saving a
         ' name and date that already have an entry always overwrites that entry.
+        If lstNombre.SelectedItem Is Nothing Then
+            XtraMessageBox.Show("Selecciona un empleado", "Aviso", MessageBoxButtons.OK)
+            Exit Sub
+        End If
         Dim lIdHoraExtra As Integer = AdminNET.Select_Int("select IdHoraExtra from TiempoExtra t inner join Empleados e on t.idempleado=e.idempleado where upper(nombrelargo)='" + TextoSQL(lstNombre.SelectedItem.ToString().ToUpper()) + "' and Fecha='" + CType(datFecha.EditValue, Date).ToString("yyyyMMdd") + "'")
         If lIdHoraExtra = 0 Then
             Dim lIdEmpleado As Integer = 0
