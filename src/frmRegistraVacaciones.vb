@@ -100,10 +100,11 @@ Public Class frmRegistraVacaciones
             dtFechaCiclo = DateAdd(DateInterval.Day, 1, dtFechaCiclo)
         Loop
 
-        ' DateDiff gives the days between the two dates, not counting the end date. Example:
-        ' Tuesday to the next Monday gives 6, the loop finds one Monday and no holidays, so 5
+        ' DateDiff gives the days between the two dates, not counting the end date, so one is
+        ' added to count it as the loop does. Example:
+        ' Tuesday to the next Monday gives 7, the loop finds one Monday and no holidays, so 6
         ' days.
-        iDiasTotales = DateDiff(DateInterval.Day, dtFechaInicio, dtFechaFin) - (iDiasDescanso + iDiasFeriados)
+        iDiasTotales = DateDiff(DateInterval.Day, dtFechaInicio, dtFechaFin) + 1 - (iDiasDescanso + iDiasFeriados)
 
         txtDiasDescanso.Value = iDiasDescanso
         txtDiasFeriados.Value = iDiasFeriados
@@ -125,6 +126,7 @@ Public Class frmRegistraVacaciones
             Exit Sub
         End If
         If datFechaIniciaVacacion.EditValue Is Nothing Then
+            btnGuardar.Enabled = False
             txtDiasDescanso.Value = 0
             txtDiasFeriados.Value = 0
             txtDiasTomar.Value = 0
@@ -170,6 +172,7 @@ Public Class frmRegistraVacaciones
             Exit Sub
         End If
         If datTerminaVacacion.EditValue Is Nothing Then
+            btnGuardar.Enabled = False
             txtDiasDescanso.Value = 0
             txtDiasFeriados.Value = 0
             txtDiasTomar.Value = 0
@@ -196,7 +199,7 @@ Public Class frmRegistraVacaciones
                     If Not datFechaIniciaVacacion.EditValue Is Nothing Then
                         If CDate(datTerminaVacacion.EditValue) < CDate(datFechaIniciaVacacion.EditValue) Then
                             XtraMessageBox.Show("La fecha final no puede ser menor a la fecha inicial", "Aviso", MessageBoxButtons.OK)
-                            datFechaIniciaVacacion.EditValue = Nothing
+                            datTerminaVacacion.EditValue = Nothing
                             txtDiasDescanso.Value = 0
                             txtDiasFeriados.Value = 0
                             txtDiasTomar.Value = 0

@@ -299,7 +299,7 @@ Public Class PruebasVacaciones
             ConDialogos(Sub() Expediente.btnRegistraVacaciones.PerformClick(),
                      New Action(Of Form)(Sub(f)
                                              Dim Registro = DirectCast(f, frmRegistraVacaciones)
-                                             ' Martes al lunes siguiente: seis días, uno de ellos lunes de descanso.
+                                             ' Martes al lunes siguiente: siete días, uno de ellos lunes de descanso.
                                              Registro.datFechaIniciaVacacion.EditValue = Lunes.AddDays(1)
                                              Registro.datTerminaVacacion.EditValue = Lunes.AddDays(7)
                                              Registro.btnGuardar.PerformClick()
@@ -314,9 +314,9 @@ Public Class PruebasVacaciones
         Dim Dias = Tabla("select d.FechaInicial, d.DiasVacaciones, d.DiasDescanso, v.SaldoDias from ControlVacacionesDias d join ControlVacaciones v on v.IdPeriodo = d.IdPeriodo where v.IdEmpleado = @p0", Id)
         Assert.Equal(1, Dias.Rows.Count)
         Assert.Equal(Lunes.AddDays(1), CDate(Dias.Rows(0)("FechaInicial")))
-        Assert.Equal(5, CInt(Dias.Rows(0)("DiasVacaciones")))
+        Assert.Equal(6, CInt(Dias.Rows(0)("DiasVacaciones")))
         Assert.Equal(1, CInt(Dias.Rows(0)("DiasDescanso")))
-        Assert.Equal(7, CInt(Dias.Rows(0)("SaldoDias")))
+        Assert.Equal(6, CInt(Dias.Rows(0)("SaldoDias")))
     End Sub
 
     <Fact>
