@@ -45,7 +45,7 @@ Public Class frmRelojChecador
 
             'Validacion de direccion IP
             Dim parts As String() = txtIP.Text.Split(New Char() {"."c})
-            If parts.Count <> 4 Then
+            If parts.Count <> 4 OrElse Not parts.All(Function(p) Byte.TryParse(p, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, Nothing)) Then
                 'Si no cumple con el rango de 4 partes
                 XtraMessageBox.Show("La dirección IP indicada no tiene el formato correcto", "Error", MessageBoxButtons.OK)
                 Return
@@ -78,7 +78,7 @@ Public Class frmRelojChecador
 
             'Validacion de direccion IP
             Dim parts As String() = txtIP.Text.Split(New Char() {"."c})
-            If parts.Count <> 4 Then
+            If parts.Count <> 4 OrElse Not parts.All(Function(p) Byte.TryParse(p, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, Nothing)) Then
                 'Si no cumple con el rango de 4 partes
                 XtraMessageBox.Show("La dirección IP indicada no tiene el formato correcto", "Error", MessageBoxButtons.OK)
                 Return
@@ -128,16 +128,18 @@ Public Class frmRelojChecador
     ''' </summary>
     Private Sub AltaUsuariosReloj()
 
-        Dim cnn As New SqlConnection(Globales.AdminNET.Conexion)
-        cnn.Open()
+        Using cnn As New SqlConnection(Globales.AdminNET.Conexion)
+            cnn.Open()
 
-        Dim cmd As SqlCommand = New SqlCommand("sp_AltaReloj", cnn)
-        cmd.CommandType = CommandType.StoredProcedure
-        ' 0 removes the command time limit, because registering every user can take long.
-        cmd.CommandTimeout = 0
+            Using cmd As SqlCommand = New SqlCommand("sp_AltaReloj", cnn)
+                cmd.CommandType = CommandType.StoredProcedure
+                ' 0 removes the command time limit, because registering every user can take long.
+                cmd.CommandTimeout = 0
 
-        cmd.Parameters.Add("@IdReloj", SqlDbType.Int).Value = iIdReloj
-        cmd.ExecuteNonQuery()
+                cmd.Parameters.Add("@IdReloj", SqlDbType.Int).Value = iIdReloj
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
 
     End Sub
 
