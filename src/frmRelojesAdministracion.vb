@@ -53,15 +53,17 @@ Public Class frmRelojesAdministracion
             Exit Sub
         End If
 
-        Dim cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
-        cnx.Open()
-        ' sp_PreparaDepuracion takes no parameters, so the counts above do not limit what it
-        ' deletes.
-        Dim cmd As New SqlClient.SqlCommand("sp_PreparaDepuracion", cnx)
-        cmd.CommandType = CommandType.StoredProcedure
-        ' A timeout of 0 means no limit, so the form waits until the procedure finishes.
-        cmd.CommandTimeout = 0
-        cmd.ExecuteNonQuery()
+        Using cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
+            cnx.Open()
+            ' sp_PreparaDepuracion takes no parameters, so the counts above do not limit what it
+            ' deletes.
+            Using cmd As New SqlClient.SqlCommand("sp_PreparaDepuracion", cnx)
+                cmd.CommandType = CommandType.StoredProcedure
+                ' A timeout of 0 means no limit, so the form waits until the procedure finishes.
+                cmd.CommandTimeout = 0
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
         XtraMessageBox.Show("Los registros de usuarios han sido depurados correctamente", "Aviso", MessageBoxButtons.OK)
 
     End Sub
@@ -91,16 +93,18 @@ Public Class frmRelojesAdministracion
             Exit Sub
         End If
 
-        Dim cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
-        cnx.Open()
-        Dim cmd As New SqlClient.SqlCommand("sp_BorrarUsuariosRelojes", cnx)
-        cmd.CommandType = CommandType.StoredProcedure
-        cmd.CommandTimeout = 0
+        Using cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
+            cnx.Open()
+            Using cmd As New SqlClient.SqlCommand("sp_BorrarUsuariosRelojes", cnx)
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.CommandTimeout = 0
 
-        ' Passing 1 keeps fingerprints in the database. This flag is the only difference from the
-        ' full delete, which passes 0.
-        cmd.Parameters.Add("@ConservarHuellas", SqlDbType.Int).Value = 1
-        cmd.ExecuteNonQuery()
+                ' Passing 1 keeps fingerprints in the database. This flag is the only difference from the
+                ' full delete, which passes 0.
+                cmd.Parameters.Add("@ConservarHuellas", SqlDbType.Int).Value = 1
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
         XtraMessageBox.Show("Los usuarios fueron borrados correctamente", "Aviso", MessageBoxButtons.OK)
 
     End Sub
@@ -116,28 +120,32 @@ Public Class frmRelojesAdministracion
             Exit Sub
         End If
 
-        Dim cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
-        cnx.Open()
-        Dim cmd As New SqlClient.SqlCommand("sp_BorrarUsuariosRelojes", cnx)
-        cmd.CommandType = CommandType.StoredProcedure
-        cmd.CommandTimeout = 0
+        Using cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
+            cnx.Open()
+            Using cmd As New SqlClient.SqlCommand("sp_BorrarUsuariosRelojes", cnx)
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.CommandTimeout = 0
 
-        cmd.Parameters.Add("@ConservarHuellas", SqlDbType.Int).Value = 0
-        cmd.ExecuteNonQuery()
+                cmd.Parameters.Add("@ConservarHuellas", SqlDbType.Int).Value = 0
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
         XtraMessageBox.Show("El borrado total fue relizado correctamente", "Aviso", MessageBoxButtons.OK)
     End Sub
 
     Private Sub btnRegistrarUsuarios_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRegistrarUsuarios.ItemClick
-        Dim cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
-        cnx.Open()
-        Dim cmd As New SqlClient.SqlCommand("sp_RegistraUsuarios", cnx)
-        cmd.CommandType = CommandType.StoredProcedure
-        cmd.CommandTimeout = 0
-        Dim registros As Integer = 0
+        Using cnx As New SqlClient.SqlConnection(AdminNET.Conexion)
+            cnx.Open()
+            Using cmd As New SqlClient.SqlCommand("sp_RegistraUsuarios", cnx)
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.CommandTimeout = 0
+                Dim registros As Integer = 0
 
-        ' The count shown to the user is the first column of the first row the procedure returns.
-        registros = cmd.ExecuteScalar()
-        XtraMessageBox.Show("Se realizaron " & registros & " registros", "Aviso", MessageBoxButtons.OK)
+                ' The count shown to the user is the first column of the first row the procedure returns.
+                registros = cmd.ExecuteScalar()
+                XtraMessageBox.Show("Se realizaron " & registros & " registros", "Aviso", MessageBoxButtons.OK)
+            End Using
+        End Using
 
     End Sub
 
