@@ -152,6 +152,8 @@ Public Class frmSabadosDescanso
 
         ' Cells are read by field name, so these lookups do not depend on the column order set in
         ' Load.
+        Dim vista As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
+        If Not vista.IsDataRow(vista.FocusedRowHandle) Then Exit Sub
         Dim nombre As String = CStr(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Nombre"))
         Dim idDepartamento As Integer = CInt(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("IdDepartamento"))
         Dim idEmpleado As Integer = CInt(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("IdEmpleadoNominas"))
