@@ -19,6 +19,11 @@ Public Class frmTableroInicial
             ' text; the adapter queries pass it as @usuario instead.
             Dim usuarioSql As String = usuario.Replace("'", "''")
             Dim sqlCon As New SqlClient.SqlConnection(Globales.AdminNET.Conexion)
+            Me.AdminNETDataSet.vIncidentesDia.Clear()
+            Me.AdminNETDataSet.vEmpleadosSinHuella.Clear()
+            Me.AdminNETDataSet.vCumpleanios.Clear()
+            Me.AdminNETDataSet.vVacacionesPendientes.Clear()
+            Me.AdminNETDataSet.vVacacionesPorVencer.Clear()
             Dim dataAdapter As SqlDataAdapter
             ' The selected column names must match the typed table's columns for Fill to map them.
             dataAdapter = New SqlDataAdapter("select iddepartamento,nombrelargo,Tipo,Acciones from vIncidentesDia where iddepartamento in (select IdDepartamento from Departamentos where idempleado in (select IdEmpleado from Usuarios where usuario=@usuario))", sqlCon)
