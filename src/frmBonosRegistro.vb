@@ -52,7 +52,7 @@ Public Class frmBonosRegistro
                 Adaptador = New SqlDataAdapter("select nombrelargo,Descripcion,PorcBono,c.Monto as MontoBase,d.Monto,EsFijo, Observaciones, 0 as iddepartamento from BonosDetalle d inner join BonosCatalogo c on d.IdBono=c.IdBono inner join Empleados e on d.IdEmpleado=e.idempleado where Periodo=" & Periodo & " And e.idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera')))", Conexion)
                 Adaptador.Fill(AdminNETDataSet.vBonosDetalle)
             End If
-            If UsuarioActivo = "USRDEPTO" Then
+            If UsuarioActivo <> "USRALMACEN" And UsuarioActivo <> "USRCOBRANZA" Then
                 Adaptador = New SqlDataAdapter("select nombrelargo,Descripcion,PorcBono,c.Monto as MontoBase,d.Monto,EsFijo, Observaciones, 0 as iddepartamento from BonosDetalle d inner join BonosCatalogo c on d.IdBono=c.IdBono inner join Empleados e on d.IdEmpleado=e.idempleado where Periodo=" & Periodo & " And e.idempleado IN (
                                                         select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')))", Conexion)
                 Adaptador.Fill(AdminNETDataSet.vBonosDetalle)
@@ -93,7 +93,7 @@ Public Class frmBonosRegistro
                         Adaptador = New SqlDataAdapter("select nombrelargo, Descripcion,case when c.EsFijo=1 then 100 else 0 end as PorcBono, c.Monto as MontoBase, case when c.EsFijo=1 then c.Monto else 0 end as Monto,c.EsFijo,'' as Observaciones,iddepartamento from BonosRelacion r inner join BonosCatalogo c on r.IdBono=c.IdBono inner join Empleados e on r.IdEmpleado=e.idempleado where e.idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera')))", Conexion)
                         Adaptador.Fill(AdminNETDataSet.vBonosDetalle)
                     End If
-                    If UsuarioActivo = "USRDEPTO" Then
+                    If UsuarioActivo <> "USRALMACEN" And UsuarioActivo <> "USRCOBRANZA" Then
                         Adaptador = New SqlDataAdapter("select nombrelargo, Descripcion,case when c.EsFijo=1 then 100 else 0 end as PorcBono, c.Monto as MontoBase, case when c.EsFijo=1 then c.Monto else 0 end as Monto,c.EsFijo,'' as Observaciones,iddepartamento from BonosRelacion r inner join BonosCatalogo c on r.IdBono=c.IdBono inner join Empleados e on r.IdEmpleado=e.idempleado where e.idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')))", Conexion)
                         Adaptador.Fill(AdminNETDataSet.vBonosDetalle)
                     End If
@@ -252,7 +252,7 @@ Public Class frmBonosRegistro
                     Adaptador1 = New SqlDataAdapter("select nombrelargo,Descripcion,PorcBono,c.Monto as MontoBase,d.Monto,EsFijo, Observaciones, 0 as iddepartamento from BonosDetalle d inner join BonosCatalogo c on d.IdBono=c.IdBono inner join Empleados e on d.IdEmpleado=e.idempleado where Periodo=" & PeriodoA & " And e.idempleado IN (select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera')))", Conexion1)
                     Adaptador1.Fill(AdminNETDataSet.vBonosDetalle)
                 End If
-                If UsuarioActivo = "USRDEPTO" Then
+                If UsuarioActivo <> "USRALMACEN" And UsuarioActivo <> "USRCOBRANZA" Then
                     Adaptador1 = New SqlDataAdapter("select nombrelargo,Descripcion,PorcBono,c.Monto as MontoBase,d.Monto,EsFijo, Observaciones, 0 as iddepartamento from BonosDetalle d inner join BonosCatalogo c on d.IdBono=c.IdBono inner join Empleados e on d.IdEmpleado=e.idempleado where Periodo=" & PeriodoA & " And e.idempleado IN (
                                                         select idempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')))", Conexion1)
                     Adaptador1.Fill(AdminNETDataSet.vBonosDetalle)

@@ -32,9 +32,7 @@ Public Class frmTiempoExtra
         Else
             ' Counts the departments where the user's employee is the IdBonos contact.
             Dim existe As Integer = AdminNET.Select_Int("Select COUNT(IdDepartamento) from Departamentos where IdBonos In (Select X.idempleado from Empleados X inner join usuarios u On X.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')")
-            ' The warehouse and collections accounts get in without that count. BONOSUSR is not in
-            ' this list, so it sees rows only while it is the IdBonos contact of at least one
-            ' department.
+            ' The warehouse and collections accounts get in without that count.
             If existe <> 0 Or UsuarioActivo = "ALMACENUSR" Or UsuarioActivo = "COBRANZAUSR" Then
                 If UsuarioActivo = "COBRANZAUSR" Then
                     ' Scope is by role, not by department. The role names must match
@@ -43,7 +41,7 @@ Public Class frmTiempoExtra
                     adp = New SqlDataAdapter("SELECT IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus FROM vTiempoExtra WHERE HorasExtraCap>0 AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera'))) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
                     adp.Fill(AdminNETDataSet.vTiempoExtra)
                 End If
-                If UsuarioActivo = "BONOSUSR" Then
+                If UsuarioActivo <> "ALMACENUSR" And UsuarioActivo <> "COBRANZAUSR" Then
                     adp = New SqlDataAdapter("SELECT IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus FROM vTiempoExtra WHERE HorasExtraCap>0 AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "'))) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
                     adp.Fill(AdminNETDataSet.vTiempoExtra)
                 End If
@@ -100,15 +98,25 @@ Public Class frmTiempoExtra
 
                 fechaIni = New Date(drP("Anio"), drP("Mes"), 1)
                 fechaFin = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, fechaIni))
-                ' Unlike the load, this refresh runs no approval update and has no IdBonos or
-                ' role-based branch. Non-admin users are selected by zone manager or department
-                ' head only.
+                ' Unlike the load, this refresh runs no approval update.
                 If UsuarioActivo = "ADMINUNO" Or UsuarioActivo = "ADMINDOS" Or UsuarioActivo = "ADMINTRES" Then
                     adp = New SqlDataAdapter("select IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus from vTiempoExtra where HorasExtraCap>0 and iddepartamento in (select iddepartamento from departamentos where departamentos.idempleado in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado )) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
                     adp.Fill(AdminNETDataSet.vTiempoExtra)
                     Exit Sub
                 Else
 
+                    Dim existe As Integer = AdminNET.Select_Int("Select COUNT(IdDepartamento) from Departamentos where IdBonos In (Select X.idempleado from Empleados X inner join usuarios u On X.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')")
+                    If existe <> 0 Or UsuarioActivo = "ALMACENUSR" Or UsuarioActivo = "COBRANZAUSR" Then
+                        If UsuarioActivo = "COBRANZAUSR" Then
+                            adp = New SqlDataAdapter("SELECT IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus FROM vTiempoExtra WHERE HorasExtraCap>0 AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera'))) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
+                        ElseIf UsuarioActivo = "ALMACENUSR" Then
+                            adp = New SqlDataAdapter("SELECT IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus FROM vTiempoExtra WHERE HorasExtraCap>0 AND codigoempleado IN (SELECT codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND  p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Jefe De Almacen','Almacenista','Chofer'))) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
+                        Else
+                            adp = New SqlDataAdapter("SELECT IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus FROM vTiempoExtra WHERE HorasExtraCap>0 AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "'))) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
+                        End If
+                        adp.Fill(AdminNETDataSet.vTiempoExtra)
+                        Exit Sub
+                    End If
                     Dim zon As Integer = AdminNET.Select_Int("Select count(*) from Departamentos where IdGerenteZona In (Select X.idempleado from Empleados X inner join usuarios u On X.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')")
                     If zon <> 0 Then
                         adp = New SqlDataAdapter("select IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus from vTiempoExtra where HorasExtraCap>0 and iddepartamento in (select iddepartamento from departamentos where departamentos.IdGerenteZona in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "') OR departamentos.idempleado in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')) And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
@@ -163,7 +171,7 @@ Public Class frmTiempoExtra
                             dt = New SqlDataAdapter("select IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus from vTiempoExtra where HorasExtraCap>0  AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where p.idpuesto IN (SELECT idpuesto FROM Puestos WHERE descripcion IN ('Coordinadora de cobranza','Cobrador','Cajera'))))" & " And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
                             dt.Fill(AdminNETDataSet.vTiempoExtra)
                         End If
-                        If UsuarioActivo = "BONOSUSR" Then
+                        If UsuarioActivo <> "ALMACENUSR" And UsuarioActivo <> "COBRANZAUSR" Then
                             dt = New SqlDataAdapter("select IdHoraExtra,IdDepartamento,Departamento,Puesto,Nombre,Periodo,Fecha,HorasExtraCap,HorasExtraAuto,DiferenciaHoras,MinutosExcluidos,Observaciones,Estatus from vTiempoExtra where HorasExtraCap>0  AND codigoempleado IN (select codigoempleado from Empleados e inner join Puestos p on e.idpuesto = p.idpuesto where estadoempleado<>'B' AND e.iddepartamento in (select iddepartamento from departamentos where departamentos.IdBonos in (select X.idempleado from empleados x inner join usuarios u on x.idempleado=u.idempleado where usuario='" & Replace(UsuarioActivo, "'", "''") & "')))" & " And Fecha BETWEEN  '" & fechaIni.ToString("yyyyMMdd") & "' And  '" & fechaFin.ToString("yyyyMMdd") & "'", cn)
                             dt.Fill(AdminNETDataSet.vTiempoExtra)
                         End If
