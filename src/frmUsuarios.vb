@@ -2,6 +2,7 @@ Imports DevExpress.XtraEditors
 Public Class frmUsuarios
 
     Dim mNombreUsuario As String
+    Dim mIdsEmpleados As New List(Of Integer)
 
 
 
@@ -10,9 +11,10 @@ Public Class frmUsuarios
     Sub New()
         InitializeComponent()
         'lena el combo de empleados que aun no se dan de alta en la lista de usuarios
-        Dim dt = AdminNET.Get_Data("select NombreLargo from Empleados where estadoempleado<>'B' and idempleado not in (select idempleado from usuarios) ORDER BY NombreLargo", "Data")
+        Dim dt = AdminNET.Get_Data("select IdEmpleado,NombreLargo from Empleados where estadoempleado<>'B' and idempleado not in (select idempleado from usuarios) ORDER BY NombreLargo", "Data")
         For Each dr As DataRow In dt.Rows
             lstEmpleados.Properties.Items.Add(dr("NombreLargo").ToString)
+            mIdsEmpleados.Add(CInt(dr("IdEmpleado")))
         Next
         lstPerfil.Properties.Items.Add("Administrador")
         lstPerfil.Properties.Items.Add("Gerente")
@@ -37,8 +39,8 @@ Public Class frmUsuarios
             lstEmpleados.Text = dr("NombreLargo").ToString
             txtUsuario.Text = dr("Usuario").ToString
             lstPerfil.Text = dr("Perfil").ToString
-            txtPass.Text = AdminNET.Desencriptar(dr("ClaveAcceso").ToString)
-            txtConfirmPass.Text = AdminNET.Desencriptar(dr("ClaveAcceso").ToString)
+            txtPass.Text = String.Empty
+            txtConfirmPass.Text = String.Empty
             chActivo.Checked = CBool(IIf(CInt(dr("Estatus")) = 1, True, False))
 
             lstEmpleados.Enabled = False
@@ -99,7 +101,7 @@ Public Class frmUsuarios
                 Case "Supervisor" : perfilUsuario = 4
             End Select
 
-            Dim idEmpleado = AdminNET.Select_Int("select IdEmpleado from empleados where nombrelargo='" & Replace(lstEmpleados.SelectedItem.ToString, "'", "''") & "' and estadoempleado<>'B'")
+            Dim idEmpleado = If(lstEmpleados.SelectedIndex >= 0 AndAlso lstEmpleados.SelectedIndex < mIdsEmpleados.Count, mIdsEmpleados(lstEmpleados.SelectedIndex), AdminNET.Select_Int("select IdEmpleado from empleados where nombrelargo='" & Replace(lstEmpleados.SelectedItem.ToString, "'", "''") & "' and estadoempleado<>'B'"))
 
             AdminNET.Execute_SQL("insert into usuarios (idempleado,usuario,claveacceso,estatus,estaconectado,perfil) values (" & idEmpleado & ",'" & Replace(txtUsuario.Text, "'", "''") & "','" & Replace(AdminNET.Encriptar(txtPass.Text), "'", "''") & "',1,0," & perfilUsuario & ")")
         Else

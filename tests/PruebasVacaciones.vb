@@ -491,7 +491,7 @@ Public Class PruebasVacaciones
                                            Forma.BarButtonItem1.PerformClick()
                                        End Sub))
 
-        Assert.Equal("1234", Clave)
+        Assert.Equal("", Clave)
         Dim Fila = Tabla("select Perfil, Estatus, ClaveAcceso from Usuarios where Usuario = @p0", Usuario)
         Assert.Equal(3, CInt(Fila.Rows(0)("Perfil")))
         Assert.Equal(0, CInt(Fila.Rows(0)("Estatus")))
