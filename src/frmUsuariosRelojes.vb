@@ -79,23 +79,20 @@ Public Class frmUsuariosRelojes
             userid = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "UserId")
             nombre = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "Nombre")
 
-            ' One row per clock with estatus 0, quoted the same way as in Eliminar.
-            AdminNET.Execute_SQL("insert into UsuariosRelojRegistro (idusuario,userid,nombre,idreloj,estatus) select " & idusuario & " as idusuario," & userid & " as userid,'" & Replace(nombre, "'", "''") & "' as nombre,idreloj,0 as estatus from relojeschecadores")
-
-
-            AdminNET.Execute_SQL("delete from UsuariosHuellas where idusuario=" & idusuario)
-
-
-            AdminNET.Execute_SQL("delete from controlhuellas where idusuario=" & idusuario)
-            AdminNET.Execute_SQL("delete from controlrostros where idusuario=" & idusuario)
-
-
-            ' When this is 0 the deletes above have already run, but the grid is not refilled and
+            ' When this is 0 nothing is queued or deleted, the grid is not refilled and
             ' both buttons stay enabled.
             idempleado = AdminNET.Select_Int("select idempleado from empleados where suserid=" & userid)
             If idempleado = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show("No se pudo realizar el registro del usuario ya que no se encuentra asignado a ningún empleado", "Aviso", MessageBoxButtons.OK)
             Else
+                ' One row per clock with estatus 0, quoted the same way as in Eliminar.
+                AdminNET.Execute_SQL("insert into usuariosrelojeliminar (idusuario,userid,nombre,idreloj,estatus) select " & idusuario & " as idusuario," & userid & " as userid,'" & Replace(nombre, "'", "''") & "' as nombre,idreloj,0 as estatus from relojeschecadores")
+
+                AdminNET.Execute_SQL("delete from UsuariosHuellas where idusuario=" & idusuario)
+
+                AdminNET.Execute_SQL("delete from controlhuellas where idusuario=" & idusuario)
+                AdminNET.Execute_SQL("delete from controlrostros where idusuario=" & idusuario)
+
                 AdminNET.Execute_SQL("delete from UsuariosRelojRegistro where idempleado=" & idempleado)
                 ' Enrolls the employee again on every clock with estatus 0, after the delete above
                 ' cleared any earlier rows for them.

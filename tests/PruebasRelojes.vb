@@ -298,7 +298,31 @@ Public Class PruebasRelojes
             End Sub)
 
         Assert.Contains("No se pudo realizar el registro del usuario ya que no se encuentra asignado a ningún empleado", Dentro)
+        Assert.Equal(1, Cuenta("select count(*) from UsuariosHuellas where IdUsuario = @p0", IdUsuario))
+    End Sub
+
+    <Fact>
+    Public Sub ResetearUnUsuarioEncolaSuBajaYLoVuelveARegistrar()
+        Comun.Ingresa()
+        Dim IdEmpleado As Integer
+        Dim Persona = Nombre("RESET")
+        Dim Clave = AltaEmpleado(Persona, "A", IdEmpleado)
+        Dim IdUsuario = AltaHuella(Clave, Persona)
+
+        EnCatalogo(
+            Sub(Catalogo)
+                ConDialogos(Sub() Catalogo.btnUsuarios.PerformClick(),
+                            EnVentana(Of frmUsuariosRelojes)(
+                                Sub(Usuarios)
+                                    ClicCelda(Usuarios.GridView1, Renglon(Usuarios.GridView1, "IdUsuario", IdUsuario), "Nombre")
+                                    Usuarios.btnResetear.PerformClick()
+                                End Sub), "Yes")
+            End Sub)
+
+        Dim Relojes = Cuenta("select count(*) from RelojesChecadores")
+        Assert.Equal(Relojes, Cuenta("select count(*) from UsuariosRelojEliminar where IdUsuario = @p0 and UserID = @p1 and Estatus = 0", IdUsuario, CStr(Clave)))
         Assert.Equal(0, Cuenta("select count(*) from UsuariosHuellas where IdUsuario = @p0", IdUsuario))
+        Assert.Equal(Relojes, Cuenta("select count(*) from UsuariosRelojRegistro where IdEmpleado = @p0 and Estatus = 0", IdEmpleado))
     End Sub
 
     <Fact>
