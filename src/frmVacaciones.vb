@@ -17,7 +17,7 @@ Public Class frmVacaciones
         ' BarEditItem3 and BarEditItem4 start as text values. BarButtonItem4 keeps only their
         ' first 10 characters, so the time parts never reach the query.
         Me.BarEditItem3.EditValue = Date.Today.Year & "/" & Date.Today.Month & "/" & Date.Today.Day & " " & 1 & ":" & 0 & ":" & 0 & ":" & 0
-        Me.BarEditItem4.EditValue = Date.Today.Year & "/" & Date.Today.Month & "/" & Date.Today.Day + 7 & " " & 23 & ":" & 59 & ":" & 59 & ":" & 0
+        Me.BarEditItem4.EditValue = Date.Today.AddDays(7).Year & "/" & Date.Today.AddDays(7).Month & "/" & Date.Today.AddDays(7).Day & " " & 23 & ":" & 59 & ":" & 59 & ":" & 0
 
         ' Role names are compared as exact, case-sensitive strings. Only these four values get the
         ' seniority controls and the full Personas list.
@@ -29,8 +29,8 @@ Public Class frmVacaciones
             Me.PersonasTableAdapter.Fill(Me.AdminNETDataSet.Personas)
         Else
             ' Other users see only employees not marked 'B' whose department has the user's own
-            ' employee as idempleado or IdGerenteZona. Only the Nombre column is filled.
-            Dim sqlAdapter As New SqlClient.SqlDataAdapter("  Select e.nombrelargo As Nombre from empleados e
+            ' employee as idempleado or IdGerenteZona. Only the Nombre and Puesto columns are filled.
+            Dim sqlAdapter As New SqlClient.SqlDataAdapter("  Select e.nombrelargo As Nombre, p.descripcion As Puesto from empleados e
 	                  inner join Departamentos d on e.iddepartamento=d.IdDepartamento 
                       inner Join puestos p on e.idpuesto=p.idpuesto 
                             where e.estadoempleado <> 'B' 
@@ -241,8 +241,8 @@ Public Class frmVacaciones
         End If
     End Sub
     ''' <summary>
-    ''' Repeats the click lookup for the name now in txtNombre, without the Puesto filter. It
-    ''' reloads the first active employee whose name contains that text.
+    ''' Repeats the click lookup for the employee whose id is in idEmpleadoNomina, without the
+    ''' Puesto filter. It reloads that employee while still active.
     ''' </summary>
     Public Sub RecargarGridVacaciones()
         Dim Nombre As String = txtNombre.Text
@@ -252,7 +252,7 @@ Public Class frmVacaciones
         Dim rowFotos As DataRow
         Dim tabFotos As DataTable
         Dim frm As New frmMensaje
-        tabFotos = Globales.AdminNET.Get_Data("SELECT E.idempleado,E.nombrelargo,E.fechaalta,(D.Descripcion) as Departamento,(P.descripcion) as Puesto,FechaAntigua, E.idEmpleadoNominas  FROM Empleados E inner join Departamentos D on D.IdDepartamento = E.iddepartamento inner join Puestos P On P.idpuesto = E.idpuesto WHERE E.nombrelargo LIKE '%" & Nombre.Replace("'", "''") & "%' AND E.estadoEmpleado = 'A'", "Data")
+        tabFotos = Globales.AdminNET.Get_Data("SELECT E.idempleado,E.nombrelargo,E.fechaalta,(D.Descripcion) as Departamento,(P.descripcion) as Puesto,FechaAntigua, E.idEmpleadoNominas  FROM Empleados E inner join Departamentos D on D.IdDepartamento = E.iddepartamento inner join Puestos P On P.idpuesto = E.idpuesto WHERE E.idempleado = " & Convert.ToInt32(idEmpleadoNomina.Text) & " AND E.estadoEmpleado = 'A'", "Data")
         If tabFotos.Rows.Count > 0 Then
             rowPersona = tabFotos.Rows(0)
             Me.txtNomina.Text = rowPersona("idEmpleadoNominas").ToString
