@@ -99,7 +99,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J20 Nuevo calculo
+    ' Nuevo calculo
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -160,7 +160,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J21 Semana de la lista desde la ventana principal
+    ' Semana de la lista desde la ventana principal
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -202,7 +202,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J22 Filtros (la lista abierta desde frmNMain)
+    ' Filtros (la lista abierta desde frmNMain)
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -256,7 +256,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J23 Marcar descanso / permiso y revertir
+    ' Marcar descanso / permiso y revertir
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -319,7 +319,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J24 Cerrar el periodo
+    ' Cerrar el periodo
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -384,7 +384,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J25 Autorizaciones pendientes
+    ' Autorizaciones pendientes
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -426,7 +426,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J53 Avisos de autorizaciones pendientes
+    ' Avisos de autorizaciones pendientes
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -484,7 +484,7 @@ Public Class PruebasAsistencia
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J52 Tablero de inicio
+    ' Tablero de inicio
     ' ---------------------------------------------------------------------------------------
 
     <Fact>

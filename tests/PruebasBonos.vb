@@ -2,11 +2,11 @@ Imports System.IO
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DX_AdminRelojes
 
-''' <summary>Tiempo extra y bonos (J26 a J33), desde las ventanas principales del programa.</summary>
+''' <summary>Tiempo extra y bonos, desde las ventanas principales del programa.</summary>
 Public Class PruebasBonos
 
     ' ---------------------------------------------------------------------------------------
-    ' J26 Historial de horas extra del mes abierto
+    ' Historial de horas extra del mes abierto
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -42,7 +42,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J27 Registro, cambio y baja de una captura de tiempo extra
+    ' Registro, cambio y baja de una captura de tiempo extra
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -112,7 +112,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J28 Comparativo de horas extra
+    ' Comparativo de horas extra
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -141,7 +141,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J29 Catalogo de bonos
+    ' Catalogo de bonos
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -186,7 +186,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J30 Asignacion de bonos
+    ' Asignacion de bonos
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -244,7 +244,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J31 Registro de bonos del mes (todos los empleados)
+    ' Registro de bonos del mes (todos los empleados)
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -316,7 +316,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J32 Registro de bonos de un empleado
+    ' Registro de bonos de un empleado
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -354,7 +354,7 @@ Public Class PruebasBonos
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J33 Cierre del periodo de bonos y horas extra
+    ' Cierre del periodo de bonos y horas extra
     ' ---------------------------------------------------------------------------------------
 
     <Fact>

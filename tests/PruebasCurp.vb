@@ -1,7 +1,7 @@
 Imports DX_AdminRelojes
 
 ''' <summary>
-''' El CURP (J02, J04): la plantilla de frmMain y el alta de empleado consultan el servicio de
+''' El CURP: la plantilla de frmMain y el alta de empleado consultan el servicio de
 ''' CURP (sustituto en 127.0.0.1) y guardan lo que éste responde.
 ''' </summary>
 Public Class PruebasCurp
@@ -32,7 +32,7 @@ Public Class PruebasCurp
         End Try
     End Function
 
-    ' ------------------------------------------------------------------ J02 CURP en la plantilla
+    ' ------------------------------------------------------------------ CURP en la plantilla
 
     <Fact>
     Public Sub UnCurpBienFormadoLlenaLaFechaElSexoYElEstadoDelEmpleado()
@@ -89,7 +89,7 @@ Public Class PruebasCurp
         End Try
     End Sub
 
-    ' ------------------------------------------------------------------ J04 alta de empleado
+    ' ------------------------------------------------------------------ alta de empleado
 
     <Fact>
     Public Sub ElAltaDeEmpleadoLlenaSusDatosDesdeElCurp()

@@ -4,7 +4,7 @@ Imports DX_AdminRelojes
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
-''' Plantilla, expediente, departamentos y horarios (J01, J03, J05-J11, J40): cada prueba abre la
+''' Plantilla, expediente, departamentos y horarios: cada prueba abre la
 ''' ventana como lo hace el programa, llena sus editores y revisa la rejilla o la base.
 ''' </summary>
 Public Class PruebasEmpleados
@@ -26,7 +26,7 @@ Public Class PruebasEmpleados
         Return -1
     End Function
 
-    ' ------------------------------------------------------------------ J01 plantilla
+    ' ------------------------------------------------------------------ plantilla
 
     <Fact>
     Public Sub LaPlantillaDelGerenteMuestraSusDepartamentosYFiltraLosSinHorario()
@@ -87,7 +87,7 @@ Public Class PruebasEmpleados
         End Using
     End Sub
 
-    ' ------------------------------------------------------------------ J03 y J05 expediente
+    ' ------------------------------------------------------------------ expediente
 
     Private Shared Function AbreExpedienteAlta(Principal As frmMain, IdEmpleado As Integer, Optional Actualiza As Boolean = True) As frmEmpleadosAlta
         If Actualiza Then Principal.BarButtonItem1.PerformClick() ' "Actualizar"
@@ -165,7 +165,7 @@ Public Class PruebasEmpleados
         Assert.False(IsDBNull(Fila("FechaReingreso")))
     End Sub
 
-    ' ------------------------------------------------------------------ J06, J07, J11 expediente (frmExpediente)
+    ' ------------------------------------------------------------------ expediente (frmExpediente)
 
     Private Shared Function AbreExpediente(IdEmpleado As Integer) As frmExpediente
         Dim Lista As New frmEmpleados()
@@ -247,7 +247,7 @@ Public Class PruebasEmpleados
         Assert.Equal(0, CInt(Sql("select count(*) from ArchivoEmpleados where IdEmpleado = @p0", IdEmpleado)))
     End Sub
 
-    ' ------------------------------------------------------------------ J08 departamentos
+    ' ------------------------------------------------------------------ departamentos
 
     <Fact>
     Public Sub UnDepartamentoNuevoSeGuardaConSuCentroDeCostos()
@@ -288,7 +288,7 @@ Public Class PruebasEmpleados
         Assert.Equal(Antes, CInt(Sql("select count(*) from Departamentos")))
     End Sub
 
-    ' ------------------------------------------------------------------ J09 catálogo de horarios
+    ' ------------------------------------------------------------------ catálogo de horarios
 
     <Fact>
     Public Sub UnHorarioNuevoDelCatalogoSeGuardaConSuCodigo()
@@ -335,7 +335,7 @@ Public Class PruebasEmpleados
         Assert.Equal(0, CInt(Sql("select count(*) from HorariosListado where HoraInicial = '15:00' and HoraFinal = '07:00'")))
     End Sub
 
-    ' ------------------------------------------------------------------ J10 asignación de horarios
+    ' ------------------------------------------------------------------ asignación de horarios
 
     Private Shared Sub LlenaDias(Vista As GridView, Dias As Integer)
         For i As Integer = 0 To Dias - 1
@@ -389,7 +389,7 @@ Public Class PruebasEmpleados
         Assert.Equal(0, CInt(Sql("select count(*) from HorariosAsignacion where IdEmpleado = @p0", IdEmpleado)))
     End Sub
 
-    ' ------------------------------------------------------------------ J11 horario desde el expediente
+    ' ------------------------------------------------------------------ horario desde el expediente
 
     <Fact>
     Public Sub ElHorarioSeEditaDesdeElExpedienteEligiendoloDelCatalogo()
@@ -417,7 +417,7 @@ Public Class PruebasEmpleados
         Assert.Equal(5, CInt(Sql("select count(*) from HorariosDefinicion d inner join HorariosAsignacion a on d.IdHorarioAsignacion = a.IdHorarioAsignacion where a.IdEmpleado = @p0", IdEmpleado)))
     End Sub
 
-    ' ------------------------------------------------------------------ J40 sincronización con nóminas
+    ' ------------------------------------------------------------------ sincronización con nóminas
 
     <Fact>
     Public Sub LaSincronizacionTraeLosCambiosDeLaNomina()

@@ -147,7 +147,7 @@ Public Class PruebasRelojes
         End Try
     End Sub
 
-    ' ------------------------------------------------------------------ J12 a J16: el catálogo
+    ' ------------------------------------------------------------------ el catálogo
 
     <Fact>
     Public Sub UnRelojNuevoConIPRepetidaSeRechazaYUnoBuenoSeGuardaYEncolaALosEmpleados()
@@ -347,7 +347,7 @@ Public Class PruebasRelojes
         Assert.Equal(0, Cuenta("select count(*) from UsuariosRelojRegistro where IdEmpleado = @p0 and Estatus <> 0", IdEmpleado))
     End Sub
 
-    ' ------------------------------------------------------------------ J17 a J19: el dispositivo
+    ' ------------------------------------------------------------------ el dispositivo
 
     <Fact>
     Public Sub EstablecerLaHoraYLeerlaDevuelveLaHoraEstablecida()

@@ -1,6 +1,6 @@
 Imports DX_AdminRelojes
 
-''' <summary>El tablero de indicadores (J51) y el estilo visual (J54) de frmMain.</summary>
+''' <summary>El tablero de indicadores y el estilo visual de frmMain.</summary>
 Public Class PruebasTablero
 
     <Fact>

@@ -129,7 +129,7 @@ Public Class PruebasVacaciones
     End Function
 
     ' ---------------------------------------------------------------------------------------
-    ' J34 Consultar los periodos vacacionales de un empleado
+    ' Consultar los periodos vacacionales de un empleado
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -162,7 +162,7 @@ Public Class PruebasVacaciones
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J35 Programar, cambiar o eliminar días de vacaciones; la solicitud sale por correo
+    ' Programar, cambiar o eliminar días de vacaciones; la solicitud sale por correo
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -280,7 +280,7 @@ Public Class PruebasVacaciones
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J36 Registrar días de vacaciones desde el expediente
+    ' Registrar días de vacaciones desde el expediente
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -350,7 +350,7 @@ Public Class PruebasVacaciones
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J37 Fijar la antigüedad de un empleado
+    ' Fijar la antigüedad de un empleado
     ' ---------------------------------------------------------------------------------------
 
     <Fact>
@@ -376,7 +376,7 @@ Public Class PruebasVacaciones
     End Sub
 
     ' ---------------------------------------------------------------------------------------
-    ' J38 Crear un usuario; J39 cambiar su perfil, estado o contraseña, o eliminarlo
+    ' Crear un usuario; cambiar su perfil, estado o contraseña, o eliminarlo
     ' ---------------------------------------------------------------------------------------
 
     ''' <summary>
