@@ -214,14 +214,14 @@ Partial Public Class frmEmpleadosAlta
             Exit Sub
         End If
 
-        ' This applies only to a new employee. The question must be answered Yes (MsgBox result 6)
-        ' to go on. Any other answer returns the cursor to the company list.
+        ' This applies only to a new employee. The question must be answered Yes to go on. Any
+        ' other answer returns the cursor to the company list.
         If mintIdEmpleado = 0 Then
             If lstEmpresa.SelectedItem.ToString = "PELLETIA" Then
                 XtraTabControl1.SelectedTabPage = XtraTabPage2
                 lstEmpresa.Focus()
                 Dim intResultado As Integer = MsgBox("La politica de la empresa indica que los nuevos ingresos deben de ser registrados como parte de Adecco. ¿Continuar con el alta como parte de Pelletia?", MsgBoxStyle.YesNo, "Atención...")
-                If intResultado <> 6 Then
+                If intResultado <> MsgBoxResult.Yes Then
                     XtraTabControl1.SelectedTabPage = XtraTabPage2
                     lstEmpresa.Focus()
                     Exit Sub
