@@ -146,7 +146,7 @@ Public Class frmImportarHorarios
         Dim Nombre As String = ""
         Dim ClaveHorario As String = ""
         ' Starts as "?" so the first data row always counts as a new employee.
-        Dim NombreViejo As String = "?"
+        Dim ClaveVieja As String = "?"
         Dim EstadoBorrar As Boolean = True
         Dim IdEmpleado As Integer = 0
         Dim IdHorario As Integer = 0
@@ -167,7 +167,7 @@ Public Class frmImportarHorarios
                 ' that.
                 If chBorrar.Checked = True Then
                     'Borramos el horario existente
-                    If NombreViejo <> GridView1.GetRowCellValue(I, "Clave").ToString Then
+                    If ClaveVieja <> GridView1.GetRowCellValue(I, "Clave").ToString Then
                         IdEmpleado = Globales.AdminNET.Select_Int("Select IdEmpleado from empleados where codigoempleado='" & Replace(GridView1.GetRowCellValue(I, "Clave").ToString, "'", "''") & "'")
                         ' Definitions are deleted before their assignments because they reference
                         ' HorariosAsignacion by id.
@@ -178,13 +178,13 @@ Public Class frmImportarHorarios
                         IdHorarioAsignacion = Globales.AdminNET.Insert_SQL("Insert into HorariosAsignacion (idEmpleado,FechaInicio,Estatus,FrecuenciaRotacion,OrdenAplicacion) values (" & IdEmpleado & ",getdate(),1,'S',1) SELECT SCOPE_IDENTITY()")
                         Globales.AdminNET.Execute_SQL("Update Empleados set TieneHorario=1 where IdEmpleado=" & IdEmpleado)
                     End If
-                    NombreViejo = GridView1.GetRowCellValue(I, "Clave").ToString
+                    ClaveVieja = GridView1.GetRowCellValue(I, "Clave").ToString
                     Globales.AdminNET.Execute_SQL("Insert into HorariosDefinicion (IdHorarioAsignacion,IdHorario,DiaSemana) values (" & IdHorarioAsignacion & "," & IdHorario & "," & GetDay(GridView1.GetRowCellValue(I, "Dia").ToString) & ")")
                     ' TipoHorario 2 is "Alimentos", matching the mapping in Load. Any meal row
                     ' flags the whole assignment.
                     If TipoHorario = 2 Then Globales.AdminNET.Execute_SQL("Update HorariosAsignacion set HorarioAlimentos=1 where IdHorarioAsignacion=" & IdHorarioAsignacion)
                 Else
-                    If NombreViejo <> GridView1.GetRowCellValue(I, "Clave").ToString Then
+                    If ClaveVieja <> GridView1.GetRowCellValue(I, "Clave").ToString Then
                         IdEmpleado = Globales.AdminNET.Select_Int("Select IdEmpleado from empleados where codigoempleado='" & Replace(GridView1.GetRowCellValue(I, "Clave").ToString, "'", "''") & "'")
                         ' Without deletion, the employee's existing assignment is reused. A new
                         ' one is created only when the lookup gives 0.
@@ -194,7 +194,7 @@ Public Class frmImportarHorarios
                         End If
                         Globales.AdminNET.Execute_SQL("Update Empleados set TieneHorario=1 where IdEmpleado=" & IdEmpleado)
                     End If
-                    NombreViejo = GridView1.GetRowCellValue(I, "Clave").ToString
+                    ClaveVieja = GridView1.GetRowCellValue(I, "Clave").ToString
                     ' Matches on assignment, schedule type and weekday, so a day can hold one
                     ' shift and one meal definition. A match has its code replaced instead of
                     ' gaining a duplicate.
