@@ -154,9 +154,9 @@ Public Class frmSabadosDescanso
         ' Load.
         Dim vista As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         If Not vista.IsDataRow(vista.FocusedRowHandle) Then Exit Sub
-        Dim nombre As String = CStr(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("Nombre"))
-        Dim idDepartamento As Integer = CInt(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("IdDepartamento"))
-        Dim idEmpleado As Integer = CInt(TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("IdEmpleadoNominas"))
+        Dim nombre As String = CStr(vista.GetFocusedRowCellValue("Nombre"))
+        Dim idDepartamento As Integer = CInt(vista.GetFocusedRowCellValue("IdDepartamento"))
+        Dim idEmpleado As Integer = CInt(vista.GetFocusedRowCellValue("IdEmpleadoNominas"))
 
         Me.txtNomina.Text = idEmpleado.ToString
         Me.txtNombre.Text = nombre
