@@ -13,6 +13,13 @@ Imports System.Runtime.ConstrainedExecution
 Partial Public Class frmListaAsistencia
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        MyBase.Dispose(disposing)
+    End Sub
+
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 

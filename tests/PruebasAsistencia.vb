@@ -201,6 +201,23 @@ Public Class PruebasAsistencia
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LaListaCerradaDejaLaSolicitudDeRecargaALaSiguiente()
+        Comun.Ingresa("ADMINISTRADOR")
+        Dim Activo = Tabla("select IdPeriodo, FechaInicial from ListaAsistenciaPeriodos where Estatus = 0").Rows(0)
+        Dim Lista = AbreLista(CDate(Activo("FechaInicial")).Date, 0, CInt(Activo("IdPeriodo")))
+        Assert.True(Lista.Timer1.Enabled)
+        Lista.Timer1.Interval = 200
+        Cierra(Lista)
+        Sql("insert into ListaAsistenciaEstado (IdUsuario) select IdUsuario from Usuarios where Usuario = @p0", UsuarioActivo)
+        Try
+            Espera(Function() False, 1000)
+            Assert.Equal(1, CInt(Sql("select count(*) from ListaAsistenciaEstado l inner join Usuarios u on l.IdUsuario = u.IdUsuario where u.Usuario = @p0", UsuarioActivo)))
+        Finally
+            Sql("delete from ListaAsistenciaEstado where IdUsuario in (select IdUsuario from Usuarios where Usuario = @p0)", UsuarioActivo)
+        End Try
+    End Sub
+
     ' ---------------------------------------------------------------------------------------
     ' Filtros (la lista abierta desde frmNMain)
     ' ---------------------------------------------------------------------------------------
