@@ -87,12 +87,15 @@ Public Class frmAdministracionHorarios
                 datInicial.EditValue = CDate(R("FechaInicio"))
                 If R("FechaTermino").ToString <> "Indefinido" Then
                     datFinal.EditValue = CDate(R("FechaTermino"))
+                Else
+                    datFinal.EditValue = Nothing
                 End If
             Else
                 IdAsignacion = 0
                 CargaHorario(IdEmpleado, IdAsignacion)
             End If
         Else
+            IdAsignacion = 0
             AdminNETDataSet.vDetalleAsignaciones.Rows.Clear()
         End If
     End Sub
@@ -157,13 +160,15 @@ Public Class frmAdministracionHorarios
 
         CargaHorario(IdEmpleado, IdAsignacion)
 
-        Dim R As DataRow = AdminNETDataSet1.HorariosAsignacion.Rows(e.RowHandle)
+        Dim R As DataRow = GridView2.GetDataRow(e.RowHandle)
 
         lstEstatus.Text = R("Estatus").ToString
         lstFrecuencia.Text = R("Frecuencia").ToString
         datInicial.EditValue = CDate(R("FechaInicio"))
         If R("FechaTermino").ToString <> "Indefinido" Then
             datFinal.EditValue = CDate(R("FechaTermino"))
+        Else
+            datFinal.EditValue = Nothing
         End If
 
         ' Only Inactivo assignments can be edited. Activo and Vencido ones are shown read-only and
@@ -226,13 +231,14 @@ Public Class frmAdministracionHorarios
             Dim DA As New SqlDataAdapter("select IdHorarioAsignacion,OrdenAplicacion as No, convert(varchar,FechaInicio,111) FechaInicio,case when FechaTermino is null then 'Indefinido' else convert(varchar,FechaTermino,111) end as FechaTermino,case when Estatus=1 then 'Activo' else case when Estatus=0 then 'Inactivo' else 'Vencido' end end as Estatus,case when FrecuenciaRotacion='S' THEN 'Semanal' else case when FrecuenciaRotacion='M' THEN 'Mensual' else 'Quincenal' end end as Frecuencia from HorariosAsignacion where idempleado=" & IdEmpleado, CON)
             DA.Fill(AdminNETDataSet1.HorariosAsignacion)
 
-            ' After a delete, a blank template is loaded. If exactly one assignment remains, it is
-            ' set to status 1 (Activo) in the database.
+            ' After a delete, a blank template is loaded. If exactly one assignment remains, its
+            ' days are loaded instead and it is set to status 1 (Activo) in the database.
             If AdminNETDataSet1.HorariosAsignacion.Rows.Count < 2 Then
                 CargaHorario(IdEmpleado, 0)
                 If AdminNETDataSet1.HorariosAsignacion.Rows.Count = 1 Then
                     Dim R As DataRow = AdminNETDataSet1.HorariosAsignacion.Rows(0)
                     IdAsignacion = CInt(R("IdHorarioAsignacion"))
+                    CargaHorario(IdEmpleado, IdAsignacion)
                     lstEstatus.Text = R("Estatus").ToString
                     If R("Estatus").ToString <> "Activo" Then
                         Globales.AdminNET.Execute_SQL("Update HorariosAsignacion SET Estatus = 1 where IdHorarioAsignacion=" & IdAsignacion)
@@ -242,6 +248,8 @@ Public Class frmAdministracionHorarios
                     datInicial.EditValue = CDate(R("FechaInicio"))
                     If R("FechaTermino").ToString <> "Indefinido" Then
                         datFinal.EditValue = CDate(R("FechaTermino"))
+                    Else
+                        datFinal.EditValue = Nothing
                     End If
                 End If
             End If
@@ -350,7 +358,7 @@ Public Class frmAdministracionHorarios
             ' Only the first letter of the frequency is stored: Semanal is S, Quincenal is Q,
             ' Mensual is M. When read back, only S and M are mapped, and every other letter shows
             ' as Quincenal.
-            Globales.AdminNET.Execute_SQL("Update HorariosAsignacion SET FechaInicio =  '" & _FechaInicio.ToString("yyyy-MM-dd 00:00:00") & "', FechaTermino = '" & _FechaFinal.ToString("yyyy-MM-ddT00:00:00") & "', Estatus = " & Est & ", FrecuenciaRotacion = '" & Mid(lstFrecuencia.SelectedItem.ToString, 1, 1) & "' Where IdHorarioAsignacion = '" & IdAsignacion.ToString & "' ")
+            Globales.AdminNET.Execute_SQL("Update HorariosAsignacion SET FechaInicio =  '" & _FechaInicio.ToString("yyyy-MM-ddT00:00:00") & "', FechaTermino = " & If(datFinal.EditValue Is Nothing, "NULL", "'" & _FechaFinal.ToString("yyyy-MM-ddT00:00:00") & "'") & ", Estatus = " & Est & ", FrecuenciaRotacion = '" & Mid(lstFrecuencia.SelectedItem.ToString, 1, 1) & "' Where IdHorarioAsignacion = '" & IdAsignacion.ToString & "' ")
         Else
 
             Dim _FechaInicio As Date = CDate(datInicial.EditValue)
@@ -365,7 +373,7 @@ Public Class frmAdministracionHorarios
             ' The new assignment is placed after the employee's highest OrdenAplicacion.
             Orden = Globales.AdminNET.Select_Int("select MAX(OrdenAplicacion) from HorariosAsignacion where IdEmpleado=" + IdEmpleado.ToString)
 
-            Globales.AdminNET.Execute_SQL("insert into HorariosAsignacion (OrdenAplicacion,IdEmpleado,FechaInicio,Estatus,FrecuenciaRotacion) values (" + (Orden + 1).ToString + "," + IdEmpleado.ToString + ",'" & _FechaInicio.ToString("yyyy-MM-ddT00:00:00") & "'," & _Estatus & ",'" & Mid(lstFrecuencia.SelectedItem.ToString, 1, 1) & "')")
+            Globales.AdminNET.Execute_SQL("insert into HorariosAsignacion (OrdenAplicacion,IdEmpleado,FechaInicio,FechaTermino,Estatus,FrecuenciaRotacion) values (" + (Orden + 1).ToString + "," + IdEmpleado.ToString + ",'" & _FechaInicio.ToString("yyyy-MM-ddT00:00:00") & "'," & If(datFinal.EditValue Is Nothing, "NULL", "'" & _FechaFinal.ToString("yyyy-MM-ddT00:00:00") & "'") & "," & _Estatus & ",'" & Mid(lstFrecuencia.SelectedItem.ToString, 1, 1) & "')")
             ' The new id is taken as the highest IdHorarioAsignacion for this employee. This
             ' relies on the row just inserted being that one.
             IdAsignacion = Globales.AdminNET.Select_Int("select top 1 IdHorarioAsignacion from HorariosAsignacion where IdEmpleado=" + IdEmpleado.ToString + " order by IdHorarioAsignacion desc")

@@ -70,14 +70,60 @@ Public Class PruebasFormularios
             Cierra(Principal)
         End Try
 
-        Dim Asignacion = Tabla("select IdHorarioAsignacion, FechaInicio, FrecuenciaRotacion, Estatus from HorariosAsignacion where IdEmpleado = @p0", Empleado.Item1)
+        Dim Asignacion = Tabla("select IdHorarioAsignacion, FechaInicio, FechaTermino, FrecuenciaRotacion, Estatus from HorariosAsignacion where IdEmpleado = @p0", Empleado.Item1)
         Assert.Equal(1, Asignacion.Rows.Count)
         Assert.Equal(Sabado, CDate(Asignacion.Rows(0)("FechaInicio")).Date)
+        Assert.Equal(Sabado.AddDays(6), CDate(Asignacion.Rows(0)("FechaTermino")).Date)
         Assert.Equal("S", CStr(Asignacion.Rows(0)("FrecuenciaRotacion")))
         Dim Definidos = Tabla("select d.DiaSemana from HorariosDefinicion d inner join HorariosListado h on d.IdHorario = h.IdHorario " &
                               "where d.IdHorarioAsignacion = @p0 and h.TipoHorario = 1 and h.HoraInicial = '07:30:00' and h.HoraFinal = '16:30:00' order by d.DiaSemana",
                               Asignacion.Rows(0)("IdHorarioAsignacion"))
         Assert.Equal({1, 2, 3, 4, 5}, Definidos.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LaAsignacionElegidaEsLaQueSeMuestraSeGuardaYQuedaAlBorrarLaOtra()
+        Comun.Ingresa()
+        Dim Uno = NuevoEmpleado()
+        Dim Dos = NuevoEmpleado()
+        Dim Asigna = Function(Empleado As Integer, Orden As Integer, Inicio As Date, Fin As Object, Estatus As Integer, Horario As Integer)
+                         Dim Id = CInt(Sql("insert into HorariosAsignacion (IdEmpleado, OrdenAplicacion, FechaInicio, FechaTermino, Estatus, FrecuenciaRotacion) " &
+                                           "values (@p0, @p1, @p2, @p3, @p4, 'S'); select SCOPE_IDENTITY()", Empleado, Orden, Inicio, Fin, Estatus))
+                         Sql("insert into HorariosDefinicion (IdHorarioAsignacion, IdHorario, DiaSemana) select @p0, @p1, d from generate_series(1, 5) d", Id, Horario)
+                         Return Id
+                     End Function
+        Asigna(Uno.Item1, 1, New Date(2026, 1, 3), New Date(2026, 1, 9), 1, 1)
+        Dim Activa = Asigna(Dos.Item1, 1, New Date(2026, 2, 7), New Date(2026, 2, 13), 1, 4)
+        Asigna(Dos.Item1, 2, New Date(2027, 3, 6), Nothing, 0, 6)
+        Dim Principal As frmNMain = Nothing
+        Try
+            Dim Horarios = AbreHorarios(Principal)
+            EligeEmpleado(Horarios, Uno.Item2)
+            Assert.True(Espera(Function() Horarios.btnEliminar.Enabled, 3000))
+            ' Con dos asignaciones no queda elegida ninguna, tampoco la del empleado anterior.
+            EligeEmpleado(Horarios, Dos.Item2)
+            Assert.True(Espera(Function() Not Horarios.btnEliminar.Enabled, 3000))
+            ' Con la lista ordenada se muestra el renglón pulsado: la inactiva, sin fecha de término.
+            Dim Asignaciones = Horarios.GridView2
+            Asignaciones.Columns("No").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+            ClicCelda(Asignaciones, 0, "No")
+            Assert.Equal("Inactivo", Horarios.lstEstatus.Text)
+            Assert.Null(Horarios.datFinal.EditValue)
+            Assert.Contains("Horario agregado", ConDialogos(Sub() Horarios.btnGuardar.PerformClick(), "OK"))
+            ' Al borrar la activa se muestran los días de la que queda.
+            ClicCelda(Asignaciones, Enumerable.Range(0, Asignaciones.RowCount).First(Function(i) CInt(Asignaciones.GetRowCellValue(i, "IdHorarioAsignacion")) = Activa), "No")
+            ConDialogos(Sub() Horarios.btnEliminar.PerformClick(), "Yes")
+            Dim Dias = Horarios.AdvBandedGridView2
+            Dim Lunes = Enumerable.Range(0, Dias.RowCount).First(Function(i) CInt(Dias.GetRowCellValue(i, "Dia")) = 1)
+            Assert.Equal(New TimeSpan(8, 0, 0), CType(Dias.GetRowCellValue(Lunes, "HoraInicial"), TimeSpan))
+            Assert.Null(Horarios.datFinal.EditValue)
+        Finally
+            Cierra(Principal)
+        End Try
+        Dim Queda = Tabla("select FechaInicio, FechaTermino from HorariosAsignacion where IdEmpleado = @p0", Dos.Item1)
+        Assert.Equal(1, Queda.Rows.Count)
+        Assert.Equal(New Date(2027, 3, 6), CDate(Queda.Rows(0)("FechaInicio")))
+        Assert.True(IsDBNull(Queda.Rows(0)("FechaTermino")))
     End Sub
 
     <Fact>

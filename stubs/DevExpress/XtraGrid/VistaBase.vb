@@ -626,6 +626,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return ValorDe(Item(rowHandle), fieldName)
         End Function
 
+        ''' <summary>The DataRow shown at a row handle, or Nothing when the row is not a DataRowView.</summary>
+        Public Function GetDataRow(rowHandle As Integer) As DataRow
+            Asegurar()
+            Return TryCast(Identidad(Item(rowHandle)), DataRow)
+        End Function
+
         Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
             If column Is Nothing Then Return Nothing
             Return GetRowCellValue(rowHandle, column.FieldName)
