@@ -248,6 +248,8 @@ Partial Public Class frmMain
                 AdminNET.Execute_SQL("update departamentos set CCostos = " & Val(VCCostos) & ",idGerenteZona=(select idempleado from empleados where upper(nombrelargo)='" & Replace(UCase(VGerenteZona), "'", "''") & "'),idempleado=(select idempleado from empleados where upper(nombrelargo)='" & Replace(UCase(VGerente), "'", "''") & "'),idreloj=(select idreloj from relojeschecadores where upper(descripcion)='" & Replace(UCase(VReloj), "'", "''") & "') where iddepartamento=" & iddepto)
             End If
         Next
+        ' Reloaded so the new rows get their iddepartamento and a second save updates them.
+        VDepartamentosTableAdapter1.Fill(Me.AdminNETDataSet.vDepartamentos)
         btnGuardarDepto.Enabled = False
         btnDescartarDepto.Enabled = False
     End Sub
@@ -349,6 +351,8 @@ Partial Public Class frmMain
             Dim TEditor As New DevExpress.XtraEditors.TimeEdit
             TEditor.EditValue = e.Value
             dHoraInicial = DirectCast(TEditor.EditValue, Date)
+            ' The end time is the one of this row, not the one cached from another row.
+            dHoraFinal = If(IsDBNull(viewHorarios.GetFocusedRowCellValue("HoraFinal")), Nothing, CDate(viewHorarios.GetFocusedRowCellValue("HoraFinal")))
             'Si la hora final es inferior a la inicial
             If dHoraFinal <> Nothing Then
                 If dHoraInicial > dHoraFinal Then
@@ -365,6 +369,7 @@ Partial Public Class frmMain
             Dim TEditor As New DevExpress.XtraEditors.TimeEdit
             TEditor.EditValue = e.Value
             dHoraFinal = DirectCast(TEditor.EditValue, Date)
+            dHoraInicial = If(IsDBNull(viewHorarios.GetFocusedRowCellValue("HoraInicial")), Nothing, CDate(viewHorarios.GetFocusedRowCellValue("HoraInicial")))
             'Si la hora inicial es superior a la final
             If dHoraInicial <> Nothing Then
                 If dHoraInicial > dHoraFinal Then

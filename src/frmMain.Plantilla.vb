@@ -138,7 +138,7 @@ Partial Public Class frmMain
         If e.Value Is Nothing Then
             Exit Sub
         End If
-        Dim Valor As String = CStr(e.Value)
+        Dim Valor As String = e.Value.ToString
         Dim IdEmpleado As Integer = CInt(Me.GridView1.GetRowCellValue(e.RowHandle, "IdEmpleado"))
         ' The branch is chosen by the changed column's field name (the CURP case also rewrites the RFC cell).
         Select Case e.Column.FieldName
@@ -153,8 +153,8 @@ Partial Public Class frmMain
                     ' 11-18 to curpf, and the date part is rebuilt from FechaNacimiento when
                     ' reading. The duplicate check compares only those two pieces, so CURPs
                     ' differing only in the date count as the same. The edited employee's own
-                    ' row is included in the count.
-                    Dim Total As Integer = AdminNET.Select_Int("select count(*) from empleados where curpi='" & TextoSQL(Mid(Valor, 1, 4)) & "' and curpf='" & TextoSQL(Mid(Valor, 11, 8)) & "'")
+                    ' row is left out of the count.
+                    Dim Total As Integer = AdminNET.Select_Int("select count(*) from empleados where curpi='" & TextoSQL(Mid(Valor, 1, 4)) & "' and curpf='" & TextoSQL(Mid(Valor, 11, 8)) & "' and idempleado<>" & IdEmpleado)
                     If Total > 0 Then
                         XtraMessageBox.Show("El CURP indicado ya se encuentra registrado", "Error", MessageBoxButtons.OK)
                         Exit Sub
@@ -188,7 +188,7 @@ Partial Public Class frmMain
                 Else
                     ' Like the CURP, the RFC is stored as the 4-letter prefix plus the
                     ' 3-character homoclave, and the duplicate check compares only those.
-                    Dim Total As Integer = AdminNET.Select_Int("select count(*) from empleados where RFC='" & TextoSQL(Mid(Valor, 1, 4)) & "' and homoclave='" & TextoSQL(Mid(Valor, 11, 3)) & "'")
+                    Dim Total As Integer = AdminNET.Select_Int("select count(*) from empleados where RFC='" & TextoSQL(Mid(Valor, 1, 4)) & "' and homoclave='" & TextoSQL(Mid(Valor, 11, 3)) & "' and idempleado<>" & IdEmpleado)
                     If Total > 0 Then
                         XtraMessageBox.Show("El RFC indicado ya se encuentra registrado", "Error", MessageBoxButtons.OK)
                         Exit Sub
@@ -216,12 +216,15 @@ Partial Public Class frmMain
                     If fecnac.ToString("yyMMdd") <> Mid(Valor, 5, 6) Then
                         Dim Resp As DialogResult = XtraMessageBox.Show("La fecha de RFC no corresponde a la fecha de nacimiento, por lo cual esta sera actualizada, ¿Continuar?", "Aviso", MessageBoxButtons.YesNo)
                         If Resp = DialogResult.Yes Then
-                            AdminNET.Execute_SQL("update empleados set FechaNacimiento='" & fecnac.ToString("yyyy-dd-MM HH:mm") & "',curpi='" & TextoSQL(Mid(Valor, 1, 4)) & "',curpf='" & TextoSQL(Mid(Valor, 10, 8)) & "' where idempleado=" & IdEmpleado)
+                            AdminNET.Execute_SQL("update empleados set FechaNacimiento='" & Date.ParseExact(Mid(Valor, 5, 6), "yyMMdd", Nothing).ToString("yyyy-dd-MM HH:mm") & "',RFC='" & TextoSQL(Mid(Valor, 1, 4)) & "',Homoclave='" & TextoSQL(Mid(Valor, 11, 3)) & "' where idempleado=" & IdEmpleado)
                             Me.lblStatus.Caption = "RFC y fecha de nacimiento actualizados"
                         Else
                             AdminNET.Execute_SQL("update empleados set RFC='" & TextoSQL(Mid(Valor, 1, 4)) & "',Homoclave='" & TextoSQL(Mid(Valor, 11, 3)) & "' where idempleado=" & IdEmpleado)
                             Me.lblStatus.Caption = "RFC actualizado"
                         End If
+                    Else
+                        AdminNET.Execute_SQL("update empleados set RFC='" & TextoSQL(Mid(Valor, 1, 4)) & "',Homoclave='" & TextoSQL(Mid(Valor, 11, 3)) & "' where idempleado=" & IdEmpleado)
+                        Me.lblStatus.Caption = "RFC actualizado"
                     End If
                 End If
             Case "NSS"
@@ -351,11 +354,11 @@ Partial Public Class frmMain
         Dim HoraInicial As Date
         Dim HoraFinal As Date
 
-        ' First pass checks every new row (Editado is NULL) for a schedule code before any
-        ' insert. An incomplete grid therefore inserts nothing.
+        ' First pass checks every new row (Editado is NULL) for a schedule code, type,
+        ' description and times before any insert. An incomplete grid therefore inserts nothing.
         For i = 0 To Me.viewHorarios.RowCount - 1
             If IsDBNull(Me.viewHorarios.GetRowCellValue(i, "Editado")) Then
-                If IsDBNull(Me.viewHorarios.GetRowCellValue(i, "CodigoHorario")) Then
+                If IsDBNull(Me.viewHorarios.GetRowCellValue(i, "CodigoHorario")) Or IsDBNull(Me.viewHorarios.GetRowCellValue(i, "TipoHorario")) Or IsDBNull(Me.viewHorarios.GetRowCellValue(i, "Descripcion")) Or IsDBNull(Me.viewHorarios.GetRowCellValue(i, "HoraInicial")) Or IsDBNull(Me.viewHorarios.GetRowCellValue(i, "HoraFinal")) Then
                     XtraMessageBox.Show("Debes completar los datos solicitados", "Alto", MessageBoxButtons.OK)
                     Exit Sub
                 End If
@@ -374,7 +377,7 @@ Partial Public Class frmMain
 
                 Codigo = CStr(Me.viewHorarios.GetRowCellValue(i, "CodigoHorario"))
                 Descripcion = CStr(Me.viewHorarios.GetRowCellValue(i, "Descripcion"))
-                ' "Labores" maps to type 1. Any other text, or an empty cell, maps to 2.
+                ' "Labores" maps to type 1. Any other text maps to 2.
                 TipoHorario = IIf(CStr(Me.viewHorarios.GetRowCellValue(i, "TipoHorario")) = "Labores", 1, 2)
                 HoraInicial = CDate(Me.viewHorarios.GetRowCellValue(i, "HoraInicial"))
                 HoraFinal = CDate(Me.viewHorarios.GetRowCellValue(i, "HoraFinal"))

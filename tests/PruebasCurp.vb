@@ -38,7 +38,8 @@ Public Class PruebasCurp
     Public Sub UnCurpBienFormadoLlenaLaFechaElSexoYElEstadoDelEmpleado()
         Comun.Ingresa()
         Dim Nombre = "Curp" & Unico()
-        Dim Id = NuevoEmpleado(Nombre, "XAXX", "HGTXXX0" & Nombre.Substring(Nombre.Length - 1))
+        ' El empleado ya tiene ese CURP con otra fecha: corregir la fecha no es un duplicado.
+        Dim Id = NuevoEmpleado(Nombre, "RUSL", "MGTZNC08")
         Try
             Dim Estado As String = ""
             Dim Mensajes = CapturaCurp(Id, CurpRegistrado, Estado)
@@ -87,6 +88,37 @@ Public Class PruebasCurp
         Finally
             Sql("delete from Empleados where idempleado in (@p0, @p1)", Id, Otro)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElRfcDeUnEmpleadoSinCurpCompletoSeGuardaYAjustaSuFechaDeNacimiento()
+        Comun.Ingresa()
+        Dim Nombre = "Rfc" & Unico()
+        Dim Id = NuevoEmpleado(Nombre, Nothing, Nothing)
+        Dim Principal = AbrePrincipal()
+        Dim Empleado As DataRow
+        Try
+            Dim Vista = Principal.GridView1
+            Dim Fila = Enumerable.Range(0, Vista.RowCount).First(Function(i) CInt(Vista.GetRowCellValue(i, "IdEmpleado")) = Id)
+            ' Con la fecha de nacimiento del empleado sólo se guarda el RFC.
+            Assert.Empty(ConDialogos(Sub() EscribeCelda(Vista, Fila, "RFC", "PRCU900510AB1"), "OK"))
+            Assert.Equal("RFC actualizado", Principal.lblStatus.Caption)
+            ' Con otra fecha y el mismo RFC propio, Sí ajusta la fecha de nacimiento a la del RFC.
+            Dim Mensajes = ConDialogos(Sub() EscribeCelda(Vista, Fila, "RFC", "PRCU900612AB1"), "Yes")
+            Assert.Equal({"La fecha de RFC no corresponde a la fecha de nacimiento, por lo cual esta sera actualizada, ¿Continuar?"}, Mensajes)
+            Assert.Equal("RFC y fecha de nacimiento actualizados", Principal.lblStatus.Caption)
+            ' Un NSS borrado queda vacío.
+            EscribeCelda(Vista, Fila, "NSS", "12345678901")
+            Principal.lblStatus.Caption = ""
+            EscribeCelda(Vista, Fila, "NSS", "")
+            Assert.Equal("Número de seguridad social actualizado", Principal.lblStatus.Caption)
+        Finally
+            Principal.Close()
+            Empleado = Tabla("select fechanacimiento, rfc, homoclave, curpi, curpf, numerosegurosocial from Empleados where idempleado = @p0", Id).Rows(0)
+            Sql("delete from Empleados where idempleado = @p0", Id)
+        End Try
+        Assert.Equal(New Date(1990, 6, 12), CDate(Empleado("fechanacimiento")))
+        Assert.Equal({"PRCU", "AB1", "", "", ""}, {"rfc", "homoclave", "curpi", "curpf", "numerosegurosocial"}.Select(Function(c) Empleado(c) & "").ToArray())
     End Sub
 
     ' ------------------------------------------------------------------ alta de empleado

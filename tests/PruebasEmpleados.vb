@@ -260,10 +260,11 @@ Public Class PruebasEmpleados
             Dim Vista = Principal.viewDepartamentos
             Dim Fila = Vista.FocusedRowHandle
             Assert.True(EscribeCelda(Vista, Fila, "Departamento", Nombre))
-            Assert.True(EscribeCelda(Vista, Fila, "CCostos", "777"))
+            Assert.True(EscribeCelda(Vista, Fila, "CCostos", "776"))
             Principal.btnGuardarDepto.PerformClick()          ' "Guardar"
-            Principal.btnActualizaDepto.PerformClick()
-            Assert.True(FilaDe(Vista, "Departamento", Nombre) >= 0)
+            ' Otro cambio al departamento recién guardado lo actualiza, no lo duplica.
+            Assert.True(EscribeCelda(Vista, FilaDe(Vista, "Departamento", Nombre), "CCostos", "777"))
+            Principal.btnGuardarDepto.PerformClick()
             Principal.Close()
         End Using
         Dim Depto = Tabla("select CCostos, NumeroDepartamento, (select max(NumeroDepartamento) from Departamentos) as Mayor from Departamentos where Descripcion = @p0", Nombre)
@@ -328,11 +329,35 @@ Public Class PruebasEmpleados
             Assert.True(EscribeCelda(Vista, Fila, "HoraInicial", "15:00"))
             Assert.False(EscribeCelda(Vista, Fila, "HoraFinal", "07:00"))
             Assert.Equal("La hora inicial no puede ser mayor a la hora final", CeldaDe(Vista, Fila, "HoraFinal").OwningRow.ErrorText)
+            ' Con la clave escrita a mano sigue faltando la hora final.
+            Assert.True(EscribeCelda(Vista, Fila, "CodigoHorario", "15000700LAB"))
             Dim Mensajes = ConDialogos(Sub() Principal.BarButtonItem23.PerformClick(), "OK")
             Assert.Contains("Debes completar los datos solicitados", Mensajes)
             Principal.Close()
         End Using
         Assert.Equal(0, CInt(Sql("select count(*) from HorariosListado where HoraInicial = '15:00' and HoraFinal = '07:00'")))
+    End Sub
+
+    <Fact>
+    Public Sub VolverAUnHorarioNuevoCalculaConSusPropiasHoras()
+        Comun.Ingresa()
+        Using Principal = AbrePrincipal()
+            Principal.RibbonControl.SelectedPage = Principal.RibbonPage3
+            Dim Vista = Principal.viewHorarios
+            Principal.btnNuevoHorario.PerformClick()
+            Dim Primera = Vista.FocusedRowHandle
+            Assert.True(EscribeCelda(Vista, Primera, "TipoHorario", "Labores"))
+            Assert.True(EscribeCelda(Vista, Primera, "HoraInicial", "05:10"))
+            Assert.True(EscribeCelda(Vista, Primera, "HoraFinal", "05:40"))
+            Principal.btnNuevoHorario.PerformClick()
+            Dim Segunda = Vista.FocusedRowHandle
+            Assert.True(EscribeCelda(Vista, Segunda, "TipoHorario", "Labores"))
+            Assert.True(EscribeCelda(Vista, Segunda, "HoraInicial", "05:20"))
+            Assert.True(EscribeCelda(Vista, FilaDe(Vista, "CodigoHorario", "05100540LAB"), "HoraFinal", "05:50"))
+            Assert.True(FilaDe(Vista, "CodigoHorario", "05100550LAB") >= 0)
+            Principal.btnDescartarHorario.PerformClick()
+            Principal.Close()
+        End Using
     End Sub
 
     ' ------------------------------------------------------------------ asignación de horarios
