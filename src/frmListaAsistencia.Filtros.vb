@@ -72,6 +72,7 @@ Partial Public Class frmListaAsistencia
 
     Private Sub chPermisos_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles chPermisos.CheckedChanged
         If chPermisos.Checked Then
+            CheckedChange(chPermisos)
             Filtra()
         End If
     End Sub

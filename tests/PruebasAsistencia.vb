@@ -262,6 +262,11 @@ Public Class PruebasAsistencia
                 Assert.Contains("Falta", String.Join("|", Enumerable.Range(1, 7).Select(Function(d) CStr(Vista.GetRowCellValue(f, "dia" & d) & ""))))
             Next
 
+            ' Otro filtro desmarca el anterior y filtra por lo suyo.
+            Lista.chPermisos.PerformClick()
+            Assert.False(Lista.chFaltas.Checked)
+            Assert.Equal(-1, FilaDe(Vista, "idempleado", Falta))
+
             Lista.chMostrarTodo.PerformClick()
             Assert.False(Lista.chFaltas.Checked)
             Assert.True(FilaDe(Vista, "idempleado", Cumple) >= 0)
