@@ -372,62 +372,64 @@ Partial Public Class frmExpediente
         Dim sRuta, sRutaEmpleado As String
 
         MyConn2 = New SqlConnection(AdminNET.Conexion)
-        MyConn2.Open()
+        Using MyConn2
+            MyConn2.Open()
 
-        MyCommand = New SqlCommand("select Documento,Extension,Descripcion from ArchivoEmpleados where IdEmpleado=" & iIdEmpleado, MyConn2)
-        reader = MyCommand.ExecuteReader()
+            MyCommand = New SqlCommand("select Documento,Extension,Descripcion from ArchivoEmpleados where IdEmpleado=" & iIdEmpleado, MyConn2)
+            reader = MyCommand.ExecuteReader()
 
-        ' Downloads go to a Descargas folder next to the executable.
-        sRuta = Application.StartupPath & "\Descargas"
-        If Not System.IO.Directory.Exists(sRuta) Then System.IO.Directory.CreateDirectory(sRuta)
+            ' Downloads go to a Descargas folder next to the executable.
+            sRuta = Application.StartupPath & "\Descargas"
+            If Not System.IO.Directory.Exists(sRuta) Then System.IO.Directory.CreateDirectory(sRuta)
 
-        Dim NombreEmpleado As String = AdminNET.Select_Str("select nombrelargo from empleados where idempleado=" & iIdEmpleado)
+            Dim NombreEmpleado As String = AdminNET.Select_Str("select nombrelargo from empleados where idempleado=" & iIdEmpleado)
 
-        ' Each employee gets a folder named after nombrelargo.
-        sRutaEmpleado = sRuta & "\Archivos de " & NombreEmpleado
+            ' Each employee gets a folder named after nombrelargo.
+            sRutaEmpleado = sRuta & "\Archivos de " & NombreEmpleado
 
-        ' The employee folder is deleted with its contents first, so it holds only the current
-        ' set. A locked file makes the delete fail, and nothing is downloaded.
-        If System.IO.Directory.Exists(sRutaEmpleado) Then
-            Try
-                System.IO.Directory.Delete(sRutaEmpleado, True)
-            Catch ex As Exception
-                XtraMessageBox.Show("Se encuentra abierto uno o mas archivos en la carpeta de descargas requerido para la descarga", "Error", MessageBoxButtons.OK)
-                Exit Sub
-            End Try
-        End If
-        System.IO.Directory.CreateDirectory(sRutaEmpleado)
+            ' The employee folder is deleted with its contents first, so it holds only the current
+            ' set. A locked file makes the delete fail, and nothing is downloaded.
+            If System.IO.Directory.Exists(sRutaEmpleado) Then
+                Try
+                    System.IO.Directory.Delete(sRutaEmpleado, True)
+                Catch ex As Exception
+                    XtraMessageBox.Show("Se encuentra abierto uno o mas archivos en la carpeta de descargas requerido para la descarga", "Error", MessageBoxButtons.OK)
+                    Exit Sub
+                End Try
+            End If
+            System.IO.Directory.CreateDirectory(sRutaEmpleado)
 
-        Dim sPath As String = ""
+            Dim sPath As String = ""
 
-        While reader.Read
-            Try
-                ' Rows without document content are skipped.
-                If reader.Item("Documento") IsNot DBNull.Value Then
-                    ' The file name is the description plus the stored extension. Two rows with
-                    ' the same pair write the same path, and FileMode.Create truncates, so the
-                    ' later row wins.
-                    sPath = sRutaEmpleado & "\" & reader.Item("Descripcion").ToString & reader.Item("Extension").ToString
-                    Using FS = New FileStream(sPath, FileMode.Create, FileAccess.Write)
-                        If Not FS Is Nothing Then
-                            Dim theFile = CType(reader.Item("Documento"), Byte())
-                            FS.Write(theFile, 0, theFile.Length)
-                            FS.Close()
-                        End If
-                    End Using
-                End If
-            Catch ex As Exception
-                ' The first failure ends the whole download. Files already written remain in the
-                ' folder.
-                XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
-                btnArchivoAbrir.Enabled = False
-                btnArchivoEliminar.Enabled = False
-                Exit Sub
-            End Try
-        End While
-        XtraMessageBox.Show("Se descargaron los archivos correctamente en la carpeta " & Environment.NewLine & sRutaEmpleado, "Aviso", MessageBoxButtons.OK)
-        btnArchivoAbrir.Enabled = False
-        btnArchivoEliminar.Enabled = False
+            While reader.Read
+                Try
+                    ' Rows without document content are skipped.
+                    If reader.Item("Documento") IsNot DBNull.Value Then
+                        ' The file name is the description plus the stored extension. Two rows with
+                        ' the same pair write the same path, and FileMode.Create truncates, so the
+                        ' later row wins.
+                        sPath = sRutaEmpleado & "\" & reader.Item("Descripcion").ToString & reader.Item("Extension").ToString
+                        Using FS = New FileStream(sPath, FileMode.Create, FileAccess.Write)
+                            If Not FS Is Nothing Then
+                                Dim theFile = CType(reader.Item("Documento"), Byte())
+                                FS.Write(theFile, 0, theFile.Length)
+                                FS.Close()
+                            End If
+                        End Using
+                    End If
+                Catch ex As Exception
+                    ' The first failure ends the whole download. Files already written remain in the
+                    ' folder.
+                    XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
+                    btnArchivoAbrir.Enabled = False
+                    btnArchivoEliminar.Enabled = False
+                    Exit Sub
+                End Try
+            End While
+            XtraMessageBox.Show("Se descargaron los archivos correctamente en la carpeta " & Environment.NewLine & sRutaEmpleado, "Aviso", MessageBoxButtons.OK)
+            btnArchivoAbrir.Enabled = False
+            btnArchivoEliminar.Enabled = False
+        End Using
     End Sub
 
     Private Sub btnArchivoEliminar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnArchivoEliminar.ItemClick
@@ -456,65 +458,67 @@ Partial Public Class frmExpediente
         Dim sRuta As String
 
         MyConn2 = New SqlConnection(AdminNET.Conexion)
-        MyConn2.Open()
+        Using MyConn2
+            MyConn2.Open()
 
-        ' When several rows share the description, only the first one read is opened.
-        MyCommand = New SqlCommand("select Documento,Extension,Descripcion from ArchivoEmpleados where IdEmpleado=" & iIdEmpleado & " and descripcion=@Descripcion", MyConn2)
-        MyCommand.Parameters.AddWithValue("@Descripcion", Descripcion & "")
-        reader = MyCommand.ExecuteReader()
+            ' When several rows share the description, only the first one read is opened.
+            MyCommand = New SqlCommand("select Documento,Extension,Descripcion from ArchivoEmpleados where IdEmpleado=" & iIdEmpleado & " and descripcion=@Descripcion", MyConn2)
+            MyCommand.Parameters.AddWithValue("@Descripcion", Descripcion & "")
+            reader = MyCommand.ExecuteReader()
 
-        sRuta = Application.StartupPath & "\Descargas"
+            sRuta = Application.StartupPath & "\Descargas"
 
-        If reader.Read() Then
-            If Not System.IO.Directory.Exists(sRuta) Then System.IO.Directory.CreateDirectory(sRuta)
+            If reader.Read() Then
+                If Not System.IO.Directory.Exists(sRuta) Then System.IO.Directory.CreateDirectory(sRuta)
 
-            Try
-                If reader.Item("Documento") IsNot DBNull.Value Then
+                Try
+                    If reader.Item("Documento") IsNot DBNull.Value Then
 
-                    Dim NombreEmpleado As String = AdminNET.Select_Str("select nombrelargo from empleados where idempleado=" & iIdEmpleado)
+                        Dim NombreEmpleado As String = AdminNET.Select_Str("select nombrelargo from empleados where idempleado=" & iIdEmpleado)
 
-                    ' Single opened files go into the Descargas root, named "<description> de
-                    ' <name><extension>". This keeps them apart from the per-employee download
-                    ' folder.
-                    Dim sPath As String = sRuta & "\" & reader.Item("Descripcion").ToString & " de " & NombreEmpleado & reader.Item("Extension").ToString
+                        ' Single opened files go into the Descargas root, named "<description> de
+                        ' <name><extension>". This keeps them apart from the per-employee download
+                        ' folder.
+                        Dim sPath As String = sRuta & "\" & reader.Item("Descripcion").ToString & " de " & NombreEmpleado & reader.Item("Extension").ToString
 
-                    ' An older copy is removed first. If another program still has it open, the
-                    ' delete fails and nothing is opened.
-                    If System.IO.File.Exists(sPath) Then
-                        Try
-                            System.IO.File.Delete(sPath)
-                        Catch ex As Exception
-                            XtraMessageBox.Show("Se encuentra abierto un archivo con el mismo nombre del archivo que desea abrir", "Aviso", MessageBoxButtons.OK)
-                            Exit Sub
-                        End Try
-                    End If
-
-                    Using FS = New FileStream(sPath, FileMode.Create, FileAccess.Write)
-                        If Not FS Is Nothing Then
-                            Dim theFile = CType(reader.Item("Documento"), Byte())
-                            FS.Write(theFile, 0, theFile.Length)
-                            ' Closed before starting the viewer, so the bytes are flushed and this
-                            ' process no longer holds the file.
-                            FS.Close()
-                            If System.IO.File.Exists(sPath) Then
-                                ' Starting a file path opens it in the application Windows
-                                ' associates with its extension.
-                                System.Diagnostics.Process.Start(sPath)
-                            Else
-                                XtraMessageBox.Show("No se pudo obtener el archivo de la base de datos", "Error", MessageBoxButtons.OK)
-                            End If
+                        ' An older copy is removed first. If another program still has it open, the
+                        ' delete fails and nothing is opened.
+                        If System.IO.File.Exists(sPath) Then
+                            Try
+                                System.IO.File.Delete(sPath)
+                            Catch ex As Exception
+                                XtraMessageBox.Show("Se encuentra abierto un archivo con el mismo nombre del archivo que desea abrir", "Aviso", MessageBoxButtons.OK)
+                                Exit Sub
+                            End Try
                         End If
-                    End Using
-                End If
-            Catch ex As Exception
-                XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
-            End Try
 
-        End If
-        ' The selection is treated as used. A new row click is needed before Open or Delete work
-        ' again.
-        btnArchivoAbrir.Enabled = False
-        btnArchivoEliminar.Enabled = False
+                        Using FS = New FileStream(sPath, FileMode.Create, FileAccess.Write)
+                            If Not FS Is Nothing Then
+                                Dim theFile = CType(reader.Item("Documento"), Byte())
+                                FS.Write(theFile, 0, theFile.Length)
+                                ' Closed before starting the viewer, so the bytes are flushed and this
+                                ' process no longer holds the file.
+                                FS.Close()
+                                If System.IO.File.Exists(sPath) Then
+                                    ' Starting a file path opens it in the application Windows
+                                    ' associates with its extension.
+                                    System.Diagnostics.Process.Start(sPath)
+                                Else
+                                    XtraMessageBox.Show("No se pudo obtener el archivo de la base de datos", "Error", MessageBoxButtons.OK)
+                                End If
+                            End If
+                        End Using
+                    End If
+                Catch ex As Exception
+                    XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
+                End Try
+
+            End If
+            ' The selection is treated as used. A new row click is needed before Open or Delete work
+            ' again.
+            btnArchivoAbrir.Enabled = False
+            btnArchivoEliminar.Enabled = False
+        End Using
     End Sub
 
     Private Sub GridView4_DoubleClick(sender As Object, e As EventArgs) Handles GridView4.DoubleClick
