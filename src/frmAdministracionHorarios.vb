@@ -516,7 +516,7 @@ Public Class frmAdministracionHorarios
                 Loop
             End If
 
-            Dim frecuencia As String = lstFrecuencia.SelectedText
+            Dim frecuencia As String = lstFrecuencia.Text
             ' The end date is inclusive. Semanal adds 6 days for 7 in total, Quincenal adds 20 for
             ' 21, and Mensual adds 27 for 28, all counted from a Saturday start.
             Select Case frecuencia
@@ -549,7 +549,7 @@ Public Class frmAdministracionHorarios
                 End If
             End If
 
-            Dim frecuencia As String = lstFrecuencia.SelectedText
+            Dim frecuencia As String = lstFrecuencia.Text
             Select Case frecuencia
                 Case "Semanal"
                     datFinal.EditValue = DateAdd(DateInterval.Day, 6, Convert.ToDateTime(datInicial.EditValue))

@@ -377,7 +377,7 @@ Public Class PruebasEmpleados
                                         Dim Fila = FilaDe(Asignacion.AdvBandedGridView1, "Nombre", Nombre)
                                         ClicCelda(Asignacion.AdvBandedGridView1, Fila, "Nombre")
                                         Asignacion.btnNueva.PerformClick()             ' "Nueva"
-                                        Asignacion.lstFrecuencia.SelectedItem = "Semanal"
+                                        ' Sin frecuencia elegida, "Guardar" la toma como Semanal.
                                         LlenaDias(Asignacion.AdvBandedGridView2, Dias)
                                         Mensajes.AddRange(ConDialogos(Sub() Asignacion.btnGuardar.PerformClick(), "OK"))   ' "Guardar"
                                         Asignacion.Close()
@@ -394,11 +394,12 @@ Public Class PruebasEmpleados
         Dim Mensajes As New List(Of String)
         AsignaHorario(IdEmpleado, Nombre & " Prueba Plantilla", 6, Mensajes)
         Assert.Contains("Horario agregado", Mensajes)
-        Dim Asignacion = Tabla("select IdHorarioAsignacion, Estatus, FrecuenciaRotacion, extract(isodow from FechaInicio) as Dia from HorariosAsignacion where IdEmpleado = @p0", IdEmpleado)
+        Dim Asignacion = Tabla("select IdHorarioAsignacion, Estatus, FrecuenciaRotacion, extract(isodow from FechaInicio) as Dia, datediff(day, FechaInicio, FechaTermino) as Dias from HorariosAsignacion where IdEmpleado = @p0", IdEmpleado)
         Assert.Equal(1, Asignacion.Rows.Count)
         Assert.Equal(1, CInt(Asignacion.Rows(0)("Estatus")))
         Assert.Equal("S", Asignacion.Rows(0)("FrecuenciaRotacion").ToString())
         Assert.Equal(6, CInt(Asignacion.Rows(0)("Dia")))
+        Assert.Equal(6, CInt(Asignacion.Rows(0)("Dias")))
         Assert.Equal(6, CInt(Sql("select count(*) from HorariosDefinicion d inner join HorariosListado l on d.IdHorario = l.IdHorario where d.IdHorarioAsignacion = @p0 and l.CodigoHorario = '07301630LAB'", Asignacion.Rows(0)("IdHorarioAsignacion"))))
     End Sub
 

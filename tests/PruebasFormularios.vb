@@ -51,10 +51,18 @@ Public Class PruebasFormularios
             Dim Horarios = AbreHorarios(Principal)
             EligeEmpleado(Horarios, Empleado.Item2)
             Horarios.btnNueva.PerformClick()
+            ' La frecuencia se elige en su caja, como con el ratón, que le da el foco.
+            Horarios.lstFrecuencia.Focus()
             Horarios.lstFrecuencia.SelectedItem = "Semanal"
             Application.DoEvents()
             Assert.Equal(Sabado, CDate(Horarios.datInicial.EditValue).Date)
             Assert.Equal(Sabado.AddDays(6), CDate(Horarios.datFinal.EditValue).Date)
+            ' Otro sábado elegido en el calendario, que tiene el foco, recalcula el término.
+            Horarios.datInicial.Focus()
+            Horarios.datInicial.EditValue = Sabado.AddDays(7)
+            GetType(DevExpress.XtraEditors.DateEdit).GetMethod("OnClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Horarios.datInicial,
+                {New DevExpress.XtraEditors.Controls.ClosedEventArgs(DevExpress.XtraEditors.Controls.PopupCloseMode.Normal)})
+            Assert.Equal(Sabado.AddDays(13), CDate(Horarios.datFinal.EditValue).Date)
 
             Dim Dias = Horarios.AdvBandedGridView2
             For Each Dia In {1, 2, 3, 4, 5}
@@ -72,8 +80,8 @@ Public Class PruebasFormularios
 
         Dim Asignacion = Tabla("select IdHorarioAsignacion, FechaInicio, FechaTermino, FrecuenciaRotacion, Estatus from HorariosAsignacion where IdEmpleado = @p0", Empleado.Item1)
         Assert.Equal(1, Asignacion.Rows.Count)
-        Assert.Equal(Sabado, CDate(Asignacion.Rows(0)("FechaInicio")).Date)
-        Assert.Equal(Sabado.AddDays(6), CDate(Asignacion.Rows(0)("FechaTermino")).Date)
+        Assert.Equal(Sabado.AddDays(7), CDate(Asignacion.Rows(0)("FechaInicio")).Date)
+        Assert.Equal(Sabado.AddDays(13), CDate(Asignacion.Rows(0)("FechaTermino")).Date)
         Assert.Equal("S", CStr(Asignacion.Rows(0)("FrecuenciaRotacion")))
         Dim Definidos = Tabla("select d.DiaSemana from HorariosDefinicion d inner join HorariosListado h on d.IdHorario = h.IdHorario " &
                               "where d.IdHorarioAsignacion = @p0 and h.TipoHorario = 1 and h.HoraInicial = '07:30:00' and h.HoraFinal = '16:30:00' order by d.DiaSemana",
